@@ -1,0 +1,54 @@
+Partial Class Flash2Conf
+    Inherits DynamicsShared.UserControlBase
+
+    Public WithEvents cbouwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtuvwall As System.Windows.Forms.TextBox
+    Public WithEvents cbouvwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtulwall As System.Windows.Forms.TextBox
+    Public WithEvents cboulwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtaint As System.Windows.Forms.TextBox
+    Public WithEvents cboaintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtmint As System.Windows.Forms.TextBox
+    Public WithEvents cbomintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtcpint As System.Windows.Forms.TextBox
+    Public WithEvents cbocpintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtuint As System.Windows.Forms.TextBox
+    Public WithEvents cbouintuom As System.Windows.Forms.ComboBox
+    Public WithEvents lbluwall As System.Windows.Forms.Label
+    Public WithEvents lbluvwall As System.Windows.Forms.Label
+    Public WithEvents lblulwall As System.Windows.Forms.Label
+    Public WithEvents lblaint As System.Windows.Forms.Label
+    Public WithEvents lblmint As System.Windows.Forms.Label
+    Public WithEvents lblcpint As System.Windows.Forms.Label
+    Public WithEvents lbluint As System.Windows.Forms.Label
+    Public WithEvents _SSTabrcstrconfig_TabPage4 As System.Windows.Forms.TabPage
+    Public WithEvents _SSTabrcstrconfig_TabPage5 As System.Windows.Forms.TabPage
+    Public WithEvents cmdEditRxn As System.Windows.Forms.Button
+    Public WithEvents NewReactionButton As System.Windows.Forms.Button
+    Public WithEvents RcStrSwitchCheck As System.Windows.Forms.CheckBox
+    Public WithEvents _SSTabrcstrconfig_TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents FireConf1 As LorraBex.FireConf
+    Public WithEvents cmdRun As System.Windows.Forms.Button
+    Public WithEvents HelpButton As System.Windows.Forms.Button
+    Public WithEvents frmCatOpt As System.Windows.Forms.GroupBox
+    Public WithEvents chkcat As System.Windows.Forms.CheckBox
+    Public WithEvents chkIgnoreCatVol As System.Windows.Forms.CheckBox
+    Public WithEvents Frmcatdim As System.Windows.Forms.GroupBox
+    Public WithEvents txtdeaconst As System.Windows.Forms.TextBox
+    Public WithEvents txtconstk1 As System.Windows.Forms.TextBox
+    Public WithEvents txtconstk2 As System.Windows.Forms.TextBox
+    Public WithEvents txtconstk3 As System.Windows.Forms.TextBox
+    Public WithEvents txtconstk4 As System.Windows.Forms.TextBox
+    Public WithEvents txtconstn As System.Windows.Forms.TextBox
+    Public WithEvents cboCatalyst As System.Windows.Forms.ComboBox
+    Public WithEvents lbldeaconst As System.Windows.Forms.Label
+    Public WithEvents lblconstk1 As System.Windows.Forms.Label
+    Public WithEvents lblconstk2 As System.Windows.Forms.Label
+    Public WithEvents lblconstk3 As System.Windows.Forms.Label
+    Public WithEvents lblconstk4 As System.Windows.Forms.Label
+    Public WithEvents lblconstn As System.Windows.Forms.Label
+    Public WithEvents lblcatalyst As System.Windows.Forms.Label
+    Public WithEvents Frmcatalyst As System.Windows.Forms.GroupBox
+    Public WithEvents txtCatDens As System.Windows.Forms.TextBox
+    Public WithEvents txtBedVoidage As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class Flash2Conf
+    Inherits DynamicsShared.UserControlBase
+
+    Public WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Private WithEvents UltraGrid3 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Public WithEvents ComboBox52 As System.Windows.Forms.ComboBox
+    Public WithEvents Label62 As System.Windows.Forms.Label
+    Public WithEvents Button7 As System.Windows.Forms.Button
+    Public WithEvents Button8 As System.Windows.Forms.Button
+    Public WithEvents TabPage11 As System.Windows.Forms.TabPage
+    Friend WithEvents FireConf2 As FireConf
+    Public WithEvents Frmdiseng As System.Windows.Forms.GroupBox
+    Public WithEvents cbodiseng As System.Windows.Forms.ComboBox
+    Public WithEvents cbocoup As System.Windows.Forms.ComboBox
+    Public WithEvents txtC0 As System.Windows.Forms.TextBox
+    Public WithEvents Lbldiseng As System.Windows.Forms.Label
+    Public WithEvents lblcoup As System.Windows.Forms.Label
+    Public WithEvents lblC0 As System.Windows.Forms.Label
+    Public WithEvents Frmswell As System.Windows.Forms.GroupBox
+    Public WithEvents cboswell As System.Windows.Forms.ComboBox
+    Public WithEvents lblswell As System.Windows.Forms.Label
+    Public WithEvents FrmPortFlow As System.Windows.Forms.GroupBox
+    Public WithEvents cboStream As System.Windows.Forms.ComboBox
+    Public WithEvents cboFlowType As System.Windows.Forms.ComboBox
+    Public WithEvents txtFlowLoc As System.Windows.Forms.TextBox
+    Public WithEvents txtFTvf As System.Windows.Forms.TextBox
+    Public WithEvents txtFTbeta As System.Windows.Forms.TextBox
+    Public WithEvents lblStream As System.Windows.Forms.Label
+    Public WithEvents lblPrtFlowType As System.Windows.Forms.Label
+    Public WithEvents lblFTvf As System.Windows.Forms.Label
+    Public WithEvents lblFTbeta As System.Windows.Forms.Label
+    Public WithEvents lblFlowLoc As System.Windows.Forms.Label
+    Public WithEvents FrmInert As System.Windows.Forms.GroupBox
+    Public WithEvents cboInert As System.Windows.Forms.ComboBox
+    Public WithEvents Frmpsoec As System.Windows.Forms.GroupBox
+    Public WithEvents Chkpspec As System.Windows.Forms.CheckBox
+    Public WithEvents cbopressuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtpress As System.Windows.Forms.TextBox
+    Public WithEvents Chktspec As System.Windows.Forms.CheckBox
+    Public WithEvents txttemp As System.Windows.Forms.TextBox
+    Public WithEvents cbotempuom As System.Windows.Forms.ComboBox
+    Public WithEvents Chktmass As System.Windows.Forms.CheckBox
+    Public WithEvents txttmass As System.Windows.Forms.TextBox
+    Public WithEvents cbotmassuom As System.Windows.Forms.ComboBox
+    Public WithEvents cbovolluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtvoll As System.Windows.Forms.TextBox
+    Public WithEvents Chkvlspec As System.Windows.Forms.CheckBox
+    Public WithEvents chkadspec As System.Windows.Forms.CheckBox
+    Public WithEvents txtad As System.Windows.Forms.TextBox
+    Public WithEvents cbotmolesuom As System.Windows.Forms.ComboBox
+    Public WithEvents txttmoles As System.Windows.Forms.TextBox
+    Public WithEvents chktmoles As System.Windows.Forms.CheckBox
+    Public WithEvents frmInitialComposition As System.Windows.Forms.GroupBox
+    Private WithEvents UltraGrid1 As Infragistics.Win.UltraWinGrid.UltraGrid
+End Class

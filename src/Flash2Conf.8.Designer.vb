@@ -1,0 +1,56 @@
+Partial Class Flash2Conf
+    Inherits DynamicsShared.UserControlBase
+
+    Public WithEvents FrmMain As System.Windows.Forms.Panel
+    Public WithEvents lblrunstat As System.Windows.Forms.Label
+    Public WithEvents SSTabrcstrconfig As System.Windows.Forms.TabControl
+    Public WithEvents _SSTabrcstrconfig_TabPage0 As System.Windows.Forms.TabPage
+    Public WithEvents _SSTabrcstrconfig_TabPage1 As System.Windows.Forms.TabPage
+    Public WithEvents _SSTabrcstrconfig_TabPage2 As System.Windows.Forms.TabPage
+    Public WithEvents _SSTabrcstrconfig_TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents tabHeating As System.Windows.Forms.TabControl
+    Public WithEvents _tabHeating_TabPage0 As System.Windows.Forms.TabPage
+    Public WithEvents Frmhtset As System.Windows.Forms.GroupBox
+    Public WithEvents cboMassMedUOM As System.Windows.Forms.ComboBox
+    Public WithEvents txtMassMed As System.Windows.Forms.TextBox
+    Public WithEvents cboL_UA_Botuom As System.Windows.Forms.ComboBox
+    Public WithEvents cboL_UA_Topuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtL_UA_Bot As System.Windows.Forms.TextBox
+    Public WithEvents txtL_UA_Top As System.Windows.Forms.TextBox
+    Public WithEvents cbohtopt As System.Windows.Forms.ComboBox
+    Public WithEvents cboTmedinuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtTmedin As System.Windows.Forms.TextBox
+    Public WithEvents cboheatcpuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtheatcp As System.Windows.Forms.TextBox
+    Public WithEvents cboUAuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtUA As System.Windows.Forms.TextBox
+    Public WithEvents txtlamda As System.Windows.Forms.TextBox
+    Public WithEvents cbolamdauom As System.Windows.Forms.ComboBox
+    Public WithEvents txtTmed As System.Windows.Forms.TextBox
+    Public WithEvents cboTmeduom As System.Windows.Forms.ComboBox
+    Public WithEvents txtflm As System.Windows.Forms.TextBox
+    Public WithEvents cboflmuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtQr As System.Windows.Forms.TextBox
+    Public WithEvents cboQruom As System.Windows.Forms.ComboBox
+    Public WithEvents txtProcessTemp As System.Windows.Forms.TextBox
+    Public WithEvents cboProcessTempuom As System.Windows.Forms.ComboBox
+    Public WithEvents lblMassMed As System.Windows.Forms.Label
+    Public WithEvents lblUA As System.Windows.Forms.Label
+    Public WithEvents lblL_UA_Bot As System.Windows.Forms.Label
+    Public WithEvents lblL_UA_Top As System.Windows.Forms.Label
+    Public WithEvents lblhtopt As System.Windows.Forms.Label
+    Public WithEvents lblQr As System.Windows.Forms.Label
+    Public WithEvents lblTmedin As System.Windows.Forms.Label
+    Public WithEvents lblheatcp As System.Windows.Forms.Label
+    Public WithEvents lbllamda As System.Windows.Forms.Label
+    Public WithEvents lblTmed As System.Windows.Forms.Label
+    Public WithEvents lblflm As System.Windows.Forms.Label
+    Public WithEvents lblProcessTemp As System.Windows.Forms.Label
+    Public WithEvents _tabHeating_TabPage1 As System.Windows.Forms.TabPage
+    Public WithEvents Frmtvent As System.Windows.Forms.GroupBox
+    Public WithEvents txtTvent As System.Windows.Forms.TextBox
+    Public WithEvents cboTventuom As System.Windows.Forms.ComboBox
+    Public WithEvents lbltvent As System.Windows.Forms.Label
+    Public WithEvents Frmhtspec As System.Windows.Forms.GroupBox
+    Public WithEvents txtL_UACool_Bot As System.Windows.Forms.TextBox
+End Class

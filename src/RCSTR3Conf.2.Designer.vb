@@ -1,0 +1,57 @@
+Partial Class RCSTR3Conf
+    Inherits DynamicsShared.UserControlBase
+
+    Public WithEvents FrmMain As System.Windows.Forms.Panel
+    Public WithEvents cmdRun As System.Windows.Forms.Button
+    Public WithEvents cmdHelp As System.Windows.Forms.Button
+    Public WithEvents SSTabrcstrconfig As System.Windows.Forms.TabControl
+    Public WithEvents _SSTabrcstrconfig_TabPage0 As System.Windows.Forms.TabPage
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Public WithEvents ChkDisengSwt As System.Windows.Forms.CheckBox
+    Public WithEvents ChkFireCalcs As System.Windows.Forms.CheckBox
+    Public WithEvents frmVesDim As System.Windows.Forms.GroupBox
+    Public WithEvents txtlength As System.Windows.Forms.TextBox
+    Public WithEvents cbolenguom As System.Windows.Forms.ComboBox
+    Public WithEvents txtdiam As System.Windows.Forms.TextBox
+    Public WithEvents cbodiamuom As System.Windows.Forms.ComboBox
+    Public WithEvents cboHeadTyp As System.Windows.Forms.ComboBox
+    Public WithEvents cboVesTyp As System.Windows.Forms.ComboBox
+    Public WithEvents chkLiqHead As System.Windows.Forms.CheckBox
+    Public WithEvents lbllength As System.Windows.Forms.Label
+    Public WithEvents lblHeadTyp As System.Windows.Forms.Label
+    Public WithEvents lblVesTyp As System.Windows.Forms.Label
+    Public WithEvents lblDiam As System.Windows.Forms.Label
+    Public WithEvents Frmvescon As System.Windows.Forms.GroupBox
+    Public WithEvents cboComponent As System.Windows.Forms.ComboBox
+    Public WithEvents cboValidPhase As System.Windows.Forms.ComboBox
+    Public WithEvents lblComponent As System.Windows.Forms.Label
+    Public WithEvents lblValidPhase As System.Windows.Forms.Label
+    Public WithEvents _SSTabrcstrconfig_TabPage1 As System.Windows.Forms.TabPage
+    Public WithEvents frmCatOpt As System.Windows.Forms.GroupBox
+    Public WithEvents chkcat As System.Windows.Forms.CheckBox
+    Public WithEvents chkIgnoreCatVol As System.Windows.Forms.CheckBox
+    Public WithEvents Frmcatdim As System.Windows.Forms.GroupBox
+    Public WithEvents txtdeaconst As System.Windows.Forms.TextBox
+    Public WithEvents txtconstk1 As System.Windows.Forms.TextBox
+    Public WithEvents txtconstk2 As System.Windows.Forms.TextBox
+    Public WithEvents txtconstk3 As System.Windows.Forms.TextBox
+    Public WithEvents txtconstk4 As System.Windows.Forms.TextBox
+    Public WithEvents txtconstn As System.Windows.Forms.TextBox
+    Public WithEvents cboCatalyst As System.Windows.Forms.ComboBox
+    Public WithEvents lbldeaconst As System.Windows.Forms.Label
+    Public WithEvents lblconstk1 As System.Windows.Forms.Label
+    Public WithEvents lblconstk2 As System.Windows.Forms.Label
+    Public WithEvents lblconstk3 As System.Windows.Forms.Label
+    Public WithEvents lblconstk4 As System.Windows.Forms.Label
+    Public WithEvents lblconstn As System.Windows.Forms.Label
+    Public WithEvents lblcatalyst As System.Windows.Forms.Label
+    Public WithEvents Frmcatalyst As System.Windows.Forms.GroupBox
+    Public WithEvents txtCatDens As System.Windows.Forms.TextBox
+    Public WithEvents txtBedVoidage As System.Windows.Forms.TextBox
+    Public WithEvents cboDensUOM As System.Windows.Forms.ComboBox
+    Public WithEvents lblCatsDens As System.Windows.Forms.Label
+    Public WithEvents lblBedVoidage As System.Windows.Forms.Label
+    Public WithEvents _SSTabrcstrconfig_TabPage2 As System.Windows.Forms.TabPage
+    Public WithEvents Frmdiseng As System.Windows.Forms.GroupBox
+    Public WithEvents cbodiseng As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class RCSTR3Conf
+    Inherits DynamicsShared.UserControlBase
+
+    Public WithEvents cbocoup As System.Windows.Forms.ComboBox
+    Public WithEvents txtC0 As System.Windows.Forms.TextBox
+    Public WithEvents Lbldiseng As System.Windows.Forms.Label
+    Public WithEvents lblcoup As System.Windows.Forms.Label
+    Public WithEvents lblC0 As System.Windows.Forms.Label
+    Public WithEvents Frmswell As System.Windows.Forms.GroupBox
+    Public WithEvents cboswell As System.Windows.Forms.ComboBox
+    Public WithEvents lblswell As System.Windows.Forms.Label
+    Public WithEvents FrmPortFlow As System.Windows.Forms.GroupBox
+    Public WithEvents cboStream As System.Windows.Forms.ComboBox
+    Public WithEvents cboFlowType As System.Windows.Forms.ComboBox
+    Public WithEvents txtFlowLoc As System.Windows.Forms.TextBox
+    Public WithEvents txtFTvf As System.Windows.Forms.TextBox
+    Public WithEvents txtFTbeta As System.Windows.Forms.TextBox
+    Public WithEvents lblStream As System.Windows.Forms.Label
+    Public WithEvents lblPrtFlowType As System.Windows.Forms.Label
+    Public WithEvents lblFTvf As System.Windows.Forms.Label
+    Public WithEvents lblFTbeta As System.Windows.Forms.Label
+    Public WithEvents lblFlowLoc As System.Windows.Forms.Label
+    Public WithEvents _SSTabrcstrconfig_TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents tabHeating As System.Windows.Forms.TabControl
+    Public WithEvents _tabHeating_TabPage0 As System.Windows.Forms.TabPage
+    Public WithEvents Frmhtset As System.Windows.Forms.GroupBox
+    Public WithEvents cboQruom As System.Windows.Forms.ComboBox
+    Public WithEvents txtQr As System.Windows.Forms.TextBox
+    Public WithEvents cboflmuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtflm As System.Windows.Forms.TextBox
+    Public WithEvents cboTmeduom As System.Windows.Forms.ComboBox
+    Public WithEvents txtTmed As System.Windows.Forms.TextBox
+    Public WithEvents cbolamdauom As System.Windows.Forms.ComboBox
+    Public WithEvents txtlamda As System.Windows.Forms.TextBox
+    Public WithEvents txtUA As System.Windows.Forms.TextBox
+    Public WithEvents cboUAuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtheatcp As System.Windows.Forms.TextBox
+    Public WithEvents cboheatcpuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtTmedin As System.Windows.Forms.TextBox
+    Public WithEvents cboTmedinuom As System.Windows.Forms.ComboBox
+    Public WithEvents cbohtopt As System.Windows.Forms.ComboBox
+    Public WithEvents txtL_UA_Top As System.Windows.Forms.TextBox
+    Public WithEvents txtL_UA_Bot As System.Windows.Forms.TextBox
+    Public WithEvents cboL_UA_Topuom As System.Windows.Forms.ComboBox
+    Public WithEvents cboL_UA_Botuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtMassMed As System.Windows.Forms.TextBox
+    Public WithEvents cboMassMedUOM As System.Windows.Forms.ComboBox
+    Public WithEvents lblflm As System.Windows.Forms.Label
+    Public WithEvents lblTmed As System.Windows.Forms.Label
+    Public WithEvents lbllamda As System.Windows.Forms.Label
+    Public WithEvents lblheatcp As System.Windows.Forms.Label
+    Public WithEvents lblTmedin As System.Windows.Forms.Label
+    Public WithEvents lblQr As System.Windows.Forms.Label
+    Public WithEvents lblhtopt As System.Windows.Forms.Label
+End Class

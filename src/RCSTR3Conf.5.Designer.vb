@@ -1,0 +1,52 @@
+Partial Class RCSTR3Conf
+    Inherits DynamicsShared.UserControlBase
+
+    Public WithEvents cbouambuom As System.Windows.Forms.ComboBox
+    Public WithEvents lblmwall As System.Windows.Forms.Label
+    Public WithEvents CpWallLabel As System.Windows.Forms.Label
+    Public WithEvents lbluamb As System.Windows.Forms.Label
+    Public WithEvents _tabHeating_TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents QsetGroup As System.Windows.Forms.GroupBox
+    Public WithEvents cbouintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtuint As System.Windows.Forms.TextBox
+    Public WithEvents cbocpintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtcpint As System.Windows.Forms.TextBox
+    Public WithEvents cbomintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtmint As System.Windows.Forms.TextBox
+    Public WithEvents cboaintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtaint As System.Windows.Forms.TextBox
+    Public WithEvents cboulwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtulwall As System.Windows.Forms.TextBox
+    Public WithEvents cbouvwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtuvwall As System.Windows.Forms.TextBox
+    Public WithEvents cbouwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtuwall As System.Windows.Forms.TextBox
+    Public WithEvents lbluint As System.Windows.Forms.Label
+    Public WithEvents lblcpint As System.Windows.Forms.Label
+    Public WithEvents lblmint As System.Windows.Forms.Label
+    Public WithEvents lblaint As System.Windows.Forms.Label
+    Public WithEvents lblulwall As System.Windows.Forms.Label
+    Public WithEvents lbluvwall As System.Windows.Forms.Label
+    Public WithEvents lbluwall As System.Windows.Forms.Label
+    Public WithEvents _SSTabrcstrconfig_TabPage4 As System.Windows.Forms.TabPage
+    Public WithEvents FrmInert As System.Windows.Forms.GroupBox
+    Public WithEvents cboInert As System.Windows.Forms.ComboBox
+    Public WithEvents Frmpsoec As System.Windows.Forms.GroupBox
+    Public WithEvents Chkpspec As System.Windows.Forms.CheckBox
+    Public WithEvents cbopressuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtpress As System.Windows.Forms.TextBox
+    Public WithEvents Chktspec As System.Windows.Forms.CheckBox
+    Public WithEvents txttemp As System.Windows.Forms.TextBox
+    Public WithEvents cbotempuom As System.Windows.Forms.ComboBox
+    Public WithEvents Chktmass As System.Windows.Forms.CheckBox
+    Public WithEvents txttmass As System.Windows.Forms.TextBox
+    Public WithEvents cbotmassuom As System.Windows.Forms.ComboBox
+    Public WithEvents cbovolluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtvoll As System.Windows.Forms.TextBox
+    Public WithEvents VolumeSpecCheck As System.Windows.Forms.CheckBox
+    Public WithEvents chkadspec As System.Windows.Forms.CheckBox
+    Public WithEvents txtad As System.Windows.Forms.TextBox
+    Public WithEvents cbotmolesuom As System.Windows.Forms.ComboBox
+    Public WithEvents txttmoles As System.Windows.Forms.TextBox
+    Public WithEvents chktmoles As System.Windows.Forms.CheckBox
+End Class

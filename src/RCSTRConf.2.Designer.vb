@@ -1,0 +1,53 @@
+Partial Class RCSTRConf
+    Inherits DynamicsShared.UserControlBase
+
+    Public WithEvents cboqcal As System.Windows.Forms.ComboBox
+    Public WithEvents lblqcal As System.Windows.Forms.Label
+    Public WithEvents LblEqpOpt As System.Windows.Forms.Label
+    Public WithEvents _tabHeating_TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents Frmqset As System.Windows.Forms.GroupBox
+    Public WithEvents cbouintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtuint As System.Windows.Forms.TextBox
+    Public WithEvents cbocpintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtcpint As System.Windows.Forms.TextBox
+    Public WithEvents cbomintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtmint As System.Windows.Forms.TextBox
+    Public WithEvents cboaintuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtaint As System.Windows.Forms.TextBox
+    Public WithEvents cboulwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtulwall As System.Windows.Forms.TextBox
+    Public WithEvents cbouvwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtuvwall As System.Windows.Forms.TextBox
+    Public WithEvents cbouwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtuwall As System.Windows.Forms.TextBox
+    Public WithEvents lbluint As System.Windows.Forms.Label
+    Public WithEvents lblcpint As System.Windows.Forms.Label
+    Public WithEvents lblmint As System.Windows.Forms.Label
+    Public WithEvents lblaint As System.Windows.Forms.Label
+    Public WithEvents lblulwall As System.Windows.Forms.Label
+    Public WithEvents lbluvwall As System.Windows.Forms.Label
+    Public WithEvents lbluwall As System.Windows.Forms.Label
+    Public WithEvents txtawall As System.Windows.Forms.TextBox
+    Public WithEvents cboawalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtmwall As System.Windows.Forms.TextBox
+    Public WithEvents cbomwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtcpwall As System.Windows.Forms.TextBox
+    Public WithEvents cbocpwalluom As System.Windows.Forms.ComboBox
+    Public WithEvents txtuamb As System.Windows.Forms.TextBox
+    Public WithEvents cbouambuom As System.Windows.Forms.ComboBox
+    Public WithEvents lblawall As System.Windows.Forms.Label
+    Public WithEvents lblmwall As System.Windows.Forms.Label
+    Public WithEvents chkwetp As System.Windows.Forms.CheckBox
+    Public WithEvents cboTventuom As System.Windows.Forms.ComboBox
+    Public WithEvents lblcpwall As System.Windows.Forms.Label
+    Public WithEvents Frmtvent As System.Windows.Forms.GroupBox
+    Public WithEvents txtTvent As System.Windows.Forms.TextBox
+    Public WithEvents lbltvent As System.Windows.Forms.Label
+    Public WithEvents cboEqpOpt As System.Windows.Forms.ComboBox
+    Public WithEvents txttcool_in As System.Windows.Forms.TextBox
+    Public WithEvents txtcpcool As System.Windows.Forms.TextBox
+    Public WithEvents txtfmcool As System.Windows.Forms.TextBox
+    Public WithEvents frmEqhtset As System.Windows.Forms.GroupBox
+    Public WithEvents lbluamb As System.Windows.Forms.Label
+    Public WithEvents frmEqHtr As System.Windows.Forms.GroupBox
+End Class

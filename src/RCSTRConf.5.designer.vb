@@ -1,0 +1,60 @@
+Partial Class RCSTRConf
+    Inherits DynamicsShared.UserControlBase
+
+    Public WithEvents cmdHelp As System.Windows.Forms.Button
+    Public WithEvents SSTabrcstrconfig As System.Windows.Forms.TabControl
+    Public WithEvents _SSTabrcstrconfig_TabPage0 As System.Windows.Forms.TabPage
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Public WithEvents chkcat As System.Windows.Forms.CheckBox
+    Public WithEvents ChkDisengSwt As System.Windows.Forms.CheckBox
+    Public WithEvents frmVesDim As System.Windows.Forms.GroupBox
+    Public WithEvents txtlength As System.Windows.Forms.TextBox
+    Public WithEvents cbolenguom As System.Windows.Forms.ComboBox
+    Public WithEvents txtdiam As System.Windows.Forms.TextBox
+    Public WithEvents cbodiamuom As System.Windows.Forms.ComboBox
+    Public WithEvents cboHeadTyp As System.Windows.Forms.ComboBox
+    Public WithEvents cboVesTyp As System.Windows.Forms.ComboBox
+    Public WithEvents chkLiqHead As System.Windows.Forms.CheckBox
+    Public WithEvents lbllength As System.Windows.Forms.Label
+    Public WithEvents lblHeadTyp As System.Windows.Forms.Label
+    Public WithEvents lblVesTyp As System.Windows.Forms.Label
+    Public WithEvents lblDiam As System.Windows.Forms.Label
+    Public WithEvents Frmvescon As System.Windows.Forms.GroupBox
+    Public WithEvents _SSTabrcstrconfig_TabPage1 As System.Windows.Forms.TabPage
+    Public WithEvents _SSTabrcstrconfig_TabPage3 As System.Windows.Forms.TabPage
+    Public WithEvents tabHeating As System.Windows.Forms.TabControl
+    Public WithEvents _tabHeating_TabPage0 As System.Windows.Forms.TabPage
+    Public WithEvents Frmhtset As System.Windows.Forms.GroupBox
+    Public WithEvents cbolamdauom As System.Windows.Forms.ComboBox
+    Public WithEvents txtlamda As System.Windows.Forms.TextBox
+    Public WithEvents txtTmed As System.Windows.Forms.TextBox
+    Public WithEvents cboTmeduom As System.Windows.Forms.ComboBox
+    Public WithEvents txtUA As System.Windows.Forms.TextBox
+    Public WithEvents cboUAuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtflm As System.Windows.Forms.TextBox
+    Public WithEvents cboflmuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtheatcp As System.Windows.Forms.TextBox
+    Public WithEvents cboheatcpuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtTmedin As System.Windows.Forms.TextBox
+    Public WithEvents cboTmedinuom As System.Windows.Forms.ComboBox
+    Public WithEvents txtQr As System.Windows.Forms.TextBox
+    Public WithEvents cboQruom As System.Windows.Forms.ComboBox
+    Public WithEvents cbohtopt As System.Windows.Forms.ComboBox
+    Public WithEvents lbllamda As System.Windows.Forms.Label
+    Public WithEvents lblTmed As System.Windows.Forms.Label
+    Public WithEvents lblflm As System.Windows.Forms.Label
+    Public WithEvents lblheatcp As System.Windows.Forms.Label
+    Public WithEvents lblTmedin As System.Windows.Forms.Label
+    Public WithEvents lblQr As System.Windows.Forms.Label
+    Public WithEvents lblhtopt As System.Windows.Forms.Label
+    Public WithEvents lblUA As System.Windows.Forms.Label
+    Public WithEvents _tabHeating_TabPage1 As System.Windows.Forms.TabPage
+    Public WithEvents Frmhtspec As System.Windows.Forms.GroupBox
+    Public WithEvents cbocoolopt As System.Windows.Forms.ComboBox
+    Public WithEvents lbluacool As System.Windows.Forms.Label
+    Public WithEvents lblfmcool As System.Windows.Forms.Label
+    Public WithEvents lblcpcool As System.Windows.Forms.Label
+    Public WithEvents lbltcool_in As System.Windows.Forms.Label
+    Public WithEvents lblQcoolr As System.Windows.Forms.Label
+
+End Class

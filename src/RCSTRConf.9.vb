@@ -1,0 +1,115 @@
+Imports DynamicsShared
+
+Partial Public Class RCSTRConf
+    Inherits DynamicsShared.UserControlBase
+
+#Region "RC Form_load"
+
+
+#End Region
+
+#Region "Update values in RC forms"
+    ''' <summary>
+    ''' Refreshes every control from ControlContext, each value converted to the unit currently
+    ''' shown in its combo. The unit combos must be filled before this runs, or the conversion gets
+    ''' the wrong unit text.
+    ''' </summary>
+    Private Sub Update_values()
+        txtlength.Text = VBUtils_class.FormatAsString(ControlContext.l.Value(cbolenguom.Text), Utils.numform)
+        ' Only the exact text "Horizontal" gives "Length:". Any other vessel type, including an
+        ' empty one, is labelled "Height:".
+        If cboVesTyp.Text = "Horizontal" Then lbllength.Text = "Length:" Else lbllength.Text = "Height:"
+        txtdiam.Text = VBUtils_class.FormatAsString(ControlContext.diam.Value(cbodiamuom.Text), Utils.numform)
+        ' The catalyst constants take no unit argument, so they are shown as stored.
+        txtdeaconst.Text = VBUtils_class.FormatAsString(ControlContext.Cat_deact.Value(), Utils.numform)
+        txtconstk1.Text = VBUtils_class.FormatAsString(ControlContext.Cat_k1.Value(), Utils.numform)
+        txtconstk2.Text = VBUtils_class.FormatAsString(ControlContext.Cat_k2.Value(), Utils.numform)
+        txtconstk3.Text = VBUtils_class.FormatAsString(ControlContext.Cat_k3.Value(), Utils.numform)
+        txtconstk4.Text = VBUtils_class.FormatAsString(ControlContext.Cat_k4.Value(), Utils.numform)
+        txtconstn.Text = VBUtils_class.FormatAsString(ControlContext.Cat_n.Value(), Utils.numform)
+        ' Only the exact value "No" clears the box. Any other text, including empty, checks it.
+        If ReacObject.Value = "No" Then
+            chkRcstrswt.Checked = False
+        Else
+            chkRcstrswt.Checked = True
+        End If
+        RCSTRext_update()
+        ' Called by hand after Checked is set, because assigning Checked in code raises no Click
+        ' event.
+        chkRcstrswt_Click()
+
+        ' Each box is checked only for the exact value "Yes". Anything else leaves it cleared.
+        If ControlContext.LiquidHead.Value = "Yes" Then chkLiqHead.Checked = True Else chkLiqHead.Checked = False
+        If ControlContext.WallWetHtc.Value = "Yes" Then chkwetp.Checked = True Else chkwetp.Checked = False
+        If ControlContext.EnvHtTrans.Value = "Yes" Then chkenvht.Checked = True Else chkenvht.Checked = False
+        ' Called for the same reason as chkRcstrswt_Click: the handler must see the new Checked
+        ' state.
+        chkenvht_Click()
+        ' Int rounds down, so 2.7 shows as 2 and -0.5 as -1.
+        txtpowids.Text = Int(ControlContext.nprid.Value)
+        txtlhhwids.Text = Int(ControlContext.nlrid.Value)
+        txtusrids.Text = Int(ControlContext.nurid.Value)
+        ' A button is enabled only when its count rounds down to at least 1, so 0.9 keeps it
+        ' disabled.
+        _cmdEditReactions_0.Enabled = Int(ControlContext.nprid.Value) > 0
+        _cmdEditReactions_1.Enabled = Int(ControlContext.nlrid.Value) > 0
+        _cmdEditReactions_2.Enabled = Int(ControlContext.nurid.Value) > 0
+        ' Only the exact text "None" disables the frame. An empty outphase still enables it.
+        If outphase <> "None" Then
+            FrmPortFlow.Enabled = True
+            txtFlowLoc.Text = outphase
+            Utils.InitCbo(cboFlowType, outphasevar)
+            ' These two are shown as stored, without numform formatting.
+            txtFTvf.Text = outphasevf.Value
+            txtFTbeta.Text = outphasebeta.Value
+            ' Runs after InitCbo so that the handler sees the selection just loaded.
+            cboFlowType_Click()
+        Else
+            FrmPortFlow.Enabled = False
+        End If
+
+        txtC0.Text = VBUtils_class.FormatAsString(ControlContext.C0.Value, Utils.numform)
+        txtflm.Text = VBUtils_class.FormatAsString(ControlContext.fl_med.Value(cboflmuom.Text), Utils.numform)
+        txtQr.Text = VBUtils_class.FormatAsString(ControlContext.qr.Value(cboQruom.Text), Utils.numform)
+        txtTmed.Text = VBUtils_class.FormatAsString(ControlContext.T_med.Value(cboTmeduom.Text), Utils.numform)
+        txtTmedin.Text = VBUtils_class.FormatAsString(ControlContext.Tmed_in.Value(cboTmedinuom.Text), Utils.numform)
+        txtheatcp.Text = VBUtils_class.FormatAsString(ControlContext.heatcp.Value(cboheatcpuom.Text), Utils.numform)
+        txtUA.Text = VBUtils_class.FormatAsString(ControlContext.UA.Value(cboUAuom.Text), Utils.numform)
+        txtlamda.Text = VBUtils_class.FormatAsString(ControlContext.lambdaheat.Value(cbolamdauom.Text), Utils.numform)
+        txtfmcool.Text = VBUtils_class.FormatAsString(ControlContext.fmcool.Value(cbofmcooluom.Text), Utils.numform)
+        txtQcoolr.Text = VBUtils_class.FormatAsString(ControlContext.Qcoolr.Value(cboQcoolruom.Text), Utils.numform)
+        txtTcool.Text = VBUtils_class.FormatAsString(ControlContext.Tcool.Value(cbotcooluom.Text), Utils.numform)
+        txttcool_in.Text = VBUtils_class.FormatAsString(ControlContext.Tcool_in.Value(cbotcool_inuom.Text), Utils.numform)
+        txtcpcool.Text = VBUtils_class.FormatAsString(ControlContext.cpcool.Value(cbocpcooluom.Text), Utils.numform)
+        txtuacool.Text = VBUtils_class.FormatAsString(ControlContext.UAcool.Value(cbouacooluom.Text), Utils.numform)
+        txtTvent.Text = VBUtils_class.FormatAsString(ControlContext.tvent.Value(cboTventuom.Text), Utils.numform)
+        txtaint.Text = VBUtils_class.FormatAsString(ControlContext.A_int.Value(cboaintuom.Text), Utils.numform)
+        txtawall.Text = VBUtils_class.FormatAsString(ControlContext.Aenv.Value(cboawalluom.Text), Utils.numform)
+        txtcpint.Text = VBUtils_class.FormatAsString(ControlContext.Cp_int.Value(cbocpintuom.Text), Utils.numform)
+        txtcpwall.Text = VBUtils_class.FormatAsString(ControlContext.EquipCp.Value(cbocpwalluom.Text), Utils.numform)
+        txtmint.Text = VBUtils_class.FormatAsString(ControlContext.M_int.Value(cbomintuom.Text), Utils.numform)
+        txtmwall.Text = VBUtils_class.FormatAsString(ControlContext.EquipMass.Value(cbomwalluom.Text), Utils.numform)
+        txtuamb.Text = VBUtils_class.FormatAsString(ControlContext.Uenv.Value(cbouambuom.Text), Utils.numform)
+        txtuint.Text = VBUtils_class.FormatAsString(ControlContext.U_int.Value(cbouintuom.Text), Utils.numform)
+        txtuvwall.Text = VBUtils_class.FormatAsString(ControlContext.uv_wall.Value(cbouvwalluom.Text), Utils.numform)
+        txtulwall.Text = VBUtils_class.FormatAsString(ControlContext.ul_wall.Value(cboulwalluom.Text), Utils.numform)
+        txtuwall.Text = VBUtils_class.FormatAsString(ControlContext.u_wall.Value(cbouwalluom.Text), Utils.numform)
+        txtpress.Text = VBUtils_class.FormatAsString(ControlContext.p.Value(cbopressuom.Text), Utils.numform)
+        ' Each check box is set only when spec is exactly "Initial".
+        If ControlContext.p.spec = "Initial" Then Chkpspec.Checked = True Else Chkpspec.Checked = False
+        txttemp.Text = VBUtils_class.FormatAsString(ControlContext.T.Value(cbotempuom.Text), Utils.numform)
+        If ControlContext.T.spec = "Initial" Then Chktspec.Checked = True Else Chktspec.Checked = False
+        txttmass.Text = VBUtils_class.FormatAsString(ControlContext.Mm.Value(cbotmassuom.Text), Utils.numform)
+        If ControlContext.Mm.spec = "Initial" Then Chktmass.Checked = True Else Chktmass.Checked = False
+        txttmoles.Text = VBUtils_class.FormatAsString(ControlContext.m.Value(cbotmolesuom.Text), Utils.numform)
+        If ControlContext.m.spec = "Initial" Then chktmoles.Checked = True Else chktmoles.Checked = False
+        txtvoll.Text = VBUtils_class.FormatAsString(ControlContext.Vl.Value(cbovolluom.Text), Utils.numform)
+        If ControlContext.Vl.spec = "Initial" Then Chkvlspec.Checked = True Else Chkvlspec.Checked = False
+
+        txtad.Text = VBUtils_class.FormatAsString(ControlContext.alpha_dash.Value(), Utils.numform)
+        If ControlContext.alpha_dash.spec = "Initial" Then chkadspec.Checked = True Else chkadspec.Checked = False
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,373 @@
+Option Strict Off
+Option Explicit On
+Imports System.Text.RegularExpressions
+Imports DynamicsShared
+
+Partial Public Class RCSTR3Conf
+#Disable Warning IDE1006 ' Naming Styles
+    Inherits UserControlBase
+#Enable Warning IDE1006 ' Naming Styles
+
+	''' <summary>
+	''' Launch the Configure view of the selected reaction set,
+	''' or of the first one when none is selected.
+	''' </summary>	
+	Private Sub cmdEditRxn_Click() Handles cmdEditRxn.Click
+        Dim total As Short
+        Dim scfgname As String
+
+        total = List2.Items.Count
+        If total > 0 Then
+            ' SelectedIndex is -1 when nothing is selected. In that case the first set in the list
+            ' is used.
+            If List2.SelectedIndex <> -1 Then
+                scfgname = List2.Items(List2.SelectedIndex)
+            Else
+                scfgname = List2.Items(0)
+            End If
+
+            ' View names follow the form "Reactions.<set name>.Configure".
+            scfgname = "Reactions." & scfgname & ".Configure"
+            ControlContext.Application.activedocument.LaunchFormView(scfgname)
+        End If
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Add new reaction-set to the list, then immediately launch Configure view to add
+    ''' Reaction to the reation-set.
+    ''' </summary>    
+    Private Sub cmdNewRxn_Click() Handles cmdNewRxn.Click
+        Dim sRxnSetname As String
+        Dim index As Short
+        Dim sCfgName As String
+        Dim ret As MsgBoxResult
+        Dim Rgx As Regex = New Regex("^[A-Za-z]+\d*")
+        sRxnSetname = InputBox("Please enter the reaction set name.", "Reactions")
+
+        If sRxnSetname = "" Then Return
+        ' The pattern is anchored only at the start, so a name passes if it begins with a letter,
+        ' whatever follows. A rejected or cancelled name returns without any message.
+        If Not Rgx.IsMatch(sRxnSetname) Then Return
+
+        ' Duplicates are checked case-insensitively against both the available and the selected
+        ' lists, so a name already in either list is refused.
+        For index = 0 To List1.Items.Count - 1
+            If StrComp(List1.Items(index), sRxnSetname, CompareMethod.Text) = 0 Then
+                ret = VBUtils_class.ADMsgBox("Reaction set name: " & sRxnSetname & " already exists.", vbOKOnly, "Reactions")
+                Return
+            End If
+        Next
+
+        For index = 0 To List2.Items.Count - 1
+            If StrComp(List2.Items(index), sRxnSetname, CompareMethod.Text) = 0 Then
+                ret = VBUtils_class.ADMsgBox("Reaction set name: " & sRxnSetname & " already exists.", vbOKOnly, "Reactions")
+                Return
+            End If
+        Next
+
+        ' The structure is added before the name is listed and before its Configure view is
+        ' launched under the same name.
+        AddStructure((sRxnSetname))
+        List1.Items.Add(sRxnSetname)
+
+        UpdateButton()
+        UpdateEditRxnButton()
+
+        sCfgName = "Reactions." & sRxnSetname & ".Configure"
+        ControlContext.Application.activedocument.LaunchFormView(sCfgName)
+
+    End Sub
+
+	Private Sub chkwetp_Click() Handles WetCheckBox.CheckedChanged
+        ' The wet-wall vapor and liquid coefficients and the single wall coefficient are always
+        ' enabled opposite to each other.
+        If WetCheckBox.Checked Then
+            ControlContext.WallWetHtc.value = "Yes"
+            lbluvwall.Enabled = True
+            txtuvwall.Enabled = True
+            cbouvwalluom.Enabled = True
+            lblulwall.Enabled = True
+            txtulwall.Enabled = True
+            cboulwalluom.Enabled = True
+            lbluwall.Enabled = False
+            txtuwall.Enabled = False
+            cbouwalluom.Enabled = False
+        Else
+            ControlContext.WallWetHtc.value = "No"
+            lbluvwall.Enabled = False
+            txtuvwall.Enabled = False
+            cbouvwalluom.Enabled = False
+            lblulwall.Enabled = False
+            txtulwall.Enabled = False
+            cboulwalluom.Enabled = False
+            lbluwall.Enabled = True
+            txtuwall.Enabled = True
+            cbouwalluom.Enabled = True
+        End If
+    End Sub
+
+	''' <summary>
+	''' Open the User Reaction definition window.
+	''' </summary>	
+	Private Sub cmdEditUReactions_Click() Handles cmdEditUReactions.Click
+        Dim Title As String
+        Title = "User"
+        On Error GoTo ErrHandler
+        Form_User.ShowDialog()
+        Exit Sub
+
+ErrHandler:
+        If Err.Number = 76 Then
+            ' User selected Exit. Return back to main window...
+            Exit Sub
+        ElseIf Err.Number = 75 Then
+        Else
+            VBUtils_class.ADMsgBox("Error occured during  reaction definition" & vbCrLf & Err.Description & vbCrLf & "Number: " & Err.Number, MsgBoxStyle.Critical, Nothing)
+        End If
+
+
+    End Sub
+
+    Private Sub cmdHelp_Click() Handles cmdHelp.Click
+        OpenHelp()
+    End Sub
+
+    Private Sub cmdNormalize_Click() Handles cmdNormalize.Click
+        Dim sum As Double
+        Dim value As Double
+
+        ' Only the "Fraction" basis is normalized. Any other basis leaves the initial values
+        ' unchanged.
+        If _cboinitbasis_1.Text = "Fraction" Then
+            sum = 0
+            ' The sum must be complete before any value is divided, so this pass has to finish
+            ' before the normalizing pass starts.
+            For Each comp In Utils.compset
+                acompobj = GetIniVar(CStr(comp))
+                value = acompobj.value
+                sum = sum + value
+            Next
+            ''''Check the sum of all the component's fraction and
+            ''''if it is more than 1.0001 or less than 0.9999 then
+            ''''normalize the fractions
+            If sum > 1.0001 Or sum < 0.9999 Then
+                For Each comp In Utils.compset
+                    acompobj = GetIniVar(CStr(comp))
+                    value = acompobj.value
+                    acompobj.value = value / sum
+                Next
+                ' The table is rebuilt only when values were actually rescaled.
+                BuildTable()
+            End If
+        End If
+    End Sub
+
+    Private Sub cmdSel_Click() Handles cmdSel.Click
+        Dim index As Short
+        Dim s As String
+
+        If List1.Items.Count <> 0 Then
+            index = List1.SelectedIndex
+
+            ' Guards against SelectedIndex being -1 when no item is selected.
+            If index >= 0 Then
+                ' The item is read and added to the other list before it is removed, so it is
+                ' never lost between the two lists.
+                s = List1.Items(index)
+                List2.Items.Add(s)
+                List1.Items.RemoveAt(index)
+            End If
+        End If
+
+        ' The buttons, reaction combo and reaction configuration are refreshed even when nothing
+        ' was moved.
+        UpdateButton()
+        UpdateEditRxnButton()
+        InitCboRxn()
+        UpdateRxnCfg()
+
+    End Sub
+
+    Private Sub cmdSelAll_Click() Handles cmdSelAll.Click
+        Dim index As Short
+
+        If List1.Items.Count <> 0 Then
+            ' All items are copied first and the list is cleared once afterwards, so removing
+            ' items never shifts the indices inside the loop.
+            For index = 0 To List1.Items.Count - 1
+                List2.Items.Add(List1.Items.Item(index))
+            Next
+
+            List1.Items.Clear()
+        End If
+        UpdateButton()
+        UpdateEditRxnButton()
+        InitCboRxn()
+        UpdateRxnCfg()
+    End Sub
+
+    Private Sub cmdUnsel_Click() Handles cmdUnsel.Click
+        Dim index As Short
+        If List2.Items.Count <> 0 Then
+            index = List2.SelectedIndex
+
+            If index >= 0 Then
+                List1.Items.Add(List2.Items.Item(index))
+                List2.Items.RemoveAt(index)
+            End If
+        End If
+
+        UpdateButton()
+        UpdateEditRxnButton()
+        InitCboRxn()
+        UpdateRxnCfg()
+    End Sub
+
+    Private Sub cmdUnselAll_Click() Handles cmdUnselAll.Click
+        Dim index As Short
+        If List2.Items.Count <> 0 Then
+            For index = 0 To List2.Items.Count - 1
+                List1.Items.Add(List2.Items.Item(index))
+            Next
+
+            List2.Items.Clear()
+        End If
+        UpdateButton()
+        UpdateEditRxnButton()
+        InitCboRxn()
+        UpdateRxnCfg()
+    End Sub
+
+    Private Sub FrmMain_DblClick()
+        init_form()
+    End Sub
+
+
+	''' <summary>
+	''' Show or hide the Disengaging Space and fire calculation tabs.
+	''' </summary>	
+    Private Sub RCSTRext_update()
+
+        '''Disengaging Space Specifications Tab based on 'Wet-Cold Vapor Test' click ChkDisengSwt
+         If ChkDisengSwt.Checked = False Then
+            ' Tabs are found by name. The number passed to ShowTab is the position used when the
+            ' tab is shown again.
+            HideTab(SSTabrcstrconfig, "_SSTabrcstrconfig_TabPage2")
+        Else
+            ShowTab(SSTabrcstrconfig, "_SSTabrcstrconfig_TabPage2", 2)
+        End If
+		'''RAERS Tab based on 'Perform Rigourous Fire Calculations' click ChkFireCalcs
+        If ChkFireCalcs.Checked = False Then
+            HideTab(SSTabrcstrconfig, "_SSTabrcstrconfig_TabPage6")
+        Else
+            ShowTab(SSTabrcstrconfig, "_SSTabrcstrconfig_TabPage6", 6)
+        End If
+
+    End Sub
+
+	''' <summary>
+	''' set alpha_calc.value from swell.
+	''' </summary>	
+	Private Sub cboswell_Click() Handles cboswell.SelectedIndexChanged
+        ' The displayed text is stored, not the selected index.
+        ControlContext.alpha_calc.value = cboswell.Text
+    End Sub
+
+
+    Private Sub cboValidPhase_Click() Handles cboValidPhase.SelectedIndexChanged
+        ControlContext.ValidPhases.value = cboValidPhase.Text
+
+        ' The match ignores case and only needs "vapor-liquid-" somewhere in the text. The result
+        ' is stored in Tag for the beta check below.
+        If cboValidPhase.Text.ToLower.Contains("vapor-liquid-") Then
+            cboValidPhase.Tag = "EnableBeta"
+        Else
+            cboValidPhase.Tag = "DisableBeta"
+        End If
+
+        If String.IsNullOrEmpty(cboFlowType.Text) = False Then
+            ' Beta is enabled or disabled only for flow types starting with "User". For other flow
+            ' types the beta fields keep their current state.
+            If cboFlowType.Text.Substring(0, 4) = "User" Then
+                If cboValidPhase.Tag = "EnableBeta" Then
+                    txtFTbeta.Enabled = True
+                    lblFTbeta.Enabled = True
+                Else
+                    txtFTbeta.Enabled = False
+                    lblFTbeta.Enabled = False
+                End If
+            End If
+        End If
+
+        ' The vent temperature fields are editable only for the exact text "Liquid-Only".
+        If cboValidPhase.Text = "Liquid-Only" Then
+            txtTvent.Enabled = True
+            cboTventuom.Enabled = True
+            lbltvent.Enabled = True
+        Else
+            txtTvent.Enabled = False
+            cboTventuom.Enabled = False
+            lbltvent.Enabled = False
+        End If
+
+        ' Every liquid-side UA field, heating and cooling, top and bottom, is passed the same
+        ' Vapor-Only condition.
+        Utils.GrayOut(lblL_UA_Top, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(txtL_UA_Top, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(cboL_UA_Topuom, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(UaBottomLabel, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(txtL_UA_Bot, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(cboL_UA_Botuom, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(lblL_UACool_Top, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(txtL_UACool_Top, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(cboL_UACool_Topuom, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(lblL_UACool_Bot, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(txtL_UACool_Bot, cboValidPhase.Text = "Vapor-Only")
+        Utils.GrayOut(cboL_UACool_Botuom, cboValidPhase.Text = "Vapor-Only")
+
+        ''Reset dialog state values
+        ''Note: If dialog state values are not reset, then dirty object remainds,
+        '' causing dialog/command to be 'structure modified'
+        cboinitbasis_Click(1)
+    End Sub
+
+    Private Sub cboVesTyp_Click() Handles cboVesTyp.SelectedIndexChanged
+        If cboVesTyp.Text = "Spherical" Then
+            ControlContext.VsType.value = "Horizontal" 'Spherical is treated the same as Horizontal vessel
+            ' A spherical vessel has its length forced to 0 and locked, because it is stored as
+            ' Horizontal.
+            txtlength.Text = Str(0)
+            txtlength.Enabled = False
+            cbolenguom.Enabled = False
+        Else
+            ControlContext.VsType.value = cboVesTyp.Text
+            txtlength.Enabled = True
+            cbolenguom.Enabled = True
+        End If
+
+        ' This checks the displayed text, not the stored type, so Spherical shows "Height:".
+        If cboVesTyp.Text = "Horizontal" Then
+            lbllength.Text = ("Length:")
+        Else
+            lbllength.Text = ("Height:")
+        End If
+    End Sub
+
+    ''' <summary>
+	''' Set disablereacs from the check box and enable Edit Set of UserReactions
+	''' when user reactions exist.
+	''' </summary>	
+    Private Sub chkRcstrswt_Click() Handles chkRcstrswt.CheckedChanged
+		If chkRcstrswt.Checked Then 
+            ControlContext.disablereacs.value = "Yes"
+        Else
+            ControlContext.disablereacs.value = "No"
+        End If
+        ' The edit button depends only on nurid being above zero. It is recomputed whenever the
+        ' checkbox changes, whatever its state.
+        cmdEditUReactions.Enabled = Int(ControlContext.nurid.value) > 0
+
+    End Sub
+End Class
