@@ -16,7 +16,7 @@ Partial Public Class FireConf
     ''' </summary>
     Private IsInit As Boolean = False
     Private m_controlcontext As Object
-    Private Utils As VBUtils_class
+    Private Utils As New VBUtils_class
 #End Region
 
 #Region "Properties"

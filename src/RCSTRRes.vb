@@ -281,7 +281,7 @@ Public Class Rcstrres
 
         ' The swell band depends on the liquid height, so it is recomputed whenever the liquid
         ' level changed (Diff1) as well.
-        If System.Math.Abs(shape3_tag - V) + Diff1 > 0.0001 Then
+        If System.Math.Abs(shape3_tag - V_Swell) + Diff1 > 0.0001 Then
             If V_Swell <= V Then
                 Htd = Int(((PictureBox1.Height - 20) * V_Swell) / V) - shape1_height
                 shape3_tag = V_Swell

@@ -1,0 +1,192 @@
+' Stand-in for the commercial Infragistics UltraWinDataSource: an in-memory table (one band of
+' keyed columns and a number of rows) that holds the cell values an UltraGrid shows and edits.
+Imports System.Globalization
+
+Namespace Infragistics.Win.UltraWinDataSource
+
+    Public Class UltraDataSource
+        Private ReadOnly _band As UltraDataBand
+        Private ReadOnly _rows As UltraDataRowsCollection
+
+        Public Sub New()
+            _band = New UltraDataBand()
+            _rows = New UltraDataRowsCollection(_band)
+        End Sub
+
+        Public ReadOnly Property Band As UltraDataBand
+            Get
+                Return _band
+            End Get
+        End Property
+
+        Public ReadOnly Property Rows As UltraDataRowsCollection
+            Get
+                Return _rows
+            End Get
+        End Property
+
+        ''' <summary>Drops every column and row.</summary>
+        Public Sub Reset()
+            _band.Columns.Clear()
+            _rows.SetCount(0)
+        End Sub
+    End Class
+
+    Public Class UltraDataBand
+        Private ReadOnly _columns As New UltraDataColumnsCollection()
+
+        Public ReadOnly Property Columns As UltraDataColumnsCollection
+            Get
+                Return _columns
+            End Get
+        End Property
+    End Class
+
+    Public Class UltraDataColumn
+        Friend Sub New(key As String, dataType As Type)
+            Me.Key = key
+            Me.DataType = If(dataType, GetType(String))
+        End Sub
+
+        Public ReadOnly Property Key As String
+        ''' <summary>Values stored in this column are converted to it when they can be.</summary>
+        Public ReadOnly Property DataType As Type
+    End Class
+
+    Public Class UltraDataColumnsCollection
+        Implements IEnumerable(Of UltraDataColumn)
+
+        Private ReadOnly _list As New List(Of UltraDataColumn)
+
+        ''' <summary>Adds a column; without a type the column holds strings.</summary>
+        Public Function Add(key As String, Optional dataType As Type = Nothing) As UltraDataColumn
+            If String.IsNullOrEmpty(key) Then Throw New ArgumentException("A column needs a key.", NameOf(key))
+            If IndexOf(key) >= 0 Then Throw New ArgumentException("Column '" & key & "' already exists.", NameOf(key))
+            Dim c As New UltraDataColumn(key, dataType)
+            _list.Add(c)
+            Return c
+        End Function
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _list.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(index As Integer) As UltraDataColumn
+            Get
+                Return _list(index)
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(key As String) As UltraDataColumn
+            Get
+                Dim i = IndexOf(key)
+                If i < 0 Then Throw New ArgumentException("No column '" & key & "'.", NameOf(key))
+                Return _list(i)
+            End Get
+        End Property
+
+        Public Function IndexOf(key As String) As Integer
+            Return _list.FindIndex(Function(c) String.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase))
+        End Function
+
+        Friend Sub Clear()
+            _list.Clear()
+        End Sub
+
+        Public Function GetEnumerator() As IEnumerator(Of UltraDataColumn) Implements IEnumerable(Of UltraDataColumn).GetEnumerator
+            Return _list.GetEnumerator()
+        End Function
+
+        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return _list.GetEnumerator()
+        End Function
+    End Class
+
+    Public Class UltraDataRowsCollection
+        Implements IEnumerable(Of UltraDataRow)
+
+        Private ReadOnly _band As UltraDataBand
+        Private ReadOnly _list As New List(Of UltraDataRow)
+
+        Friend Sub New(band As UltraDataBand)
+            _band = band
+        End Sub
+
+        ''' <summary>Makes the table hold n rows: new rows are empty, rows past n are dropped.</summary>
+        Public Sub SetCount(n As Integer)
+            If n < 0 Then Throw New ArgumentOutOfRangeException(NameOf(n))
+            If n < _list.Count Then _list.RemoveRange(n, _list.Count - n)
+            While _list.Count < n
+                _list.Add(New UltraDataRow(_band, _list.Count))
+            End While
+        End Sub
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _list.Count
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(index As Integer) As UltraDataRow
+            Get
+                Return _list(index)
+            End Get
+        End Property
+
+        Public Function GetEnumerator() As IEnumerator(Of UltraDataRow) Implements IEnumerable(Of UltraDataRow).GetEnumerator
+            Return _list.GetEnumerator()
+        End Function
+
+        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return _list.GetEnumerator()
+        End Function
+    End Class
+
+    Public Class UltraDataRow
+        Private ReadOnly _band As UltraDataBand
+        Private ReadOnly _values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+
+        Friend Sub New(band As UltraDataBand, index As Integer)
+            _band = band
+            Me.Index = index
+        End Sub
+
+        Public ReadOnly Property Index As Integer
+
+        ''' <summary>The value in the column with this key (Nothing until set).</summary>
+        Default Public Property Item(key As String) As Object
+            Get
+                Dim col = _band.Columns(key)
+                Dim v As Object = Nothing
+                _values.TryGetValue(col.Key, v)
+                Return v
+            End Get
+            Set(value As Object)
+                Dim col = _band.Columns(key)
+                _values(col.Key) = Coerce(value, col.DataType)
+            End Set
+        End Property
+
+        Default Public Property Item(index As Integer) As Object
+            Get
+                Return Item(_band.Columns(index).Key)
+            End Get
+            Set(value As Object)
+                Item(_band.Columns(index).Key) = value
+            End Set
+        End Property
+
+        Private Shared Function Coerce(value As Object, type As Type) As Object
+            If value Is Nothing OrElse TypeOf value Is DBNull Then Return Nothing
+            If type Is Nothing OrElse type Is GetType(Object) OrElse type.IsInstanceOfType(value) Then Return value
+            Try
+                Return Convert.ChangeType(value, type, CultureInfo.CurrentCulture)
+            Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
+                Return value ' kept as given, as a loosely typed table would
+            End Try
+        End Function
+    End Class
+
+End Namespace
