@@ -122,7 +122,7 @@ Partial Class Flash2Conf
         txtuint.Text = VBUtils_class.FormatAsString(ControlContext.U_int.value(cbouintuom.Text), Utils.numform)
 
         txtuvwall.Text = VBUtils_class.FormatAsString(ControlContext.uvwall.value(cbouvwalluom.Text), Utils.numform)
-        txtulwall.Text = VBUtils_class.FormatAsString(ControlContext.ulwall.value(cboulwalluom.Text), Utils.numform)
+        txtulwall.Text = VBUtils_class.FormatAsString(ControlContext.ul_wall.value(cboulwalluom.Text), Utils.numform)
         txtuwall.Text = VBUtils_class.FormatAsString(ControlContext.uwall.value(cbouwalluom.Text), Utils.numform)
 
         txtpress.Text = VBUtils_class.FormatAsString(ControlContext.p.value(cbopressuom.Text), Utils.numform)
@@ -170,4 +170,153 @@ Partial Class Flash2Conf
 
     End Sub
 
+    ''' <summary>
+    ''' The form's load: fills every combo from the block, loads the check boxes, shows the values,
+    ''' the reaction-set lists and the activity grid, and picks the composition basis. Basis and
+    ''' spec handlers do no work while boolInitForm is set.
+    ''' </summary>
+    Private Sub init_form()
+        boolInitForm = True
+        Utils.compset = ControlContext.componentlist.components
+
+        'unit combos (each handler shows its value in the unit)
+        Utils.InitCboUOM(cbolenguom, ControlContext.L_Tank)
+        Utils.InitCboUOM(cbodiamuom, ControlContext.D_Tank)
+        Utils.InitCboUOM(cboDensUOM, ControlContext.CatDensity)
+        Utils.InitCboUOM(cboflmuom, ControlContext.fl_med)
+        Utils.InitCboUOM(cboQruom, ControlContext.qr)
+        Utils.InitCboUOM(cboProcessTempuom, ControlContext.T)
+        Utils.InitCboUOM(cboTmedinuom, ControlContext.T_med_in)
+        Utils.InitCboUOM(cboheatcpuom, ControlContext.heatcp)
+        Utils.InitCboUOM(cboUAuom, ControlContext.UA)
+        Utils.InitCboUOM(cboL_UA_Topuom, ControlContext.L_UA_Top)
+        Utils.InitCboUOM(cboL_UA_Botuom, ControlContext.L_UA_Bot)
+        Utils.InitCboUOM(cbolamdauom, ControlContext.lambda_heat)
+        Utils.InitCboUOM(cboMassMedUOM, ControlContext.Mass_med)
+        Utils.InitCboUOM(FmcoolUnitCombo, ControlContext.fmcool)
+        Utils.InitCboUOM(QcoolRoomUnitCombo, ControlContext.Qcoolr)
+        Utils.InitCboUOM(cbotcooluom, ControlContext.Tcool)
+        Utils.InitCboUOM(cbotcool_inuom, ControlContext.Tcool_in)
+        Utils.InitCboUOM(CpcoolUnitCombo, ControlContext.cpcool)
+        Utils.InitCboUOM(cbouacooluom, ControlContext.UAcool)
+        Utils.InitCboUOM(cboL_UACool_Topuom, ControlContext.L_UACool_Top)
+        Utils.InitCboUOM(cboL_UACool_Botuom, ControlContext.L_UACool_Bot)
+        Utils.InitCboUOM(cboTventuom, ControlContext.tvent)
+        Utils.InitCboUOM(cboaintuom, ControlContext.A_int)
+        Utils.InitCboUOM(cboawalluom, ControlContext.Aenv)
+        Utils.InitCboUOM(cbocpintuom, ControlContext.Cp_int)
+        Utils.InitCboUOM(CpwallUnitCombo, ControlContext.Cp_Vessel)
+        Utils.InitCboUOM(cbomintuom, ControlContext.M_int)
+        Utils.InitCboUOM(cbomwalluom, ControlContext.M_Vessel)
+        Utils.InitCboUOM(cbouambuom, ControlContext.Uenv)
+        Utils.InitCboUOM(cbouintuom, ControlContext.U_int)
+        Utils.InitCboUOM(cbouwalluom, ControlContext.uwall)
+        Utils.InitCboUOM(cbouvwalluom, ControlContext.uvwall)
+        Utils.InitCboUOM(cboulwalluom, ControlContext.ul_wall)
+        Utils.InitCboUOM(cbopressuom, ControlContext.p)
+        Utils.InitCboUOM(cbotempuom, ControlContext.T)
+        Utils.InitCboUOM(cbotmassuom, ControlContext.Mm)
+        Utils.InitCboUOM(cbotmolesuom, ControlContext.m)
+        Utils.InitCboUOM(cbovolluom, ControlContext.Vl)
+
+        'option combos (cbohtopt also fills the medium temperature unit)
+        Utils.InitCbo(cbohtopt, ControlContext.heatopt)
+        Utils.InitCbo(cbocoolopt, ControlContext.coolopt)
+        Utils.InitCbo(cboComponent, ControlContext.componentlist)
+        Utils.InitCbo(cboValidPhase, ControlContext.ValidPhases)
+        Utils.InitCbo(cboVesTyp, ControlContext.Orientation)
+        Utils.InitCbo(cboHeadTyp, ControlContext.HeadType)
+        Utils.InitCbo(cboCatalyst, ControlContext.Cat_calc)
+        Utils.InitCbo(cbodiseng, ControlContext.disengagement)
+        Utils.InitCbo(cbocoup, ControlContext.coupling_calc)
+        Utils.InitCbo(cboswell, ControlContext.alpha_calc)
+        Utils.InitCbo(QcalCombo, ControlContext.qcal)
+        Utils.InitCbo(cboStream, ControlContext.OutletStream)
+        ' The pad component is one of the block's components, or None.
+        cboInert.Items.Clear()
+        cboInert.Items.Add("None")
+        For Each comp In Utils.compset
+            cboInert.Items.Add(comp)
+        Next
+        Utils.SetCboText(cboInert, ControlContext.inert.value)
+
+        'check boxes
+        ChkDisengSwt.Checked = (ControlContext.disengswt.value = "Yes")
+        ChkFireCalcs.Checked = (ControlContext.fireswt.value = "Yes")
+        chkcat.Checked = (ControlContext.CatDeact.value = "Yes")
+        chkIgnoreCatVol.Checked = (ControlContext.IgnoreCatVol.value = "Yes")
+        RCSTRext_update()
+        chkcat_Click()
+
+        Update_values()
+        ' The wet-wall box and the equipment option set the wall fields from the loaded boxes.
+        chkwetp_Click()
+        Utils.InitCbo(cboEqpOpt, ControlContext.EqHeatOpt)
+
+        'reaction sets and activities
+        RxnCfgInstances = New Collection
+        RxnCfgContainers = New Collection
+        GetARTRxnStructureInstances(RxnCfgContainers, RxnCfgInstances)
+        InitRxnCfgListBox()
+        InitCboRxn()
+        UpdateButton()
+        UpdateEditRxnButton()
+        BuildTable2()
+
+        'composition basis
+        _cboinitbasis_0.Items.Clear()
+        _cboinitbasis_0.Items.Add("Mole")
+        _cboinitbasis_0.Items.Add("Mass")
+        Utils.SetCboText(_cboinitbasis_0, "Mole")
+        _cboinitbasis_1.Items.Clear()
+        _cboinitbasis_1.Items.Add("Fraction")
+        Utils.SetCboText(_cboinitbasis_1, "Fraction")
+        SetBasisOptions()
+        _cboinitbasis_2.Items.Clear()
+        InitCompSpec()
+        ' Specs that imply no basis leave the default one.
+        If _cboinitbasis_0.Text = "" Then Utils.SetCboText(_cboinitbasis_0, "Mole")
+        If _cboinitbasis_1.Text = "" Then Utils.SetCboText(_cboinitbasis_1, "Fraction")
+        If _cboinitbasis_2.Text = "" Then Utils.SetCboText(_cboinitbasis_2, "Total")
+        Check_DOF()
+        boolInitForm = False
+    End Sub
+
+    Private Sub chkenvht_Click() Handles chkenvht.CheckStateChanged
+        If chkenvht.Checked = True Then
+            ControlContext.EnvHtTrans.value = "Yes"
+            lblawall.Enabled = True
+            txtawall.Enabled = True
+            cboawalluom.Enabled = True
+            lbluamb.Enabled = True
+            txtuamb.Enabled = True
+            cbouambuom.Enabled = True
+        Else
+            ControlContext.EnvHtTrans.value = "No"
+            ' Wall area stays editable without ambient heat transfer when wall heat transfer is
+            ' computed from internals and wall.
+            If (cboEqpOpt.Text = "HeatTransferVarTemp") And (QcalCombo.Text = "Internals & Wall") Then
+                lblawall.Enabled = True
+                txtawall.Enabled = True
+                cboawalluom.Enabled = True
+            Else
+                lblawall.Enabled = False
+                txtawall.Enabled = False
+                cboawalluom.Enabled = False
+            End If
+            lbluamb.Enabled = False
+            txtuamb.Enabled = False
+            cbouambuom.Enabled = False
+        End If
+    End Sub
+
+    Private Sub cboFlowType_Click() Handles cboFlowType.SelectedIndexChanged
+        outphasevar.value = cboFlowType.Text
+        ' A user flow type takes the outlet vapor fraction, and the beta fraction where two liquid
+        ' phases may leave (the same Tag test as cboValidPhase_Click).
+        txtFTvf.Enabled = cboFlowType.Text.StartsWith("User")
+        lblFTvf.Enabled = txtFTvf.Enabled
+        txtFTbeta.Enabled = txtFTvf.Enabled And (cboValidPhase.Tag = "vld" Or cboValidPhase.Tag = "vfr")
+        lblFTbeta.Enabled = txtFTbeta.Enabled
+    End Sub
 End Class

@@ -282,8 +282,119 @@ Partial Public Class Flash2Conf
         txtQr.Text = VBUtils_class.FormatAsString(ControlContext.qr.value("CurrentUnits"), Utils.numform)
     End Sub
 
-    Private Sub cboProcessTempuom_Click() Handles cbopressuom.SelectedIndexChanged
+    Private Sub cboProcessTempuom_Click() Handles cboProcessTempuom.SelectedIndexChanged
         ControlContext.T.Units = cboProcessTempuom.Text
         txtProcessTemp.Text = VBUtils_class.FormatAsString(ControlContext.T.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cboTmeduom_Click() Handles cboTmeduom.SelectedIndexChanged
+        ' The medium temperature box shows the outlet temperature for the Dynamic and LMTD options.
+        If ControlContext.heatopt.value = "Dynamic" Or ControlContext.heatopt.value = "LMTD" Then
+            ControlContext.T_med_out.Units = cboTmeduom.Text
+            txtTmed.Text = VBUtils_class.FormatAsString(ControlContext.T_med_out.value("CurrentUnits"), Utils.numform)
+        Else
+            ControlContext.T_med.Units = cboTmeduom.Text
+            txtTmed.Text = VBUtils_class.FormatAsString(ControlContext.T_med.value("CurrentUnits"), Utils.numform)
+        End If
+    End Sub
+
+    Private Sub cboTmedinuom_Click() Handles cboTmedinuom.SelectedIndexChanged
+        ControlContext.T_med_in.Units = cboTmedinuom.Text
+        txtTmedin.Text = VBUtils_class.FormatAsString(ControlContext.T_med_in.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cboUAuom_Click() Handles cboUAuom.SelectedIndexChanged
+        ControlContext.UA.Units = cboUAuom.Text
+        txtUA.Text = VBUtils_class.FormatAsString(ControlContext.UA.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cboL_UA_Topuom_Click() Handles cboL_UA_Topuom.SelectedIndexChanged
+        ControlContext.L_UA_Top.Units = cboL_UA_Topuom.Text
+        txtL_UA_Top.Text = VBUtils_class.FormatAsString(ControlContext.L_UA_Top.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cboL_UA_Botuom_Click() Handles cboL_UA_Botuom.SelectedIndexChanged
+        ControlContext.L_UA_Bot.Units = cboL_UA_Botuom.Text
+        txtL_UA_Bot.Text = VBUtils_class.FormatAsString(ControlContext.L_UA_Bot.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbouacooluom_Click() Handles cbouacooluom.SelectedIndexChanged
+        ControlContext.UAcool.Units = cbouacooluom.Text
+        txtuacool.Text = VBUtils_class.FormatAsString(ControlContext.UAcool.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cboL_UACool_Topuom_Click() Handles cboL_UACool_Topuom.SelectedIndexChanged
+        ControlContext.L_UACool_Top.Units = cboL_UACool_Topuom.Text
+        txtL_UACool_Top.Text = VBUtils_class.FormatAsString(ControlContext.L_UACool_Top.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cboL_UACool_Botuom_Click() Handles cboL_UACool_Botuom.SelectedIndexChanged
+        ControlContext.L_UACool_Bot.Units = cboL_UACool_Botuom.Text
+        txtL_UACool_Bot.Text = VBUtils_class.FormatAsString(ControlContext.L_UACool_Bot.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cboQcoolruom_Click() Handles QcoolRoomUnitCombo.SelectedIndexChanged
+        ControlContext.Qcoolr.Units = QcoolRoomUnitCombo.Text
+        QcoolRoomTextBox.Text = VBUtils_class.FormatAsString(ControlContext.Qcoolr.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbotcooluom_Click() Handles cbotcooluom.SelectedIndexChanged
+        ControlContext.Tcool.Units = cbotcooluom.Text
+        txtTcool.Text = VBUtils_class.FormatAsString(ControlContext.Tcool.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbotcool_inuom_Click() Handles cbotcool_inuom.SelectedIndexChanged
+        ControlContext.Tcool_in.Units = cbotcool_inuom.Text
+        txttcool_in.Text = VBUtils_class.FormatAsString(ControlContext.Tcool_in.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cboTventuom_Click() Handles cboTventuom.SelectedIndexChanged
+        ControlContext.tvent.Units = cboTventuom.Text
+        txtTvent.Text = VBUtils_class.FormatAsString(ControlContext.tvent.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbouambuom_Click() Handles cbouambuom.SelectedIndexChanged
+        ControlContext.Uenv.Units = cbouambuom.Text
+        txtuamb.Text = VBUtils_class.FormatAsString(ControlContext.Uenv.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbouintuom_Click() Handles cbouintuom.SelectedIndexChanged
+        ControlContext.U_int.Units = cbouintuom.Text
+        txtuint.Text = VBUtils_class.FormatAsString(ControlContext.U_int.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbouwalluom_Click() Handles cbouwalluom.SelectedIndexChanged
+        ControlContext.uwall.Units = cbouwalluom.Text
+        txtuwall.Text = VBUtils_class.FormatAsString(ControlContext.uwall.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbouvwalluom_Click() Handles cbouvwalluom.SelectedIndexChanged
+        ControlContext.uvwall.Units = cbouvwalluom.Text
+        txtuvwall.Text = VBUtils_class.FormatAsString(ControlContext.uvwall.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cboulwalluom_Click() Handles cboulwalluom.SelectedIndexChanged
+        ControlContext.ul_wall.Units = cboulwalluom.Text
+        txtulwall.Text = VBUtils_class.FormatAsString(ControlContext.ul_wall.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbotempuom_Click() Handles cbotempuom.SelectedIndexChanged
+        ControlContext.T.Units = cbotempuom.Text
+        txttemp.Text = VBUtils_class.FormatAsString(ControlContext.T.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbotmassuom_Click() Handles cbotmassuom.SelectedIndexChanged
+        ControlContext.Mm.Units = cbotmassuom.Text
+        txttmass.Text = VBUtils_class.FormatAsString(ControlContext.Mm.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbotmolesuom_Click() Handles cbotmolesuom.SelectedIndexChanged
+        ControlContext.m.Units = cbotmolesuom.Text
+        txttmoles.Text = VBUtils_class.FormatAsString(ControlContext.m.value("CurrentUnits"), Utils.numform)
+    End Sub
+
+    Private Sub cbovolluom_Click() Handles cbovolluom.SelectedIndexChanged
+        ControlContext.Vl.Units = cbovolluom.Text
+        txtvoll.Text = VBUtils_class.FormatAsString(ControlContext.Vl.value("CurrentUnits"), Utils.numform)
     End Sub
 End Class

@@ -86,6 +86,9 @@ Partial Public Class Flash2Conf
     ''' it raises no event and runs no code here, because it is neither WithEvents nor a property.
     ''' </summary>
     Public HoldupGrid As ADFlash2HoldupGrid
+    ' The holdup grid's own class is not part of this project; the field is unused.
+    Public Class ADFlash2HoldupGrid
+    End Class
 
 #End Region
 

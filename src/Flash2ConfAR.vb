@@ -351,7 +351,7 @@ Partial Public Class Flash2Conf
         If cell IsNot Nothing AndAlso cell.Column.Index > 0 Then
             Dim uGrid1 As Infragistics.Win.UltraWinGrid.UltraGrid = UltraGrid1
             ' The helper takes the grid ByRef.
-            VBUtils_class.UltraGrid_KeyDown(cell, uGrid1, e, _saveChangeforUltraGrid1)
+            VBUtils_class.UltraGrid_KeyDown(cell, uGrid1, e, _saveChange)
             ' Writing back through the WithEvents field keeps the Handles clauses bound to the
             ' grid the helper leaves.
             UltraGrid1 = uGrid1

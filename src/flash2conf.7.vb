@@ -29,7 +29,7 @@ Partial Public Class Flash2Conf
 
     End Sub
 
-    Private Sub cmdNewRxn_Click() Handles cmdNewRxn.Click
+    Private Sub cmdNewRxn_Click() Handles NewReactionButton.Click
         Dim i As Short
         ' The pattern is anchored only at the start, so a name must begin with a letter and
         ' anything may follow.
@@ -112,7 +112,7 @@ RxnError:
         DynamicsShared.VBUtils_class.ADMsgBox("Error occured during  reaction definition" & vbCrLf & Err.Description & vbCrLf & "Number: " & CStr(Err.Number), MsgBoxStyle.Critical, Nothing)
     End Sub
 
-    Private Sub cmdHelp_Click() Handles cmdHelp.Click
+    Private Sub cmdHelp_Click() Handles HelpButton.Click
         OpenHelp()
     End Sub
 
@@ -351,5 +351,265 @@ RxnError:
 
     End Sub
 
+    Private Sub ChkDisengSwt_Click() Handles ChkDisengSwt.CheckStateChanged
+        If ChkDisengSwt.Checked = True Then
+            ControlContext.disengswt.value = "Yes"
+        Else
+            ControlContext.disengswt.value = "No"
+        End If
+        RCSTRext_update()
+    End Sub
 
+    Private Sub ChkFireCalcs_Click() Handles ChkFireCalcs.CheckStateChanged
+        If ChkFireCalcs.Checked = True Then
+            ControlContext.fireswt.value = "Yes"
+        Else
+            ControlContext.fireswt.value = "No"
+        End If
+        RCSTRext_update()
+    End Sub
+
+    Private Sub chkcat_Click() Handles chkcat.CheckStateChanged
+        ' The deactivation settings apply only while deactivation is modelled.
+        If chkcat.Checked = True Then
+            ControlContext.CatDeact.value = "Yes"
+        Else
+            ControlContext.CatDeact.value = "No"
+        End If
+        Frmcatdim.Enabled = chkcat.Checked
+    End Sub
+
+    Private Sub chkIgnoreCatVol_Click() Handles chkIgnoreCatVol.CheckStateChanged
+        If chkIgnoreCatVol.Checked = True Then
+            ControlContext.IgnoreCatVol.value = "Yes"
+        Else
+            ControlContext.IgnoreCatVol.value = "No"
+        End If
+    End Sub
+
+    Private Sub cboHeadTyp_Click() Handles cboHeadTyp.SelectedIndexChanged
+        ControlContext.HeadType.value = cboHeadTyp.Text
+    End Sub
+
+    Private Sub cboqcal_Click() Handles QcalCombo.SelectedIndexChanged
+        ControlContext.qcal.value = QcalCombo.Text
+        ' The wall coefficient fields depend on the internal option.
+        If Not boolInitForm Then cboEqpOpt_Click()
+    End Sub
+
+    Private Sub cbohtopt_Click() Handles cbohtopt.SelectedIndexChanged
+        Dim opt As String = cbohtopt.Text
+        Dim ua, medium, flowing As Boolean
+        ControlContext.heatopt.value = opt
+        ' Duty, process temperature and UA share one place on the frame: the option shows the one it uses.
+        ua = opt = "Constant" Or opt = "LMTD" Or opt = "Dynamic" Or opt = "Condensing"
+        medium = opt = "LMTD" Or opt = "Dynamic"
+        flowing = medium Or opt = "Condensing"
+        lblQr.Visible = (opt = "Duty") : txtQr.Visible = lblQr.Visible : cboQruom.Visible = lblQr.Visible
+        lblProcessTemp.Visible = (opt = "Temperature") : txtProcessTemp.Visible = lblProcessTemp.Visible : cboProcessTempuom.Visible = lblProcessTemp.Visible
+        lblUA.Visible = Not (lblQr.Visible Or lblProcessTemp.Visible) : txtUA.Visible = lblUA.Visible : cboUAuom.Visible = lblUA.Visible
+        lblUA.Enabled = ua : txtUA.Enabled = ua : cboUAuom.Enabled = ua
+        lblL_UA_Top.Enabled = ua And cboValidPhase.Text <> "Vapor-Only" : txtL_UA_Top.Enabled = lblL_UA_Top.Enabled : cboL_UA_Topuom.Enabled = lblL_UA_Top.Enabled
+        lblL_UA_Bot.Enabled = lblL_UA_Top.Enabled : txtL_UA_Bot.Enabled = lblL_UA_Top.Enabled : cboL_UA_Botuom.Enabled = lblL_UA_Top.Enabled
+        lblTmed.Enabled = ua : txtTmed.Enabled = ua : cboTmeduom.Enabled = ua
+        lblflm.Enabled = flowing : txtflm.Enabled = flowing : cboflmuom.Enabled = flowing
+        ' A condensing medium takes a latent heat in place of an inlet temperature.
+        lbllamda.Visible = (opt = "Condensing") : txtlamda.Visible = lbllamda.Visible : cbolamdauom.Visible = lbllamda.Visible
+        lblTmedin.Visible = Not lbllamda.Visible : txtTmedin.Visible = lblTmedin.Visible : cboTmedinuom.Visible = lblTmedin.Visible
+        lblTmedin.Enabled = medium : txtTmedin.Enabled = medium : cboTmedinuom.Enabled = medium
+        lblheatcp.Enabled = medium : txtheatcp.Enabled = medium : cboheatcpuom.Enabled = medium
+        lblMassMed.Enabled = (opt = "Dynamic") : txtMassMed.Enabled = lblMassMed.Enabled : cboMassMedUOM.Enabled = lblMassMed.Enabled
+        ' The medium temperature box changes variable with the option.
+        If medium Then
+            Utils.InitCboUOM(cboTmeduom, ControlContext.T_med_out)
+        Else
+            Utils.InitCboUOM(cboTmeduom, ControlContext.T_med)
+        End If
+        cboTmeduom_Click()
+    End Sub
+
+    Private Sub cbocoolopt_Click() Handles cbocoolopt.SelectedIndexChanged
+        Dim opt As String = cbocoolopt.Text
+        Dim ua As Boolean = opt = "Constant" Or opt = "Dynamic"
+        ControlContext.coolopt.value = opt
+        ' Duty and UA share one place, as do the medium temperature and the medium flow.
+        QcoolRoomLabel.Visible = (opt = "Duty") : QcoolRoomTextBox.Visible = QcoolRoomLabel.Visible : QcoolRoomUnitCombo.Visible = QcoolRoomLabel.Visible
+        lbluacool.Visible = Not QcoolRoomLabel.Visible : txtuacool.Visible = lbluacool.Visible : cbouacooluom.Visible = lbluacool.Visible
+        lbluacool.Enabled = ua : txtuacool.Enabled = ua : cbouacooluom.Enabled = ua
+        lblL_UACool_Top.Enabled = ua And cboValidPhase.Text <> "Vapor-Only" : txtL_UACool_Top.Enabled = lblL_UACool_Top.Enabled : cboL_UACool_Topuom.Enabled = lblL_UACool_Top.Enabled
+        lblL_UACool_Bot.Enabled = lblL_UACool_Top.Enabled : txtL_UACool_Bot.Enabled = lblL_UACool_Top.Enabled : cboL_UACool_Botuom.Enabled = lblL_UACool_Top.Enabled
+        lblfmcool.Visible = (opt = "Dynamic") : FmcoolTextBox.Visible = lblfmcool.Visible : FmcoolUnitCombo.Visible = lblfmcool.Visible
+        lbltcool.Visible = Not lblfmcool.Visible : txtTcool.Visible = lbltcool.Visible : cbotcooluom.Visible = lbltcool.Visible
+        lbltcool.Enabled = (opt = "Constant") : txtTcool.Enabled = lbltcool.Enabled : cbotcooluom.Enabled = lbltcool.Enabled
+        CpcoolLabel.Enabled = (opt = "Dynamic") : CpcoolTextBox.Enabled = CpcoolLabel.Enabled : CpcoolUnitCombo.Enabled = CpcoolLabel.Enabled
+        lbltcool_in.Enabled = (opt = "Dynamic") : txttcool_in.Enabled = lbltcool_in.Enabled : cbotcool_inuom.Enabled = lbltcool_in.Enabled
+    End Sub
+
+    Private Sub cboStream_Click() Handles cboStream.SelectedIndexChanged
+        ' The flow-type fields belong to the outlet stream chosen here; "None" as its location
+        ' means the block has no such outlet.
+        ControlContext.OutletStream.value = cboStream.Text
+        outphase = ControlContext.PortLocation(cboStream.Text).value
+        outphasevar = ControlContext.FlowType(cboStream.Text)
+        outphasevf = ControlContext.VapFrac(cboStream.Text)
+        outphasebeta = ControlContext.Beta(cboStream.Text)
+        If boolInitForm Then Exit Sub
+        Update_values()
+    End Sub
+
+    Private Sub cboinert_Click() Handles cboInert.SelectedIndexChanged
+        If boolInitForm Then Exit Sub
+        ' With inert "None", pressure and temperature specs may not both be checked, so
+        ' temperature is dropped.
+        If Chkpspec.Checked And Chktspec.Checked And cboInert.Text = "None" Then
+            Chktspec.Checked = False
+        End If
+        ControlContext.inert.value = cboInert.Text
+
+        Chkpspec_Click()
+        Chktspec_Click()
+        mass_spec_reset()
+        mass_spec()
+    End Sub
+
+    Private Sub Chkpspec_Click() Handles Chkpspec.CheckStateChanged
+        If boolInitForm Then Exit Sub
+        ' A Fixed pressure keeps the box checked and leaves every spec untouched.
+        If ControlContext.p.spec = "Fixed" Then
+            lblpress.Text = "Fixed value:"
+            txtpress.Enabled = True
+            lblpress.Enabled = True
+            cbopressuom.Enabled = True
+            Chkpspec.Checked = True
+        Else
+            lblpress.Text = "Initial value:"
+            ControlContext.DisableIncrementalUpdate()
+            If Chkpspec.Checked Then
+                txtpress.Enabled = True
+                lblpress.Enabled = True
+                cbopressuom.Enabled = True
+                If Chktspec.Checked And cboInert.Text = "None" Then
+                    Chktspec.Checked = False
+                    Chktspec_Click()
+                End If
+                ' Making pressure an initial spec frees energy when temperature is unchecked,
+                ' otherwise the inert component.
+                If Chktspec.Checked = False Then
+                    ControlContext.E.spec = "Free"
+                Else
+                    ControlContext.mc(cboInert.Text).spec = "Free"
+                End If
+                ControlContext.p.spec = "Initial"
+            Else
+                txtpress.Enabled = False
+                lblpress.Enabled = False
+                cbopressuom.Enabled = False
+                If Chktspec.Checked = False Or cboInert.Text = "None" Or cboInert.Text = "" Then
+                    ControlContext.E.Reset("spec")
+                Else
+                    ControlContext.mc(cboInert.Text).Reset("spec")
+                End If
+                ControlContext.p.Reset("spec")
+            End If
+            chkspec_enable()
+            SetBasisOptions()
+            ControlContext.EnableIncrementalUpdate()
+        End If
+    End Sub
+
+    Private Sub Chktspec_Click() Handles Chktspec.CheckStateChanged
+        If boolInitForm Then Exit Sub
+        ControlContext.DisableIncrementalUpdate()
+        If Chktspec.Checked = True Then
+            txttemp.Enabled = True
+            lbltemp.Enabled = True
+            cbotempuom.Enabled = True
+            ' A Fixed pressure is never unchecked here.
+            If (Chkpspec.Checked And cboInert.Text = "None") And ControlContext.p.spec <> "Fixed" Then
+                Chkpspec.Checked = False
+                Chkpspec_Click()
+            End If
+            If Chkpspec.Checked = False Or ControlContext.p.spec = "Fixed" Then
+                ControlContext.E.spec = "Free"
+            Else
+                ControlContext.mc(cboInert.Text).spec = "Free"
+            End If
+            ControlContext.T.spec = "Initial"
+        Else
+            txttemp.Enabled = False
+            lbltemp.Enabled = False
+            cbotempuom.Enabled = False
+            If Chkpspec.Checked = False Or cboInert.Text = "None" Or cboInert.Text = "" Then
+                ControlContext.E.Reset("spec")
+            Else
+                ControlContext.mc(cboInert.Text).Reset("spec")
+            End If
+            ControlContext.T.Reset("spec")
+        End If
+        chkspec_enable()
+        SetBasisOptions()
+        ControlContext.EnableIncrementalUpdate()
+    End Sub
+
+    Private Sub chkspec_enable()
+        Dim mflg, enable_flg As Boolean
+        ' Totals are offered when the inert is "None" and pressure or temperature is checked, or
+        ' when both are checked; once one is checked only that one stays enabled.
+        enable_flg = (cboInert.Text = "None" And (Chkpspec.Checked Or Chktspec.Checked)) Or (Chkpspec.Checked And Chktspec.Checked)
+        mflg = Not (Chktmass.Checked Or chktmoles.Checked Or Chkvlspec.Checked Or chkadspec.Checked)
+        Chktmass.Enabled = enable_flg And (mflg Or Chktmass.Checked)
+        chktmoles.Enabled = enable_flg And (mflg Or chktmoles.Checked)
+        ' The liquid volume needs a liquid phase and the vapor fraction both phases.
+        Chkvlspec.Enabled = enable_flg And (mflg Or Chkvlspec.Checked) And cboValidPhase.Text <> "Vapor-Only"
+        chkadspec.Enabled = enable_flg And (mflg Or chkadspec.Checked) And cboValidPhase.Text <> "Vapor-Only" And cboValidPhase.Text <> "Liquid-Only"
+
+        txttmass.Enabled = Chktmass.Enabled And Chktmass.Checked
+        lbltmass.Enabled = txttmass.Enabled
+        cbotmassuom.Enabled = txttmass.Enabled
+        txttmoles.Enabled = chktmoles.Enabled And chktmoles.Checked
+        lbltmoles.Enabled = txttmoles.Enabled
+        cbotmolesuom.Enabled = txttmoles.Enabled
+        txtvoll.Enabled = Chkvlspec.Enabled And Chkvlspec.Checked
+        lblvoll.Enabled = txtvoll.Enabled
+        cbovolluom.Enabled = txtvoll.Enabled
+        txtad.Enabled = chkadspec.Enabled And chkadspec.Checked
+        lblad.Enabled = txtad.Enabled
+    End Sub
+
+    ' Each total spec box: the boxes and the basis list follow, then the component specs are
+    ' reset and, for a checked box, set again with that total.
+    Private Sub Chktmass_Click() Handles Chktmass.CheckStateChanged
+        TotalSpec_Click(Chktmass)
+    End Sub
+
+    Private Sub Chktmoles_Click() Handles chktmoles.CheckStateChanged
+        TotalSpec_Click(chktmoles)
+    End Sub
+
+    Private Sub Chkvlspec_Click() Handles Chkvlspec.CheckStateChanged
+        TotalSpec_Click(Chkvlspec)
+    End Sub
+
+    Private Sub Chkadspec_Click() Handles chkadspec.CheckStateChanged
+        TotalSpec_Click(chkadspec)
+    End Sub
+
+    Private Sub TotalSpec_Click(ByVal chk As CheckBox)
+        If boolInitForm Then Exit Sub
+        chkspec_enable()
+        SetBasisOptions()
+        mass_spec_reset()
+        If chk.Checked = True Then mass_spec()
+    End Sub
+
+    Private Sub CboRxn_Click() Handles CboRxn.SelectedIndexChanged
+        BuildTable2()
+    End Sub
+
+    Private Sub cmdRun_Click() Handles cmdRun.Click
+        ' Initialize loads the form again from the block, as when it is shown.
+        init_form()
+        BuildTable()
+        chkspec_enable()
+    End Sub
 End Class

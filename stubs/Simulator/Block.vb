@@ -129,6 +129,12 @@ Public Class Node
         Return True
     End Function
 
+    ''' <summary>VB copies a late-bound ByRef argument such as cc.iRxnCfg(i) back after the call;
+    ''' it is the same variable object, so there is nothing to store.</summary>
+    Public Overrides Function TrySetIndex(ByVal binder As SetIndexBinder, ByVal indexes() As Object, ByVal value As Object) As Boolean
+        Return True
+    End Function
+
     Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
         Return Owner.Below(Prefix).GetEnumerator()
     End Function

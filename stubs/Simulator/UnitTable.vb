@@ -21,7 +21,8 @@ Public Module UnitTable
         "conductivity: W/m/K 1; Btu/h/ft/F 1.73073467",
         "time: s 1; min 60; h 3600",
         "molarconc: kmol/m3 1; mol/L 1",
-        "fraction: frac 1; % 0.01"}
+        "fraction: frac 1; % 0.01",
+        "specificenergy: J/kg 1; kJ/kg 1000; Btu/lb 2326"}
 
     Private ReadOnly Factors As New Dictionary(Of String, Double())(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly Family As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
