@@ -176,6 +176,7 @@ Partial Class Flash2Conf
     ''' spec handlers do no work while boolInitForm is set.
     ''' </summary>
     Private Sub init_form()
+        Dim initPhase As String
         boolInitForm = True
         Utils.compset = ControlContext.componentlist.components
 
@@ -272,8 +273,15 @@ Partial Class Flash2Conf
         _cboinitbasis_1.Items.Add("Fraction")
         Utils.SetCboText(_cboinitbasis_1, "Fraction")
         SetBasisOptions()
+        ' InitCompSpec adds the phases; a first "Total" stands for the grid's variables until it
+        ' picks one (it picks none when the specs are inconsistent), and is dropped after.
         _cboinitbasis_2.Items.Clear()
+        _cboinitbasis_2.Items.Add("Total")
+        _cboinitbasis_2.SelectedIndex = 0
         InitCompSpec()
+        initPhase = _cboinitbasis_2.Text
+        _cboinitbasis_2.Items.RemoveAt(0)
+        Utils.SetCboText(_cboinitbasis_2, initPhase)
         ' Specs that imply no basis leave the default one.
         If _cboinitbasis_0.Text = "" Then Utils.SetCboText(_cboinitbasis_0, "Mole")
         If _cboinitbasis_1.Text = "" Then Utils.SetCboText(_cboinitbasis_1, "Fraction")

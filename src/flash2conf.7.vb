@@ -512,7 +512,6 @@ RxnError:
                 ControlContext.p.Reset("spec")
             End If
             chkspec_enable()
-            SetBasisOptions()
             ControlContext.EnableIncrementalUpdate()
         End If
     End Sub
@@ -547,7 +546,6 @@ RxnError:
             ControlContext.T.Reset("spec")
         End If
         chkspec_enable()
-        SetBasisOptions()
         ControlContext.EnableIncrementalUpdate()
     End Sub
 
@@ -576,8 +574,8 @@ RxnError:
         lblad.Enabled = txtad.Enabled
     End Sub
 
-    ' Each total spec box: the boxes and the basis list follow, then the component specs are
-    ' reset and, for a checked box, set again with that total.
+    ' Each total spec box: the boxes follow, then the component specs are reset and, for a
+    ' checked box, set again with that total.
     Private Sub Chktmass_Click() Handles Chktmass.CheckStateChanged
         TotalSpec_Click(Chktmass)
     End Sub
@@ -597,7 +595,6 @@ RxnError:
     Private Sub TotalSpec_Click(ByVal chk As CheckBox)
         If boolInitForm Then Exit Sub
         chkspec_enable()
-        SetBasisOptions()
         mass_spec_reset()
         If chk.Checked = True Then mass_spec()
     End Sub
