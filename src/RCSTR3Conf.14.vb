@@ -186,6 +186,8 @@ Partial Public Class RCSTR3Conf
             Next
             ControlContext.iRxnCfg(iRxnCfg).value = [structure]
         Next
+        ' The activity grid follows the selection just stored.
+        BuildTable2()
 
     End Sub
 

@@ -81,9 +81,9 @@ Partial Public Class RCSTR3Conf
         Dim rxn As Short
 
         ' rxnacts is filled only when the configuration has reactions; otherwise the grid gets the
-        ' placeholder column.
-        If ControlContext.NRxnCfg.value > 0 Then ' If CFG file have reactions
-            rxn = 1
+        ' placeholder column. The set shown is the one chosen in CboRxn.
+        rxn = CboRxn.FindStringExact(CboRxn.Text) + 1
+        If ControlContext.NRxnCfg.value > 0 And rxn > 0 Then ' If CFG file have reactions
             GetRxnActName(rxn, rxnacts)
         End If
 
@@ -128,7 +128,7 @@ Partial Public Class RCSTR3Conf
 
             For i = 1 To rxnacts.Count
                 .Rows(0).Cells("c" + (i + 1).ToString).Value = rxnacts(i)
-                ' Only the first reaction configuration (rxn = 1) is shown and edited.
+                ' Only the reaction set chosen in CboRxn is shown and edited.
                 .Rows(1).Cells("c" + (i + 1).ToString).Value = ControlContext.IRxnCfgModel(rxn).RxnAct(rxnacts(i)).value
                 .Rows(0).Cells("c" + (i + 1).ToString).Activation = Infragistics.Win.UltraWinGrid.Activation.NoEdit
                 .Rows(0).Cells("c" + (i + 1).ToString).Appearance.ForeColorDisabled = System.Drawing.Color.Black
@@ -178,7 +178,7 @@ Partial Public Class RCSTR3Conf
 
             ' With no reactions configured, rxn stays 0 and rxnacts stays empty.
             If ControlContext.NRxnCfg.value > 0 Then
-                rxn = 1
+                rxn = CboRxn.FindStringExact(CboRxn.Text) + 1
                 GetRxnActName(rxn, rxnacts)
             End If
 

@@ -220,4 +220,173 @@ Partial Public Class RCSTR3Conf
 
     End Sub
 
+    Private Sub cboL_UA_Topuom_Click() Handles cboL_UA_Topuom.SelectedIndexChanged
+
+        ControlContext.L_UA_Top.Units = cboL_UA_Topuom.Text
+        txtL_UA_Top.Text = Utils.FormatAsString(ControlContext.L_UA_Top.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cboL_UA_Botuom_Click() Handles cboL_UA_Botuom.SelectedIndexChanged
+
+        ControlContext.L_UA_Bot.Units = cboL_UA_Botuom.Text
+        txtL_UA_Bot.Text = Utils.FormatAsString(ControlContext.L_UA_Bot.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cboL_UACool_Topuom_Click() Handles cboL_UACool_Topuom.SelectedIndexChanged
+
+        ControlContext.L_UACool_Top.Units = cboL_UACool_Topuom.Text
+        txtL_UACool_Top.Text = Utils.FormatAsString(ControlContext.L_UACool_Top.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cboL_UACool_Botuom_Click() Handles cboL_UACool_Botuom.SelectedIndexChanged
+
+        ControlContext.L_UACool_Bot.Units = cboL_UACool_Botuom.Text
+        txtL_UACool_Bot.Text = Utils.FormatAsString(ControlContext.L_UACool_Bot.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cboTmedinuom_Click() Handles cboTmedinuom.SelectedIndexChanged
+
+        ControlContext.Tmed_in.Units = cboTmedinuom.Text
+        txtTmedin.Text = Utils.FormatAsString(ControlContext.Tmed_in.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cboUAuom_Click() Handles cboUAuom.SelectedIndexChanged
+
+        ControlContext.UA.Units = cboUAuom.Text
+        txtUA.Text = Utils.FormatAsString(ControlContext.UA.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cboTventuom_Click() Handles cboTventuom.SelectedIndexChanged
+
+        ControlContext.tvent.Units = cboTventuom.Text
+        txtTvent.Text = Utils.FormatAsString(ControlContext.tvent.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbotcool_inuom_Click() Handles cbotcool_inuom.SelectedIndexChanged
+
+        ControlContext.Tcool_in.Units = cbotcool_inuom.Text
+        txttcool_in.Text = Utils.FormatAsString(ControlContext.Tcool_in.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbotcooluom_Click() Handles cbotcooluom.SelectedIndexChanged
+
+        ControlContext.Tcool.Units = cbotcooluom.Text
+        txtTcool.Text = Utils.FormatAsString(ControlContext.Tcool.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbouacooluom_Click() Handles cbouacooluom.SelectedIndexChanged
+
+        ControlContext.UAcool.Units = cbouacooluom.Text
+        txtuacool.Text = Utils.FormatAsString(ControlContext.UAcool.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cboQcoolruom_Click() Handles QCoolrUomComboBox.SelectedIndexChanged
+
+        ControlContext.Qcoolr.Units = QCoolrUomComboBox.Text
+        QCoolrTextBox.Text = Utils.FormatAsString(ControlContext.Qcoolr.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbotempuom_Click() Handles cbotempuom.SelectedIndexChanged
+
+        ControlContext.T.Units = cbotempuom.Text
+        txttemp.Text = Utils.FormatAsString(ControlContext.T.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbotmassuom_Click() Handles cbotmassuom.SelectedIndexChanged
+
+        ControlContext.Mm.Units = cbotmassuom.Text
+        txttmass.Text = Utils.FormatAsString(ControlContext.Mm.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbotmolesuom_Click() Handles cbotmolesuom.SelectedIndexChanged
+
+        ControlContext.m.Units = cbotmolesuom.Text
+        txttmoles.Text = Utils.FormatAsString(ControlContext.m.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbovolluom_Click() Handles cbovolluom.SelectedIndexChanged
+
+        ControlContext.Vl.Units = cbovolluom.Text
+        txtvoll.Text = Utils.FormatAsString(ControlContext.Vl.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbouambuom_Click() Handles cbouambuom.SelectedIndexChanged
+
+        ControlContext.Uenv.Units = cbouambuom.Text
+        txtuamb.Text = Utils.FormatAsString(ControlContext.Uenv.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbouintuom_Click() Handles cbouintuom.SelectedIndexChanged
+
+        ControlContext.U_int.Units = cbouintuom.Text
+        txtuint.Text = Utils.FormatAsString(ControlContext.U_int.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cboulwalluom_Click() Handles cboulwalluom.SelectedIndexChanged
+
+        ControlContext.ul_wall.Units = cboulwalluom.Text
+        txtulwall.Text = Utils.FormatAsString(ControlContext.ul_wall.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbouvwalluom_Click() Handles cbouvwalluom.SelectedIndexChanged
+
+        ControlContext.uv_wall.Units = cbouvwalluom.Text
+        txtuvwall.Text = Utils.FormatAsString(ControlContext.uv_wall.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    Private Sub cbouwalluom_Click() Handles cbouwalluom.SelectedIndexChanged
+
+        ControlContext.u_wall.Units = cbouwalluom.Text
+        txtuwall.Text = Utils.FormatAsString(ControlContext.u_wall.value("CurrentUnits"), Utils.numform)
+
+    End Sub
+
+    ''' <summary>
+    ''' The same box shows Tmed_out under the Dynamic or LMTD heating option and T_med under any
+    ''' other, as in txtTmed_LostFocus.
+    ''' </summary>
+    Private Sub cboTmeduom_Click() Handles cboTmeduom.SelectedIndexChanged
+
+        If ControlContext.heatopt.value = "Dynamic" Or ControlContext.heatopt.value = "LMTD" Then
+            ControlContext.Tmed_out.Units = cboTmeduom.Text
+            txtTmed.Text = Utils.FormatAsString(ControlContext.Tmed_out.value("CurrentUnits"), Utils.numform)
+        Else
+            ControlContext.T_med.Units = cboTmeduom.Text
+            txtTmed.Text = Utils.FormatAsString(ControlContext.T_med.value("CurrentUnits"), Utils.numform)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Every component's variable of the chosen basis takes the unit, so grid edits are read in
+    ''' it; the grid is then built again in that unit.
+    ''' </summary>
+    Private Sub cbocompuom_Click() Handles cbocompuom.SelectedIndexChanged
+
+        For Each comp In Utils.compset
+            GetIniVar(CStr(comp)).Units = cbocompuom.Text
+        Next
+        BuildTable()
+
+    End Sub
+
 End Class

@@ -73,6 +73,6 @@ Partial Public Class RCSTR3Conf
     ''' HoldupGrid is Public, unlike the other state fields, so code outside this control can
     ''' replace or read it. It is Nothing until assigned.
     ''' </summary>
-    Public HoldupGrid As ADRCSTR3HoldupGrid
+    Public HoldupGrid As System.Windows.Forms.DataGrid
 
 End Class

@@ -370,4 +370,336 @@ ErrHandler:
         cmdEditUReactions.Enabled = Int(ControlContext.nurid.value) > 0
 
     End Sub
+
+    ''' <summary>
+    ''' Show or hide the Disengagement tab; the values are shown again for the new state.
+    ''' </summary>
+    Private Sub ChkDisengSwt_Click() Handles ChkDisengSwt.CheckedChanged
+        If ChkDisengSwt.Checked = True Then
+            ControlContext.disengswt.value = "Yes"
+        Else
+            ControlContext.disengswt.value = "No"
+        End If
+        RCSTRext_update()
+        Update_values()
+    End Sub
+
+    ''' <summary>
+    ''' Show or hide the Fire tab, where FireConf1 works on the same block.
+    ''' </summary>
+    Private Sub ChkFireCalcs_Click() Handles ChkFireCalcs.CheckedChanged
+        If ChkFireCalcs.Checked = True Then
+            ControlContext.fireswt.value = "Yes"
+        Else
+            ControlContext.fireswt.value = "No"
+        End If
+        RCSTRext_update()
+    End Sub
+
+    ''' <summary>
+    ''' The deactivation settings apply only while catalyst deactivation is modelled.
+    ''' </summary>
+    Private Sub chkcat_Click() Handles chkcat.CheckedChanged
+        If chkcat.Checked = True Then
+            ControlContext.catswt.value = "Yes"
+        Else
+            ControlContext.catswt.value = "No"
+        End If
+        Frmcatdim.Enabled = chkcat.Checked
+    End Sub
+
+    Private Sub chkIgnoreCatVol_Click() Handles chkIgnoreCatVol.CheckedChanged
+        If chkIgnoreCatVol.Checked = True Then
+            ControlContext.IgnoreCatVol.value = "Yes"
+        Else
+            ControlContext.IgnoreCatVol.value = "No"
+        End If
+    End Sub
+
+    Private Sub chkLiqHead_Click() Handles chkLiqHead.CheckedChanged
+        If chkLiqHead.Checked = True Then
+            ControlContext.LiquidHead.value = "Yes"
+        Else
+            ControlContext.LiquidHead.value = "No"
+        End If
+    End Sub
+
+    Private Sub chkenvht_Click() Handles chkenvht.CheckedChanged
+        If chkenvht.Checked = True Then
+            ControlContext.EnvHtTrans.value = "Yes"
+            lblawall.Enabled = True
+            txtawall.Enabled = True
+            cboawalluom.Enabled = True
+            lbluamb.Enabled = True
+            txtuamb.Enabled = True
+            cbouambuom.Enabled = True
+        Else
+            ControlContext.EnvHtTrans.value = "No"
+            ' Wall area stays editable without ambient heat transfer when wall heat transfer is
+            ' computed from internals and wall.
+            If (cboEqpOpt.Text = "HeatTransferVarTemp") And (QCalComboBox.Text = "Internals & Wall") Then
+                lblawall.Enabled = True
+                txtawall.Enabled = True
+                cboawalluom.Enabled = True
+            Else
+                lblawall.Enabled = False
+                txtawall.Enabled = False
+                cboawalluom.Enabled = False
+            End If
+            lbluamb.Enabled = False
+            txtuamb.Enabled = False
+            cbouambuom.Enabled = False
+        End If
+    End Sub
+
+    Private Sub cboqcal_Click() Handles QCalComboBox.SelectedIndexChanged
+        ControlContext.qcal.value = QCalComboBox.Text
+        cboEqpOpt_Click()
+    End Sub
+
+    Private Sub cboHeadTyp_Click() Handles cboHeadTyp.SelectedIndexChanged
+        ControlContext.HeadType.value = cboHeadTyp.Text
+    End Sub
+
+    ''' <summary>
+    ''' Each heating option enables the fields it uses; the medium temperature box shows Tmed_out
+    ''' for Dynamic and LMTD and T_med otherwise, so it is shown again.
+    ''' </summary>
+    Private Sub cbohtopt_Click() Handles cbohtopt.SelectedIndexChanged
+        Dim opt As String = cbohtopt.Text
+        ControlContext.heatopt.value = opt
+        Utils.GrayOut(lblQr, opt <> "Duty")
+        Utils.GrayOut(txtQr, opt <> "Duty")
+        Utils.GrayOut(cboQruom, opt <> "Duty")
+        Utils.GrayOut(lblTmed, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(txtTmed, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(cboTmeduom, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(UaLabel, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(txtUA, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(cboUAuom, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(lblflm, opt <> "LMTD" And opt <> "Dynamic" And opt <> "Condensing")
+        Utils.GrayOut(txtflm, opt <> "LMTD" And opt <> "Dynamic" And opt <> "Condensing")
+        Utils.GrayOut(cboflmuom, opt <> "LMTD" And opt <> "Dynamic" And opt <> "Condensing")
+        Utils.GrayOut(lblheatcp, opt <> "LMTD" And opt <> "Dynamic")
+        Utils.GrayOut(txtheatcp, opt <> "LMTD" And opt <> "Dynamic")
+        Utils.GrayOut(cboheatcpuom, opt <> "LMTD" And opt <> "Dynamic")
+        Utils.GrayOut(lblTmedin, opt <> "LMTD" And opt <> "Dynamic")
+        Utils.GrayOut(txtTmedin, opt <> "LMTD" And opt <> "Dynamic")
+        Utils.GrayOut(cboTmedinuom, opt <> "LMTD" And opt <> "Dynamic")
+        Utils.GrayOut(lbllamda, opt <> "Condensing")
+        Utils.GrayOut(txtlamda, opt <> "Condensing")
+        Utils.GrayOut(cbolamdauom, opt <> "Condensing")
+        Utils.GrayOut(lblMassMed, opt <> "Dynamic")
+        Utils.GrayOut(txtMassMed, opt <> "Dynamic")
+        Utils.GrayOut(cboMassMedUOM, opt <> "Dynamic")
+        cboTmeduom_Click()
+    End Sub
+
+    ''' <summary>
+    ''' Each cooling option enables the fields it uses.
+    ''' </summary>
+    Private Sub cbocoolopt_Click() Handles cbocoolopt.SelectedIndexChanged
+        Dim opt As String = cbocoolopt.Text
+        ControlContext.coolopt.value = opt
+        Utils.GrayOut(QCoolrLabel, opt <> "Duty")
+        Utils.GrayOut(QCoolrTextBox, opt <> "Duty")
+        Utils.GrayOut(QCoolrUomComboBox, opt <> "Duty")
+        Utils.GrayOut(lbltcool, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(txtTcool, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(cbotcooluom, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(lbluacool, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(txtuacool, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(cbouacooluom, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(lblfmcool, opt <> "LMTD")
+        Utils.GrayOut(FmCoolTextBox, opt <> "LMTD")
+        Utils.GrayOut(FmCoolUomComboBox, opt <> "LMTD")
+        Utils.GrayOut(CpCoolLabel, opt <> "LMTD")
+        Utils.GrayOut(CpCoolTextBox, opt <> "LMTD")
+        Utils.GrayOut(CpCoolUomComboBox, opt <> "LMTD")
+        Utils.GrayOut(lbltcool_in, opt <> "LMTD")
+        Utils.GrayOut(txttcool_in, opt <> "LMTD")
+        Utils.GrayOut(cbotcool_inuom, opt <> "LMTD")
+    End Sub
+
+    ''' <summary>
+    ''' The outlet stream chosen picks the location, flow type, vapour fraction and beta shown in
+    ''' the flow type settings.
+    ''' </summary>
+    Private Sub cboStream_Click() Handles cboStream.SelectedIndexChanged
+        ControlContext.stream.value = cboStream.Text
+        outphase = ControlContext.StreamLoc(cboStream.Text).value
+        outphasevar = ControlContext.FlowType(cboStream.Text)
+        outphasevf = ControlContext.vf(cboStream.Text)
+        outphasebeta = ControlContext.beta(cboStream.Text)
+        If boolInitForm Then Exit Sub
+        Update_values()
+    End Sub
+
+    ''' <summary>
+    ''' A "User" flow type takes the outlet vapour fraction, and the beta fraction as well when
+    ''' the valid phases allow a second liquid; other flow types take neither.
+    ''' </summary>
+    Private Sub cboFlowType_Click() Handles cboFlowType.SelectedValueChanged
+        outphasevar.value = cboFlowType.Text
+        If cboFlowType.Text.Substring(0, 4) = "User" Then
+            lblFTvf.Enabled = True
+            txtFTvf.Enabled = True
+            lblFTbeta.Enabled = (cboValidPhase.Tag = "EnableBeta")
+            txtFTbeta.Enabled = (cboValidPhase.Tag = "EnableBeta")
+        Else
+            lblFTvf.Enabled = False
+            txtFTvf.Enabled = False
+            lblFTbeta.Enabled = False
+            txtFTbeta.Enabled = False
+        End If
+    End Sub
+
+    Private Sub cboinert_Click() Handles cboInert.SelectedIndexChanged
+        If boolInitForm Then Exit Sub
+        ' With inert "None", pressure and temperature specs may not both be checked, so
+        ' temperature is dropped.
+        If Chkpspec.Checked And Chktspec.Checked And cboInert.Text = "None" Then
+            Chktspec.Checked = False
+        End If
+        ControlContext.inert.value = cboInert.Text
+
+        Chkpspec_Click()
+        Chktspec_Click()
+        mass_spec_reset()
+        mass_spec()
+    End Sub
+
+    Private Sub Chkpspec_Click() Handles Chkpspec.CheckedChanged
+        ' A Fixed pressure keeps the box checked and leaves every spec untouched.
+        If ControlContext.p.spec = "Fixed" Then
+            lblpress.Text = "Fixed value:"
+            txtpress.Enabled = True
+            lblpress.Enabled = True
+            cbopressuom.Enabled = True
+            Chkpspec.Checked = True
+        Else
+            lblpress.Text = "Initial value:"
+            ControlContext.DisableIncrementalUpdate()
+            If Chkpspec.Checked Then
+                txtpress.Enabled = True
+                lblpress.Enabled = True
+                cbopressuom.Enabled = True
+                If Chktspec.Checked And cboInert.Text = "None" Then
+                    Chktspec.Checked = False
+                End If
+                ' Making pressure an initial spec frees energy when temperature is unchecked,
+                ' otherwise the inert component.
+                If Chktspec.Checked = False Then
+                    ControlContext.E.spec = "Free"
+                Else
+                    ControlContext.mc(cboInert.Text).spec = "Free"
+                End If
+                ControlContext.p.spec = "Initial"
+            Else
+                txtpress.Enabled = False
+                lblpress.Enabled = False
+                cbopressuom.Enabled = False
+                If Chktspec.Checked = False Or cboInert.Text = "None" Or cboInert.Text = "" Then
+                    ControlContext.E.Reset("spec")
+                Else
+                    ControlContext.mc(cboInert.Text).Reset("spec")
+                End If
+                ControlContext.p.Reset("spec")
+            End If
+            chkspec_enable()
+            ControlContext.EnableIncrementalUpdate()
+        End If
+        Check_DOF()
+    End Sub
+
+    Private Sub Chktspec_Click() Handles Chktspec.CheckedChanged
+        ControlContext.DisableIncrementalUpdate()
+        If Chktspec.Checked = True Then
+            txttemp.Enabled = True
+            lbltemp.Enabled = True
+            cbotempuom.Enabled = True
+            ' A Fixed pressure is never unchecked here.
+            If (Chkpspec.Checked And cboInert.Text = "None") And ControlContext.p.spec <> "Fixed" Then
+                Chkpspec.Checked = False
+            End If
+            ' When pressure is Fixed, energy is freed instead of the inert component.
+            If Chkpspec.Checked = False Or ControlContext.p.spec = "Fixed" Then
+                ControlContext.E.spec = "Free"
+            Else
+                ControlContext.mc(cboInert.Text).spec = "Free"
+            End If
+            ControlContext.T.spec = "Initial"
+        Else
+            txttemp.Enabled = False
+            lbltemp.Enabled = False
+            cbotempuom.Enabled = False
+            If Chkpspec.Checked = False Or cboInert.Text = "None" Or cboInert.Text = "" Then
+                ControlContext.E.Reset("spec")
+            Else
+                ControlContext.mc(cboInert.Text).Reset("spec")
+            End If
+            ControlContext.T.Reset("spec")
+        End If
+        chkspec_enable()
+        ControlContext.EnableIncrementalUpdate()
+        Check_DOF()
+    End Sub
+
+    Private Sub chkspec_enable()
+        Dim mflg, enable_flg As Boolean
+        ' Total specs are offered only on the Fraction basis, when the inert is "None" and
+        ' pressure or temperature is checked, or when both are checked. Once one of the four is
+        ' checked only that box stays enabled. Liquid volume needs a liquid phase and vapour
+        ' volume fraction both phases, as in cboinitbasis_Click.
+        enable_flg = _cboinitbasis_1.Text <> "Holdup" And ((cboInert.Text = "None" And (Chkpspec.Checked Or Chktspec.Checked)) Or (Chkpspec.Checked And Chktspec.Checked))
+        mflg = Not (Chktmass.Checked Or chktmoles.Checked Or VolumeSpecCheck.Checked Or chkadspec.Checked)
+        Chktmass.Enabled = enable_flg And (mflg Or Chktmass.Checked)
+        chktmoles.Enabled = enable_flg And (mflg Or chktmoles.Checked)
+        VolumeSpecCheck.Enabled = enable_flg And (mflg Or VolumeSpecCheck.Checked) And cboValidPhase.Text <> "Vapor-Only"
+        chkadspec.Enabled = enable_flg And (mflg Or chkadspec.Checked) And cboValidPhase.Text <> "Vapor-Only" And cboValidPhase.Text <> "Liquid-Only"
+
+        txttmass.Enabled = Chktmass.Enabled And Chktmass.Checked
+        lbltmass.Enabled = txttmass.Enabled
+        cbotmassuom.Enabled = txttmass.Enabled
+        txttmoles.Enabled = chktmoles.Enabled And chktmoles.Checked
+        lbltmoles.Enabled = txttmoles.Enabled
+        cbotmolesuom.Enabled = txttmoles.Enabled
+        txtvoll.Enabled = VolumeSpecCheck.Enabled And VolumeSpecCheck.Checked
+        lblvoll.Enabled = txtvoll.Enabled
+        cbovolluom.Enabled = txtvoll.Enabled
+        txtad.Enabled = chkadspec.Enabled And chkadspec.Checked
+        lblad.Enabled = txtad.Enabled
+    End Sub
+
+    ''' <summary>
+    ''' The four total spec boxes: the chosen total replaces the largest component's initial
+    ''' spec (mass_spec); unchecking puts the block's specs back.
+    ''' </summary>
+    Private Sub Chktotal_Click() Handles Chktmass.CheckedChanged, chktmoles.CheckedChanged, VolumeSpecCheck.CheckedChanged, chkadspec.CheckedChanged
+        chkspec_enable()
+        If boolInitForm Then Exit Sub
+        mass_spec_reset()
+        If Chktmass.Checked Or chktmoles.Checked Or VolumeSpecCheck.Checked Or chkadspec.Checked Then
+            mass_spec()
+        Else
+            Check_DOF()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the activities of the reaction set chosen.
+    ''' </summary>
+    Private Sub CboRxn_Click() Handles CboRxn.SelectedIndexChanged
+        BuildTable2()
+    End Sub
+
+    ''' <summary>
+    ''' Initialize: the host brings the block's variables up to date, and the form shows them.
+    ''' </summary>
+    Private Sub cmdRun_Click() Handles cmdRun.Click
+        ControlContext.UpdateVariables()
+        Update_values()
+        BuildTable()
+        Check_DOF()
+    End Sub
 End Class

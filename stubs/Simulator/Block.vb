@@ -129,6 +129,12 @@ Public Class Node
         Return True
     End Function
 
+    ''' <summary>The copy-back of a by-reference argument (cc.iRxnCfg(i) passed ByRef) puts the
+    ''' same variable back: accepted, as the host does.</summary>
+    Public Overrides Function TrySetIndex(ByVal binder As SetIndexBinder, ByVal indexes() As Object, ByVal value As Object) As Boolean
+        Return value Is Owner.Lookup(Prefix.TrimEnd("."c) & "(" & String.Join(",", indexes) & ")")
+    End Function
+
     Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
         Return Owner.Below(Prefix).GetEnumerator()
     End Function
