@@ -1,0 +1,335 @@
+Imports System.Reflection
+Imports Simulator
+
+''' <summary>RCSTR3Conf opened on a three-phase reactor block, as the host opens it.</summary>
+<TestFixture>
+Public Class RCSTR3ConfTests
+    Private win As Form
+    Private blk As Object
+    Private frm As Object
+
+    <SetUp>
+    Public Sub OpenForm()
+        win = TestHost.Open("LorraBex38_0.RCSTR3Conf", "rcstr3.blk", blk)
+        frm = TestHost.Ctl(win)
+    End Sub
+
+    <TearDown>
+    Public Sub CloseForm()
+        If win IsNot Nothing Then win.Close()
+    End Sub
+
+    Private Function F(ByVal name As String) As Object
+        Return TestHost.Field(frm, name)
+    End Function
+
+    Private Sub Sel(ByVal cbo As String, ByVal text As String)
+        F(cbo).SelectedIndex = F(cbo).FindStringExact(text)
+        TestHost.Pump()
+    End Sub
+
+    ''' <summary>Types text into a grid cell and ends the edit with a key (Enter or Escape).</summary>
+    Private Sub EditCell(ByVal grid As String, ByVal row As Integer, ByVal col As Integer, ByVal text As String, ByVal key As Keys)
+        Dim g As Object = F(grid)
+        g.ActiveCell = g.Rows(row).Cells(col)
+        g.EnterEditMode()
+        Dim view As DataGridView = g.GetType().GetField("_view", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(g)
+        view.EditingControl.Text = text
+        g.GetType().GetMethod("ProcessKeyFromView", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {key})
+        TestHost.Pump()
+    End Sub
+
+    Private Function Cell(ByVal grid As String, ByVal row As Integer, ByVal col As Integer) As String
+        Return CStr(F(grid).Rows(row).Cells(col).Value)
+    End Function
+
+    Private Function Combos(ByVal c As Control) As IEnumerable(Of ComboBox)
+        ' FireConf fills its own combos when its tab is shown.
+        Return c.Controls.Cast(Of Control).Where(Function(x) Not TypeOf x Is FireConf).SelectMany(Function(x) If(TypeOf x Is ComboBox, {DirectCast(x, ComboBox)}, Combos(x)))
+    End Function
+
+    Private Function Shown(ByVal tabs As String, ByVal page As String) As Boolean
+        Return DirectCast(F(tabs), TabControl).TabPages.Cast(Of TabPage).Any(Function(p) p.Name = page)
+    End Function
+
+    ''' <summary>Brings a tab page to the front, as a user does before using its buttons.</summary>
+    Private Sub Tab(ByVal n As Integer)
+        F("SSTabrcstrconfig").SelectedTab = F("_SSTabrcstrconfig_TabPage" & n)
+        TestHost.Pump()
+    End Sub
+
+    ' 1
+    <Test>
+    Public Sub OpeningFillsTheFormFromTheBlock()
+        Assert.AreEqual("RCSTR Configure : R3", win.Text)
+        Dim empty = Combos(F("SSTabrcstrconfig")).Where(Function(c) c.Items.Count = 0 AndAlso c.Name <> "CboRxn").Select(Function(c) c.Name).ToList()
+        Assert.IsEmpty(empty)
+        Assert.AreEqual({"Main", "Vapor-Liquid-Liquid", "LMTD", "Temperature", "bar", "2.0", "1200.0", "Internals & Wall", "Vent", "Vapor"},
+                        {F("cboComponent").Text, F("cboValidPhase").Text, F("cbohtopt").Text, F("cbocoolopt").Text, F("cbopressuom").Text,
+                         F("txtpress").Text, F("txtCatDens").Text, F("QCalComboBox").Text, F("cboStream").Text, F("cboFlowType").Text})
+        Assert.AreEqual({True, True, True, True, False, False}, {F("chkLiqHead").Checked, F("chkcat").Checked, F("ChkDisengSwt").Checked,
+                         F("ChkFireCalcs").Checked, F("chkenvht").Checked, F("Chkpspec").Checked})
+        Assert.AreEqual({"Mole", "Fraction", "Total"}, {F("_cboinitbasis_0").Text, F("_cboinitbasis_1").Text, F("_cboinitbasis_2").Text})
+        Assert.AreEqual({"WATER", "0.50000"}, {Cell("UltraGrid1", 0, 0), Cell("UltraGrid1", 0, 1)})
+        Assert.AreEqual({"Rx2", "Rx3"}, DirectCast(F("List1"), ListBox).Items.Cast(Of String).ToArray())
+        Assert.AreEqual({"Rx1"}, DirectCast(F("List2"), ListBox).Items.Cast(Of String).ToArray())
+        Assert.AreEqual("Rx1", F("CboRxn").Text)
+        Assert.AreEqual({"R1", "R2", "1", "0.5"}, {Cell("UltraGrid_Reaction", 0, 1), Cell("UltraGrid_Reaction", 0, 2),
+                         Cell("UltraGrid_Reaction", 1, 1), Cell("UltraGrid_Reaction", 1, 2)})
+        Assert.AreEqual("OK", F("lblDOF").Text)
+    End Sub
+
+    ' 2
+    <Test>
+    Public Sub ComponentListAndPhasesAreStoredAndTheFieldsFollow()
+        Sel("cboComponent", "Light")
+        Assert.AreEqual("Light", blk.componentlist.value)
+        Assert.AreEqual(2, F("UltraGrid1").Rows.Count)
+        Sel("cboStream", "Drain")
+        Assert.IsTrue(F("txtFTbeta").Enabled)
+        Sel("cboValidPhase", "Liquid-Only")
+        Assert.AreEqual("Liquid-Only", blk.ValidPhases.value)
+        Assert.IsTrue(F("txtTvent").Enabled)
+        Assert.IsFalse(F("txtFTbeta").Enabled)
+        Sel("cboValidPhase", "Vapor-Only")
+        Assert.IsFalse(F("txtTvent").Enabled)
+        Assert.IsFalse(F("txtL_UA_Top").Enabled)
+        Assert.IsFalse(F("cboL_UACool_Botuom").Enabled)
+    End Sub
+
+    ' 3
+    <Test>
+    Public Sub VesselGeometryIsStored()
+        Sel("cboVesTyp", "Horizontal")
+        Assert.AreEqual({"Horizontal", "Length:"}, {blk.VsType.value, F("lbllength").Text})
+        Sel("cboHeadTyp", "Flat")
+        Assert.AreEqual("Flat", blk.HeadType.value)
+        TestHost.Type(F("txtlength"), "5")
+        Assert.AreEqual(5.0, blk.l.Value("m"))
+        Sel("cbodiamuom", "ft")
+        Assert.AreEqual("4.9212598", F("txtdiam").Text)
+        TestHost.Type(F("txtdiam"), "10")
+        Assert.AreEqual(3.048, blk.diam.Value("m"), 0.000001)
+        F("chkLiqHead").Checked = False
+        Assert.AreEqual("No", blk.LiquidHead.value)
+    End Sub
+
+    ' 4
+    <Test>
+    Public Sub AdvancedSwitchesShowOrHideTheirTabs()
+        F("ChkDisengSwt").Checked = False
+        Assert.AreEqual("No", blk.disengswt.value)
+        Assert.IsFalse(Shown("SSTabrcstrconfig", "_SSTabrcstrconfig_TabPage2"))
+        F("ChkFireCalcs").Checked = False
+        Assert.AreEqual("No", blk.fireswt.value)
+        Assert.IsFalse(Shown("SSTabrcstrconfig", "_SSTabrcstrconfig_TabPage6"))
+        F("ChkDisengSwt").Checked = True
+        F("ChkFireCalcs").Checked = True
+        Assert.AreEqual(7, F("SSTabrcstrconfig").TabPages.Count)
+        Assert.AreEqual("Disengagement", F("SSTabrcstrconfig").TabPages(2).Text)
+    End Sub
+
+    ' 5
+    <Test>
+    Public Sub CatalystSettingsAreStored()
+        Sel("cboCatalyst", "Constant")
+        Assert.AreEqual("Constant", blk.Cat_calc.value)
+        Assert.IsFalse(F("txtconstk1").Enabled)
+        TestHost.Type(F("txtdeaconst"), "0.02")
+        Assert.AreEqual(0.02, blk.Cat_deact.value)
+        Sel("cboDensUOM", "g/cm3")
+        Assert.AreEqual("1.2", F("txtCatDens").Text)
+        TestHost.Type(F("txtCatDens"), "1.5")
+        Assert.AreEqual(1500.0, blk.CatDensity.Value("kg/m3"), 0.000001)
+        TestHost.Type(F("txtBedVoidage"), "0.35")
+        Assert.AreEqual(0.35, blk.BedVoidage.value)
+        F("chkcat").Checked = False
+        Assert.AreEqual("No", blk.catswt.value)
+        Assert.IsFalse(F("Frmcatdim").Enabled)
+        F("chkIgnoreCatVol").Checked = True
+        Assert.AreEqual("Yes", blk.IgnoreCatVol.value)
+    End Sub
+
+    ' 6
+    <Test>
+    Public Sub DisengagementSwellingAndOutletFlowAreStored()
+        Sel("cbodiseng", "Bubbly")
+        Sel("cbocoup", "Sheppard")
+        Sel("cboswell", "Local")
+        TestHost.Type(F("txtC0"), "1.1")
+        Assert.AreEqual({"Bubbly", "Sheppard", "Local", 1.1}, {blk.disengagement.value, blk.coupling_calc.value, blk.alpha_calc.value, blk.C0.value})
+        Assert.IsFalse(F("txtFTvf").Enabled)
+        Sel("cboStream", "Drain")
+        Assert.AreEqual({"Drain", "Bottom", "User", "0.2"}, {blk.stream.value, F("txtFlowLoc").Text, F("cboFlowType").Text, F("txtFTvf").Text})
+        TestHost.Type(F("txtFTvf"), "0.3")
+        TestHost.Type(F("txtFTbeta"), "0.6")
+        Assert.AreEqual({0.3, 0.6}, {blk.vf("Drain").value, blk.beta("Drain").value})
+        Sel("cboFlowType", "Mixed")
+        Assert.AreEqual("Mixed", blk.FlowType("Drain").value)
+        Assert.IsFalse(F("txtFTvf").Enabled)
+    End Sub
+
+    ' 7
+    <Test>
+    Public Sub HeatingAndCoolingOptionsValuesAndUnits()
+        Sel("cbohtopt", "Duty")
+        Assert.AreEqual("Duty", blk.heatopt.value)
+        Assert.AreEqual({True, False}, {F("txtQr").Enabled, F("txtUA").Enabled})
+        TestHost.Type(F("txtQr"), "150")
+        Assert.AreEqual(150.0, blk.qr.Value("kW"), 0.000001)
+        Sel("cbohtopt", "Dynamic")
+        Assert.AreEqual({"140.0", "True"}, {F("txtTmed").Text, F("txtMassMed").Enabled.ToString})
+        Sel("cbocoolopt", "LMTD")
+        Assert.AreEqual({"LMTD", "True"}, {blk.coolopt.value, F("FmCoolTextBox").Enabled.ToString})
+        For Each u In {"cboQruom qr txtQr MW", "cboflmuom fl_med txtflm kg/s", "cboTmeduom Tmed_out txtTmed K", "cbolamdauom lambdaheat txtlamda J/kg",
+                       "cboUAuom UA txtUA W/K", "cboheatcpuom heatcp txtheatcp J/kg/K", "cboTmedinuom Tmed_in txtTmedin F", "cboL_UA_Topuom L_UA_Top txtL_UA_Top ft",
+                       "cboL_UA_Botuom L_UA_Bot txtL_UA_Bot cm", "cboMassMedUOM Mass_med txtMassMed lb", "cboTventuom tvent txtTvent K",
+                       "cbotcooluom Tcool txtTcool K", "cbouacooluom UAcool txtuacool W/K", "FmCoolUomComboBox fmcool FmCoolTextBox kg/s",
+                       "CpCoolUomComboBox cpcool CpCoolTextBox J/kg/K", "cbotcool_inuom Tcool_in txttcool_in K", "QCoolrUomComboBox Qcoolr QCoolrTextBox W",
+                       "cboL_UACool_Topuom L_UACool_Top txtL_UACool_Top ft", "cboL_UACool_Botuom L_UACool_Bot txtL_UACool_Bot ft"}
+            Dim w = u.Split(" "c)
+            Sel(w(0), w(3))
+            Assert.AreEqual(w(3), blk.Resolve(w(1)).Units, w(0))
+            Assert.AreEqual(DynamicsShared.VBUtils_class.FormatAsString(blk.Resolve(w(1)).Value(w(3)), "#0.0######"), F(w(2)).Text, w(0))
+        Next
+    End Sub
+
+    ' 8
+    <Test>
+    Public Sub EquipmentHeatTransferAndInternals()
+        Sel("QCalComboBox", "Internals Only")
+        Assert.AreEqual("Internals Only", blk.qcal.value)
+        Assert.AreEqual({False, False}, {F("WetCheckBox").Enabled, F("txtuwall").Enabled})
+        Sel("cboEqpOpt", "NoHeatTransfer")
+        Assert.AreEqual("NoHeatTransfer", blk.EqHeatOpt.value)
+        Assert.IsFalse(F("MWallTextBox").Enabled)
+        Assert.IsFalse(Shown("tabHeating", "_tabHeating_TabPage3"))
+        F("chkenvht").Checked = True
+        Assert.AreEqual({"Yes", "True"}, {blk.EnvHtTrans.value, F("txtuamb").Enabled.ToString})
+        Sel("cboEqpOpt", "HeatTransferVarTemp")
+        Sel("QCalComboBox", "Internals & Wall")
+        Assert.IsTrue(Shown("tabHeating", "_tabHeating_TabPage3"))
+        F("WetCheckBox").Checked = True
+        Assert.AreEqual({"Yes", "True", "False"}, {blk.WallWetHtc.value, F("txtuvwall").Enabled.ToString, F("txtuwall").Enabled.ToString})
+        TestHost.Type(F("MWallTextBox"), "2500")
+        TestHost.Type(F("txtuint"), "600")
+        Sel("cbouintuom", "kW/m2/K")
+        Assert.AreEqual({2500.0, 600.0, "0.6"}, {blk.M_Vessel.Value("kg"), blk.U_int.Value("W/m2/K"), F("txtuint").Text})
+        For Each u In {"cbouambuom Uenv txtuamb kW/m2/K", "cbouwalluom u_wall txtuwall kW/m2/K", "cboulwalluom ul_wall txtulwall kW/m2/K", "cbouvwalluom uv_wall txtuvwall kW/m2/K"}
+            Dim w = u.Split(" "c)
+            Sel(w(0), w(3))
+            Assert.AreEqual(DynamicsShared.VBUtils_class.FormatAsString(blk.Resolve(w(1)).Value(w(3)), "#0.0######"), F(w(2)).Text, w(0))
+        Next
+    End Sub
+
+    ' 9
+    <Test>
+    Public Sub InitialConditionSpecsSetTheBlockSpecs()
+        Assert.IsFalse(F("Chktmass").Enabled)
+        F("Chkpspec").Checked = True
+        Assert.AreEqual({"Initial", "Free", "True", "True"}, {blk.p.spec, blk.E.spec, F("txtpress").Enabled.ToString, F("Chktmass").Enabled.ToString})
+        F("Chktspec").Checked = True
+        Assert.AreEqual({"Initial", "Free", "Free", "False"}, {blk.T.spec, blk.p.spec, blk.E.spec, F("Chkpspec").Checked.ToString})
+        Sel("cboInert", "TOLUENE")
+        Assert.AreEqual("TOLUENE", blk.inert.value)
+        F("Chkpspec").Checked = True
+        Assert.AreEqual({"Initial", "Initial", "Free"}, {blk.p.spec, blk.T.spec, blk.mc("TOLUENE").spec})
+        F("Chktmass").Checked = True
+        Assert.AreEqual({"Initial", "Free", "Initial", "Free"}, {blk.Mm.spec, blk.z("WATER").spec, blk.z("METHANOL").spec, blk.z("TOLUENE").spec})
+        TestHost.Type(F("txttmass"), "900")
+        Assert.AreEqual(900.0, blk.Mm.Value("kg"))
+        Assert.AreEqual("OK", F("lblDOF").Text)
+        blk.l.spec = "Free"
+        F("Chktmass").Checked = False
+        Assert.AreEqual({"Free", "Underspecified"}, {blk.Mm.spec, F("lblDOF").Text})
+    End Sub
+
+    ' 10
+    <Test>
+    Public Sub CompositionGridShowsStoresAndNormalises()
+        Tab(4)
+        Sel("_cboinitbasis_1", "Holdup")
+        Assert.AreEqual({"kmol", "15.000"}, {F("cbocompuom").Text, Cell("UltraGrid1", 0, 1)})
+        Sel("_cboinitbasis_0", "Mass")
+        Sel("cbocompuom", "tonne")
+        Assert.AreEqual("0.270", Cell("UltraGrid1", 0, 1))
+        EditCell("UltraGrid1", 1, 1, "0.5", Keys.Enter)
+        Assert.AreEqual(500.0, blk.mmc("METHANOL").Value("kg"), 0.000001)
+        EditCell("UltraGrid1", 1, 1, "0.9", Keys.Escape)
+        Assert.AreEqual({500.0, "0.500"}, {blk.mmc("METHANOL").Value("kg"), Cell("UltraGrid1", 1, 1)})
+        Sel("_cboinitbasis_1", "Fraction")
+        Sel("_cboinitbasis_0", "Mole")
+        EditCell("UltraGrid1", 0, 1, "0.9", Keys.Enter)
+        Assert.AreEqual(0.9, blk.z("WATER").value)
+        F("cmdNormalize").PerformClick()
+        Assert.AreEqual(0.9 / 1.4, blk.z("WATER").value, 0.000001)
+        Assert.AreEqual("0.64286", Cell("UltraGrid1", 0, 1))
+    End Sub
+
+    ' 11
+    <Test>
+    Public Sub ReactionSetsSwitchesAndDialogs()
+        Tab(5)
+        F("chkRcstrswt").Checked = True
+        Assert.AreEqual("Yes", blk.disablereacs.value)
+        TestHost.Type(F("txtusrids"), "0")
+        Assert.AreEqual({0, False}, {CInt(blk.nurid.value), F("cmdEditUReactions").Enabled})
+        TestHost.Type(F("txtusrids"), "3")
+        Dim seen = TestHost.CloseModals(Sub() F("cmdEditUReactions").PerformClick())
+        StringAssert.Contains("Kinetics_User : R3", seen(0))
+        F("List1").SelectedIndex = 0
+        F("cmdSel").PerformClick()
+        Assert.AreEqual({2, "Reactions.Rx2"}, {CInt(blk.NRxnCfg.value), blk.iRxnCfg(2).value})
+        F("List2").SelectedIndex = 0
+        F("cmdUnsel").PerformClick()
+        Assert.AreEqual({1, "Reactions.Rx2"}, {CInt(blk.NRxnCfg.value), blk.iRxnCfg(1).value})
+        TestHost.CloseModals(Sub() F("cmdNewRxn").PerformClick(), "Rx9")
+        Assert.AreEqual("ARTRxnCfg", blk.Parent.resolve("Reactions.Rx9").TypeName)
+        Assert.Contains("Rx9", F("List1").Items)
+        Assert.AreEqual("Reactions.Rx9.Configure", blk.Application.activedocument.LastFormView)
+        F("cmdEditRxn").PerformClick()
+        Assert.AreEqual("Reactions.Rx2.Configure", blk.Application.activedocument.LastFormView)
+    End Sub
+
+    ' 12
+    <Test>
+    Public Sub ActivityGridShowsTheChosenSetAndStoresEdits()
+        Tab(5)
+        EditCell("UltraGrid_Reaction", 1, 2, "0.7", Keys.Enter)
+        Assert.AreEqual(0.7, blk.IRxnCfgModel(1).RxnAct("R2").value)
+        F("List1").SelectedIndex = 0
+        F("cmdSel").PerformClick()
+        Sel("CboRxn", "Rx2")
+        Assert.AreEqual({"R3", "0.8"}, {Cell("UltraGrid_Reaction", 0, 1), Cell("UltraGrid_Reaction", 1, 1)})
+        EditCell("UltraGrid_Reaction", 1, 1, "0.25", Keys.Enter)
+        Assert.AreEqual(0.25, blk.IRxnCfgModel(2).RxnAct("R3").value)
+    End Sub
+
+    ' 13
+    <Test>
+    Public Sub FireTabHoldsFireConfOnTheSameBlock()
+        Tab(6)
+        Dim fire As Object = F("FireConf1")
+        Assert.AreEqual({"API-521", "5.0"}, {TestHost.Field(fire, "cboFireStd").Text, TestHost.Field(fire, "TxtDesignP").Text})
+        TestHost.Field(fire, "ChkDrainCredit").CheckState = CheckState.Unchecked
+        Assert.AreEqual("No", blk.DrainCredit.value)
+    End Sub
+
+    ' 14
+    <Test>
+    Public Sub HelpInitializeAndClose()
+        Tab(5)
+        F("cmdHelp").PerformClick()
+        Assert.AreEqual(2061, frm.LastHelpID)
+        Dim file As String = blk.GetType().GetField("file", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(blk)
+        IO.File.WriteAllLines(file, IO.File.ReadAllLines(file).Select(Function(l) If(l.StartsWith("p ="), "p = 3 bar", l)))
+        IO.File.SetLastWriteTimeUtc(file, Date.UtcNow.AddSeconds(5))
+        F("cmdRun").PerformClick()
+        Assert.AreEqual("3.0", F("txtpress").Text)
+        Dim user As Object = F("Form_User")
+        win.Close()
+        win = Nothing
+        Assert.IsNull(DynamicsShared.Utils.compset)
+        Assert.IsNull(user.ControlContext)
+    End Sub
+End Class
