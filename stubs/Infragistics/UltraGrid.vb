@@ -31,6 +31,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _selfExit As Boolean            ' ExitEditMode is ending the edit itself
         Private _inBeforeExit As Boolean
         Private _rebinding As Boolean
+        Private _wantedActive As UltraGridCell  ' set before the view was created (it resets it)
 
         Public Event InitializeLayout(sender As Object, e As InitializeLayoutEventArgs)
         Public Event DoubleClickCell(sender As Object, e As DoubleClickCellEventArgs)
@@ -60,6 +61,7 @@ Namespace Infragistics.Win.UltraWinGrid
             AddHandler _view.CellDoubleClick, AddressOf View_CellDoubleClick
             AddHandler _view.CellFormatting, AddressOf View_CellFormatting
             AddHandler _view.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler _view.HandleCreated, AddressOf View_HandleCreated
             Controls.Add(_view)
         End Sub
 
@@ -72,7 +74,8 @@ Namespace Infragistics.Win.UltraWinGrid
 #Region "Binding and object model"
 
         ''' <summary>An UltraDataSource (or Nothing). Setting it rebuilds columns and rows from the
-        ''' source and raises InitializeLayout.</summary>
+        ''' source (later changes to the source show after it is set again) and raises
+        ''' InitializeLayout (not for Nothing).</summary>
         Public Property DataSource As Object
             Get
                 Return _dataSource
@@ -107,6 +110,7 @@ Namespace Infragistics.Win.UltraWinGrid
                     _view.EndEdit()
                     _editCell = Nothing
                 End If
+                _wantedActive = Nothing
                 _view.Rows.Clear()
                 _view.Columns.Clear()
                 _rows.Clear()
@@ -134,7 +138,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _rebinding = False
             End Try
-            RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(_layout))
+            If _data IsNot Nothing Then RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(_layout))
         End Sub
 
         Friend Function GetCellValue(cell As UltraGridCell) As Object
@@ -237,8 +241,23 @@ Namespace Infragistics.Win.UltraWinGrid
                 Else
                     _view.CurrentCell = _view.Rows(value.Row.Index).Cells(value.Column.Index)
                 End If
+                _wantedActive = If(_view.IsHandleCreated, Nothing, value)
             End Set
         End Property
+
+        ' The DataGridView makes its first cell current when it is first created: put back the
+        ' active cell set before that.
+        Private Sub View_HandleCreated(sender As Object, e As EventArgs)
+            If _wantedActive Is Nothing Then Return
+            _view.BeginInvoke(New MethodInvoker(
+                Sub()
+                    Dim c = _wantedActive
+                    _wantedActive = Nothing
+                    If c IsNot Nothing AndAlso _rows.Count > c.Row.Index AndAlso _rows(c.Row.Index) Is c.Row AndAlso _editCell Is Nothing Then
+                        _view.CurrentCell = _view.Rows(c.Row.Index).Cells(c.Column.Index)
+                    End If
+                End Sub))
+        End Sub
 
         Public ReadOnly Property IsInEditMode As Boolean
             Get
@@ -274,6 +293,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 If be.Cancel OrElse _editCell Is Nothing Then Return False
                 text = GetCellText(_editCell)
             End If
+            Dim hadFocus = _view.ContainsFocus
             _selfExit = True
             Try
                 If cancel Then _view.CancelEdit()
@@ -281,6 +301,8 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _selfExit = False
             End Try
+            ' Closing the editor may drop the focus (Mono does on cancel): keep keys coming here.
+            If hadFocus AndAlso Not _view.ContainsFocus AndAlso _view.CanFocus Then _view.Focus()
             FinishEdit(Not cancel, text)
             Return True
         End Function
@@ -363,10 +385,17 @@ Namespace Infragistics.Win.UltraWinGrid
 
         ' Every key pressed in the grid, editing or not, first goes to the grid's KeyDown handlers;
         ' a key they mark Handled goes no further.
+        ' Escape while editing, if no handler took it, cancels the edit here (the DataGridView's own
+        ' Escape does not end every edit the same way on every runtime).
         Friend Function ProcessKeyFromView(keyData As Keys) As Boolean
             Dim e As New KeyEventArgs(keyData)
             OnKeyDown(e)
-            Return e.Handled OrElse e.SuppressKeyPress
+            If e.Handled OrElse e.SuppressKeyPress Then Return True
+            If keyData = Keys.Escape AndAlso _editCell IsNot Nothing Then
+                ExitEditMode(True)
+                Return True
+            End If
+            Return False
         End Function
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
