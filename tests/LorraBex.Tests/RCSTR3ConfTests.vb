@@ -69,8 +69,8 @@ Public Class RCSTR3ConfTests
                          F("txtpress").Text, F("txtCatDens").Text, F("QCalComboBox").Text, F("cboStream").Text, F("cboFlowType").Text})
         Assert.AreEqual({True, True, True, True, False, False}, {F("chkLiqHead").Checked, F("chkcat").Checked, F("ChkDisengSwt").Checked,
                          F("ChkFireCalcs").Checked, F("chkenvht").Checked, F("Chkpspec").Checked})
-        Assert.AreEqual({"Mole", "Fraction", "Total"}, {F("_cboinitbasis_0").Text, F("_cboinitbasis_1").Text, F("_cboinitbasis_2").Text})
-        Assert.AreEqual({"WATER", "0.50000"}, {Cell("UltraGrid1", 0, 0), Cell("UltraGrid1", 0, 1)})
+        Assert.AreEqual({"Mole", "Holdup", "Total"}, {F("_cboinitbasis_0").Text, F("_cboinitbasis_1").Text, F("_cboinitbasis_2").Text})
+        Assert.AreEqual({"WATER", "15.000"}, {Cell("UltraGrid1", 0, 0), Cell("UltraGrid1", 0, 1)})
         Assert.AreEqual({"Rx2", "Rx3"}, DirectCast(F("List1"), ListBox).Items.Cast(Of String).ToArray())
         Assert.AreEqual({"Rx1"}, DirectCast(F("List2"), ListBox).Items.Cast(Of String).ToArray())
         Assert.AreEqual("Rx1", F("CboRxn").Text)
@@ -225,6 +225,8 @@ Public Class RCSTR3ConfTests
     ' 9
     <Test>
     Public Sub InitialConditionSpecsSetTheBlockSpecs()
+        Tab(4)
+        Sel("_cboinitbasis_1", "Fraction")
         Assert.IsFalse(F("Chktmass").Enabled)
         F("Chkpspec").Checked = True
         Assert.AreEqual({"Initial", "Free", "True", "True"}, {blk.p.spec, blk.E.spec, F("txtpress").Enabled.ToString, F("Chktmass").Enabled.ToString})
@@ -248,7 +250,6 @@ Public Class RCSTR3ConfTests
     <Test>
     Public Sub CompositionGridShowsStoresAndNormalises()
         Tab(4)
-        Sel("_cboinitbasis_1", "Holdup")
         Assert.AreEqual({"kmol", "15.000"}, {F("cbocompuom").Text, Cell("UltraGrid1", 0, 1)})
         Sel("_cboinitbasis_0", "Mass")
         Sel("cbocompuom", "tonne")
@@ -331,5 +332,55 @@ Public Class RCSTR3ConfTests
         win = Nothing
         Assert.IsNull(DynamicsShared.Utils.compset)
         Assert.IsNull(user.ControlContext)
+    End Sub
+
+    ' Faults in the rules the jobs rest on.
+    <Test>
+    Public Sub HoldupBasisDropsTheTotalSpecsAndPhaseBasisDropsHoldup()
+        Tab(4)
+        Sel("_cboinitbasis_1", "Fraction")
+        F("Chkpspec").Checked = True
+        F("chktmoles").Checked = True
+        Assert.AreEqual("Initial", blk.m.spec)
+        F("chktmoles").Checked = False
+        Sel("_cboinitbasis_1", "Holdup")
+        Assert.AreEqual({False, False, False}, {F("chktmoles").Enabled, F("VolumeSpecCheck").Enabled, F("cmdNormalize").Enabled})
+        Assert.AreEqual({"Initial", "Free"}, {blk.mc("TOLUENE").spec, blk.z("TOLUENE").spec})
+        Sel("_cboinitbasis_1", "Fraction")
+        Sel("_cboinitbasis_2", "Liquid1")
+        Assert.AreEqual({"Fraction"}, DirectCast(F("_cboinitbasis_1"), ComboBox).Items.Cast(Of String).ToArray())
+        Assert.AreEqual({"Initial", "Free"}, {blk.X1("METHANOL").spec, blk.X1("WATER").spec})
+    End Sub
+
+    <Test>
+    Public Sub FixedPressureStaysCheckedAndTemperatureFreesEnergy()
+        blk.p.spec = "Fixed"
+        F("Chkpspec").Checked = True
+        F("Chkpspec").Checked = False
+        Assert.AreEqual({True, "Fixed value:", "Fixed"}, {F("Chkpspec").Checked, F("lblpress").Text, blk.p.spec})
+        F("Chktspec").Checked = True
+        Assert.AreEqual({True, "Initial", "Free"}, {F("Chkpspec").Checked, blk.T.spec, blk.E.spec})
+        Assert.AreEqual("Overspecified", F("lblDOF").Text)
+    End Sub
+
+    <Test>
+    Public Sub NewReactionSetRefusesBadAndTakenNames()
+        Tab(5)
+        Assert.AreEqual(1, TestHost.CloseModals(Sub() F("cmdNewRxn").PerformClick(), "9Rx").Count) ' the InputBox only
+        Assert.IsNull(blk.Parent.resolve("Reactions.9Rx"))
+        Assert.AreEqual("", blk.Application.activedocument.LastFormView)
+        Dim seen = TestHost.CloseModals(Sub() F("cmdNewRxn").PerformClick(), "rx1")
+        Assert.AreEqual(2, seen.Count) ' the InputBox, then the message
+        StringAssert.StartsWith("Reactions", seen.Last())
+        Assert.AreEqual(3, blk.Parent.StructureContainers(0).structures.Count)
+    End Sub
+
+    <Test>
+    Public Sub EscapeKeepsTheStoredActivityAndSphericalIsStoredHorizontal()
+        Tab(5)
+        EditCell("UltraGrid_Reaction", 1, 1, "9", Keys.Escape)
+        Assert.AreEqual({1.0, "1"}, {blk.IRxnCfgModel(1).RxnAct("R1").value, Cell("UltraGrid_Reaction", 1, 1)})
+        Sel("cboVesTyp", "Spherical")
+        Assert.AreEqual({"Horizontal", "0", "False", "Height:"}, {blk.VsType.value, F("txtlength").Text.Trim, F("txtlength").Enabled.ToString, F("lbllength").Text})
     End Sub
 End Class
