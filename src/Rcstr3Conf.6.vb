@@ -540,6 +540,7 @@ ErrHandler:
     ''' the valid phases allow a second liquid; other flow types take neither.
     ''' </summary>
     Private Sub cboFlowType_Click() Handles cboFlowType.SelectedValueChanged
+        If String.IsNullOrEmpty(cboFlowType.Text) Then Exit Sub
         outphasevar.value = cboFlowType.Text
         If cboFlowType.Text.Substring(0, 4) = "User" Then
             lblFTvf.Enabled = True

@@ -48,6 +48,17 @@ Public Class RCSTR3ConfTests
         Return c.Controls.Cast(Of Control).Where(Function(x) Not TypeOf x Is FireConf).SelectMany(Function(x) If(TypeOf x Is ComboBox, {DirectCast(x, ComboBox)}, Combos(x)))
     End Function
 
+    ''' <summary>Each "combo variable textbox unit": choosing the unit sets the variable's units and
+    ''' shows its value in them.</summary>
+    Private Sub Redisplays(ByVal ParamArray specs() As String)
+        For Each u In specs
+            Dim w = u.Split(" "c)
+            Sel(w(0), w(3))
+            Assert.AreEqual(w(3), blk.Resolve(w(1)).Units, w(0))
+            Assert.AreEqual(DynamicsShared.VBUtils_class.FormatAsString(blk.Resolve(w(1)).Value(w(3)), "#0.0######"), F(w(2)).Text, w(0))
+        Next
+    End Sub
+
     Private Function Shown(ByVal tabs As String, ByVal page As String) As Boolean
         Return DirectCast(F(tabs), TabControl).TabPages.Cast(Of TabPage).Any(Function(p) p.Name = page)
     End Function
@@ -181,17 +192,12 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual({"140.0", "True"}, {F("txtTmed").Text, F("txtMassMed").Enabled.ToString})
         Sel("cbocoolopt", "LMTD")
         Assert.AreEqual({"LMTD", "True"}, {blk.coolopt.value, F("FmCoolTextBox").Enabled.ToString})
-        For Each u In {"cboQruom qr txtQr MW", "cboflmuom fl_med txtflm kg/s", "cboTmeduom Tmed_out txtTmed K", "cbolamdauom lambdaheat txtlamda J/kg",
-                       "cboUAuom UA txtUA W/K", "cboheatcpuom heatcp txtheatcp J/kg/K", "cboTmedinuom Tmed_in txtTmedin F", "cboL_UA_Topuom L_UA_Top txtL_UA_Top ft",
-                       "cboL_UA_Botuom L_UA_Bot txtL_UA_Bot cm", "cboMassMedUOM Mass_med txtMassMed lb", "cboTventuom tvent txtTvent K",
-                       "cbotcooluom Tcool txtTcool K", "cbouacooluom UAcool txtuacool W/K", "FmCoolUomComboBox fmcool FmCoolTextBox kg/s",
-                       "CpCoolUomComboBox cpcool CpCoolTextBox J/kg/K", "cbotcool_inuom Tcool_in txttcool_in K", "QCoolrUomComboBox Qcoolr QCoolrTextBox W",
-                       "cboL_UACool_Topuom L_UACool_Top txtL_UACool_Top ft", "cboL_UACool_Botuom L_UACool_Bot txtL_UACool_Bot ft"}
-            Dim w = u.Split(" "c)
-            Sel(w(0), w(3))
-            Assert.AreEqual(w(3), blk.Resolve(w(1)).Units, w(0))
-            Assert.AreEqual(DynamicsShared.VBUtils_class.FormatAsString(blk.Resolve(w(1)).Value(w(3)), "#0.0######"), F(w(2)).Text, w(0))
-        Next
+        Redisplays("cboQruom qr txtQr MW", "cboflmuom fl_med txtflm kg/s", "cboTmeduom Tmed_out txtTmed K", "cbolamdauom lambdaheat txtlamda J/kg",
+                   "cboUAuom UA txtUA W/K", "cboheatcpuom heatcp txtheatcp J/kg/K", "cboTmedinuom Tmed_in txtTmedin F", "cboL_UA_Topuom L_UA_Top txtL_UA_Top ft",
+                   "cboL_UA_Botuom L_UA_Bot txtL_UA_Bot cm", "cboMassMedUOM Mass_med txtMassMed lb", "cboTventuom tvent txtTvent K",
+                   "cbotcooluom Tcool txtTcool K", "cbouacooluom UAcool txtuacool W/K", "FmCoolUomComboBox fmcool FmCoolTextBox kg/s",
+                   "CpCoolUomComboBox cpcool CpCoolTextBox J/kg/K", "cbotcool_inuom Tcool_in txttcool_in K", "QCoolrUomComboBox Qcoolr QCoolrTextBox W",
+                   "cboL_UACool_Topuom L_UACool_Top txtL_UACool_Top ft", "cboL_UACool_Botuom L_UACool_Bot txtL_UACool_Bot ft")
     End Sub
 
     ' 8
@@ -215,11 +221,7 @@ Public Class RCSTR3ConfTests
         TestHost.Type(F("txtuint"), "600")
         Sel("cbouintuom", "kW/m2/K")
         Assert.AreEqual({2500.0, 600.0, "0.6"}, {blk.M_Vessel.Value("kg"), blk.U_int.Value("W/m2/K"), F("txtuint").Text})
-        For Each u In {"cbouambuom Uenv txtuamb kW/m2/K", "cbouwalluom u_wall txtuwall kW/m2/K", "cboulwalluom ul_wall txtulwall kW/m2/K", "cbouvwalluom uv_wall txtuvwall kW/m2/K"}
-            Dim w = u.Split(" "c)
-            Sel(w(0), w(3))
-            Assert.AreEqual(DynamicsShared.VBUtils_class.FormatAsString(blk.Resolve(w(1)).Value(w(3)), "#0.0######"), F(w(2)).Text, w(0))
-        Next
+        Redisplays("cbouambuom Uenv txtuamb kW/m2/K", "cbouwalluom u_wall txtuwall kW/m2/K", "cboulwalluom ul_wall txtulwall kW/m2/K", "cbouvwalluom uv_wall txtuvwall kW/m2/K")
     End Sub
 
     ' 9
@@ -240,6 +242,7 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual({"Initial", "Free", "Initial", "Free"}, {blk.Mm.spec, blk.z("WATER").spec, blk.z("METHANOL").spec, blk.z("TOLUENE").spec})
         TestHost.Type(F("txttmass"), "900")
         Assert.AreEqual(900.0, blk.Mm.Value("kg"))
+        Redisplays("cbotmassuom Mm txttmass lb", "cbotempuom T txttemp K", "cbotmolesuom m txttmoles mol", "cbovolluom Vl txtvoll L")
         Assert.AreEqual("OK", F("lblDOF").Text)
         blk.l.spec = "Free"
         F("Chktmass").Checked = False
