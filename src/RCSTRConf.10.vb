@@ -174,4 +174,76 @@ Partial Public Class RCSTRConf
     Private Sub _cboinitbasis_1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles _cboinitbasis_1.SelectedIndexChanged
         cboinitbasis_Click(1)
     End Sub
+
+    ''' <summary>
+    ''' The composition grid's unit: every component variable of the basis is put in it, so an
+    ''' edited cell is stored in the unit shown.
+    ''' </summary>
+    Private Sub cbocompuom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbocompuom.SelectedIndexChanged
+        If cbocompuom.SelectedIndex < 0 Then Exit Sub
+        For Each comp In Utils.compset
+            GetIniVar(CStr(comp)).Units = cbocompuom.Text
+        Next
+        build_flexgridini()
+    End Sub
+
+    Private Sub cboQruom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboQruom.SelectedIndexChanged
+        txtQr.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.qr.Value(cboQruom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cboTmeduom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTmeduom.SelectedIndexChanged
+        txtTmed.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.T_med.Value(cboTmeduom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cboTmedinuom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboTmedinuom.SelectedIndexChanged
+        txtTmedin.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.Tmed_in.Value(cboTmedinuom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cboUAuom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboUAuom.SelectedIndexChanged
+        txtUA.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.UA.Value(cboUAuom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cbotcooluom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbotcooluom.SelectedIndexChanged
+        txtTcool.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.Tcool.Value(cbotcooluom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cbouacooluom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbouacooluom.SelectedIndexChanged
+        txtuacool.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.UAcool.Value(cbouacooluom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cbouambuom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbouambuom.SelectedIndexChanged
+        txtuamb.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.Uenv.Value(cbouambuom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cbouintuom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbouintuom.SelectedIndexChanged
+        txtuint.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.U_int.Value(cbouintuom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cbouwalluom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbouwalluom.SelectedIndexChanged
+        txtuwall.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.u_wall.Value(cbouwalluom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cbouvwalluom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbouvwalluom.SelectedIndexChanged
+        txtuvwall.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.uv_wall.Value(cbouvwalluom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cboulwalluom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboulwalluom.SelectedIndexChanged
+        txtulwall.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.ul_wall.Value(cboulwalluom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cbotempuom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbotempuom.SelectedIndexChanged
+        txttemp.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.T.Value(cbotempuom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cbotmassuom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbotmassuom.SelectedIndexChanged
+        txttmass.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.Mm.Value(cbotmassuom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cbotmolesuom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbotmolesuom.SelectedIndexChanged
+        txttmoles.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.m.Value(cbotmolesuom.Text), Utils.numform)
+    End Sub
+
+    Private Sub cbovolluom_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbovolluom.SelectedIndexChanged
+        txtvoll.Text = DynamicsShared.VBUtils_class.FormatAsString(ControlContext.Vl.Value(cbovolluom.Text), Utils.numform)
+    End Sub
 End Class

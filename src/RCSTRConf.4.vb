@@ -452,4 +452,147 @@ ErrHandler:
 			mass_spec_reset()
 		End If
 	End Sub
+	
+	''' <summary>
+	''' The vapour fraction is given only for a user-specified flow type; beta also needs a valid
+	''' phase set with two liquids, as cboValidPhase_Click marks it in the Tag.
+	''' </summary>
+	Private Sub cboFlowType_Click() Handles cboFlowType.SelectedIndexChanged
+		outphasevar.Value = cboFlowType.Text
+		If cboFlowType.Text.StartsWith("User") Then
+			lblFTvf.Enabled = True
+			txtFTvf.Enabled = True
+			If cboValidPhase.Tag = "EnableBeta" Then
+				txtFTbeta.Enabled = True
+				lblFTbeta.Enabled = True
+			Else
+				txtFTbeta.Enabled = False
+				lblFTbeta.Enabled = False
+			End If
+		Else
+			lblFTvf.Enabled = False
+			txtFTvf.Enabled = False
+			txtFTbeta.Enabled = False
+			lblFTbeta.Enabled = False
+		End If
+	End Sub
+	
+	' The outlet stream chooses the port whose location, flow type, vapour fraction and beta are
+	' shown.
+	Private Sub cboStream_Click() Handles cboStream.SelectedIndexChanged
+		ControlContext.OutStream.Value = cboStream.Text
+		outphase = ControlContext.FlowLoc(cboStream.Text).Value
+		outphasevar = ControlContext.FlowType(cboStream.Text)
+		outphasevf = ControlContext.FlowVF(cboStream.Text)
+		outphasebeta = ControlContext.FlowBeta(cboStream.Text)
+		txtFlowLoc.Text = outphase
+		Utils.InitCbo(cboFlowType, outphasevar)
+		txtFTvf.Text = outphasevf.Value
+		txtFTbeta.Text = outphasebeta.Value
+		cboFlowType_Click()
+	End Sub
+	
+	Private Sub cboHeadTyp_Click() Handles cboHeadTyp.SelectedIndexChanged
+		ControlContext.HeadType.Value = cboHeadTyp.Text
+	End Sub
+	
+	' Each heating option enables the fields it uses and disables the others.
+	Private Sub cbohtopt_Click() Handles cbohtopt.SelectedIndexChanged
+		Dim duty, tmed, ua, flow, latent As Boolean
+		ControlContext.heatopt.Value = cbohtopt.Text
+		Select Case cbohtopt.Text
+			Case "Specified Duty"
+				duty = True
+			Case "Constant Temperature"
+				tmed = True
+				ua = True
+			Case "LMTD"
+				ua = True
+				flow = True
+			Case "Condensing"
+				tmed = True
+				ua = True
+				latent = True
+		End Select
+		lblQr.Enabled = duty
+		txtQr.Enabled = duty
+		cboQruom.Enabled = duty
+		lblTmed.Enabled = tmed
+		txtTmed.Enabled = tmed
+		cboTmeduom.Enabled = tmed
+		lblUA.Enabled = ua
+		txtUA.Enabled = ua
+		cboUAuom.Enabled = ua
+		lblflm.Enabled = flow
+		txtflm.Enabled = flow
+		cboflmuom.Enabled = flow
+		lblheatcp.Enabled = flow
+		txtheatcp.Enabled = flow
+		cboheatcpuom.Enabled = flow
+		lblTmedin.Enabled = flow
+		txtTmedin.Enabled = flow
+		cboTmedinuom.Enabled = flow
+		lbllamda.Enabled = latent
+		txtlamda.Enabled = latent
+		cbolamdauom.Enabled = latent
+	End Sub
+	
+	' Each cooling option enables the fields it uses and disables the others.
+	Private Sub cbocoolopt_Click() Handles cbocoolopt.SelectedIndexChanged
+		Dim duty, tcool, ua, flow As Boolean
+		ControlContext.coolopt.Value = cbocoolopt.Text
+		Select Case cbocoolopt.Text
+			Case "Specified Duty"
+				duty = True
+			Case "Constant Temperature"
+				tcool = True
+				ua = True
+			Case "LMTD"
+				ua = True
+				flow = True
+		End Select
+		lblQcoolr.Enabled = duty
+		txtQcoolr.Enabled = duty
+		cboQcoolruom.Enabled = duty
+		lbltcool.Enabled = tcool
+		txtTcool.Enabled = tcool
+		cbotcooluom.Enabled = tcool
+		lbluacool.Enabled = ua
+		txtuacool.Enabled = ua
+		cbouacooluom.Enabled = ua
+		lblfmcool.Enabled = flow
+		txtfmcool.Enabled = flow
+		cbofmcooluom.Enabled = flow
+		lblcpcool.Enabled = flow
+		txtcpcool.Enabled = flow
+		cbocpcooluom.Enabled = flow
+		lbltcool_in.Enabled = flow
+		txttcool_in.Enabled = flow
+		cbotcool_inuom.Enabled = flow
+	End Sub
+	
+	' The internal heat-transfer choice decides the wall fields, as cboEqpOpt_Click and
+	' chkenvht_Click read it.
+	Private Sub cboqcal_Click() Handles cboqcal.SelectedIndexChanged
+		ControlContext.IntHtOpt.Value = cboqcal.Text
+		cboEqpOpt_Click()
+		chkenvht_Click()
+	End Sub
+	
+	Private Sub cmdHelp_Click() Handles cmdHelp.Click
+		OpenHelp()
+	End Sub
+	
+	' Set-up applies the specs the boxes call for and shows the degrees of freedom left.
+	Private Sub cmdRun_Click() Handles cmdRun.Click
+		mass_spec_reset()
+		mass_spec()
+		If ControlContext.Application.Simulation.degrees > 0 Then
+			lblrunstat.Text = "Underspecified"
+		ElseIf ControlContext.Application.Simulation.degrees < 0 Then
+			lblrunstat.Text = "Overspecified"
+		Else
+			lblrunstat.Text = "OK"
+		End If
+	End Sub
 End Class

@@ -4,7 +4,94 @@ Partial Public Class RCSTRConf
     Inherits DynamicsShared.UserControlBase
 
 #Region "RC Form_load"
+    ''' <summary>
+    ''' Loads every control from ControlContext: the component set and the outlet port first, then
+    ''' the unit combos, the option combos and the check boxes, and last Update_values. The combo
+    ''' handlers run as each combo is filled, so the order follows what each one reads.
+    ''' </summary>
+    Private Sub init_form()
+        If ControlContext Is Nothing Then Exit Sub
 
+        Utils.compset = ControlContext.componentlist.components
+        ' The outlet port of the stream chosen in the block.
+        outphase = ControlContext.FlowLoc(ControlContext.OutStream.Value).Value
+        outphasevar = ControlContext.FlowType(ControlContext.OutStream.Value)
+        outphasevf = ControlContext.FlowVF(ControlContext.OutStream.Value)
+        outphasebeta = ControlContext.FlowBeta(ControlContext.OutStream.Value)
+
+        ' Unit combos, read by Update_values.
+        Utils.InitCboUOM(cbolenguom, ControlContext.l)
+        Utils.InitCboUOM(cbodiamuom, ControlContext.diam)
+        Utils.InitCboUOM(cboQruom, ControlContext.qr)
+        Utils.InitCboUOM(cboTmeduom, ControlContext.T_med)
+        Utils.InitCboUOM(cboTmedinuom, ControlContext.Tmed_in)
+        Utils.InitCboUOM(cboflmuom, ControlContext.fl_med)
+        Utils.InitCboUOM(cboheatcpuom, ControlContext.heatcp)
+        Utils.InitCboUOM(cboUAuom, ControlContext.UA)
+        Utils.InitCboUOM(cbolamdauom, ControlContext.lambdaheat)
+        Utils.InitCboUOM(cboQcoolruom, ControlContext.Qcoolr)
+        Utils.InitCboUOM(cbotcooluom, ControlContext.Tcool)
+        Utils.InitCboUOM(cbotcool_inuom, ControlContext.Tcool_in)
+        Utils.InitCboUOM(cbofmcooluom, ControlContext.fmcool)
+        Utils.InitCboUOM(cbocpcooluom, ControlContext.cpcool)
+        Utils.InitCboUOM(cbouacooluom, ControlContext.UAcool)
+        Utils.InitCboUOM(cboTventuom, ControlContext.tvent)
+        Utils.InitCboUOM(cbomwalluom, ControlContext.EquipMass)
+        Utils.InitCboUOM(cbocpwalluom, ControlContext.EquipCp)
+        Utils.InitCboUOM(cboawalluom, ControlContext.Aenv)
+        Utils.InitCboUOM(cbouambuom, ControlContext.Uenv)
+        Utils.InitCboUOM(cboaintuom, ControlContext.A_int)
+        Utils.InitCboUOM(cbomintuom, ControlContext.M_int)
+        Utils.InitCboUOM(cbocpintuom, ControlContext.Cp_int)
+        Utils.InitCboUOM(cbouintuom, ControlContext.U_int)
+        Utils.InitCboUOM(cbouwalluom, ControlContext.u_wall)
+        Utils.InitCboUOM(cbouvwalluom, ControlContext.uv_wall)
+        Utils.InitCboUOM(cboulwalluom, ControlContext.ul_wall)
+        Utils.InitCboUOM(cbopressuom, ControlContext.p)
+        Utils.InitCboUOM(cbotempuom, ControlContext.T)
+        Utils.InitCboUOM(cbotmassuom, ControlContext.Mm)
+        Utils.InitCboUOM(cbotmolesuom, ControlContext.m)
+        Utils.InitCboUOM(cbovolluom, ControlContext.Vl)
+
+        ' Option combos. The wall and environment boxes come before cboEqpOpt, whose handler
+        ' reads them, and cboqcal after it, since its handler reruns cboEqpOpt_Click.
+        Utils.InitCbo(cboVesTyp, ControlContext.VsType)
+        Utils.InitCbo(cboHeadTyp, ControlContext.HeadType)
+        Utils.InitCbo(cboCatalyst, ControlContext.Cat_calc)
+        Utils.InitCbo(cbodiseng, ControlContext.disengagement)
+        Utils.InitCbo(cbocoup, ControlContext.coupling_calc)
+        Utils.InitCbo(cboswell, ControlContext.alpha_calc)
+        Utils.InitCbo(cboStream, ControlContext.OutStream)
+        Utils.InitCbo(cbohtopt, ControlContext.heatopt)
+        Utils.InitCbo(cbocoolopt, ControlContext.coolopt)
+        If ControlContext.WallWetHtc.Value = "Yes" Then chkwetp.Checked = True Else chkwetp.Checked = False
+        If ControlContext.EnvHtTrans.Value = "Yes" Then chkenvht.Checked = True Else chkenvht.Checked = False
+        Utils.InitCbo(cboEqpOpt, ControlContext.EqHeatOpt)
+        Utils.InitCbo(cboqcal, ControlContext.IntHtOpt)
+
+        ' The component list, then the valid phases (they give the phase basis list), then the
+        ' basis lists: every one of these handlers rebuilds the grid from the ones before.
+        Utils.InitCbo(cboComponent, ControlContext.componentlist)
+        Utils.InitCbo(cboValidPhase, ControlContext.ValidPhases)
+        _cboinitbasis_0.Items.Clear()
+        _cboinitbasis_0.Items.Add("Mole")
+        _cboinitbasis_0.Items.Add("Mass")
+        _cboinitbasis_1.Items.Clear()
+        _cboinitbasis_1.Items.Add("Fraction")
+        _cboinitbasis_1.Items.Add("Holdup")
+        Utils.SetCboText(_cboinitbasis_0, "Mole")
+        Utils.SetCboText(_cboinitbasis_1, "Fraction")
+        Utils.InitCbo(cboInert, ControlContext.inert)
+
+        ' Check boxes and the tabs they show. A deactivation constant other than 0 means the
+        ' catalyst is modelled.
+        If ControlContext.Cat_deact.Value <> 0 Then chkcat.Checked = True Else chkcat.Checked = False
+        chkcat_Click()
+        If ControlContext.disengswt.Value = "Yes" Then ChkDisengSwt.Checked = True Else ChkDisengSwt.Checked = False
+        RCSTRext_update()
+
+        Update_values()
+    End Sub
 
 #End Region
 

@@ -31,6 +31,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _selfExit As Boolean            ' ExitEditMode is ending the edit itself
         Private _inBeforeExit As Boolean
         Private _rebinding As Boolean
+        Private _wantedActive As UltraGridCell  ' set before the view was created (it resets it)
 
         Public Event InitializeLayout(sender As Object, e As InitializeLayoutEventArgs)
         Public Event DoubleClickCell(sender As Object, e As DoubleClickCellEventArgs)
@@ -60,6 +61,7 @@ Namespace Infragistics.Win.UltraWinGrid
             AddHandler _view.CellDoubleClick, AddressOf View_CellDoubleClick
             AddHandler _view.CellFormatting, AddressOf View_CellFormatting
             AddHandler _view.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler _view.HandleCreated, AddressOf View_HandleCreated
             Controls.Add(_view)
         End Sub
 
@@ -107,6 +109,7 @@ Namespace Infragistics.Win.UltraWinGrid
                     _view.EndEdit()
                     _editCell = Nothing
                 End If
+                _wantedActive = Nothing
                 _view.Rows.Clear()
                 _view.Columns.Clear()
                 _rows.Clear()
@@ -237,8 +240,23 @@ Namespace Infragistics.Win.UltraWinGrid
                 Else
                     _view.CurrentCell = _view.Rows(value.Row.Index).Cells(value.Column.Index)
                 End If
+                _wantedActive = If(_view.IsHandleCreated, Nothing, value)
             End Set
         End Property
+
+        ' The DataGridView makes its first cell current when it is first created: put back the
+        ' active cell set before that.
+        Private Sub View_HandleCreated(sender As Object, e As EventArgs)
+            If _wantedActive Is Nothing Then Return
+            _view.BeginInvoke(New MethodInvoker(
+                Sub()
+                    Dim c = _wantedActive
+                    _wantedActive = Nothing
+                    If c IsNot Nothing AndAlso _rows.Count > c.Row.Index AndAlso _rows(c.Row.Index) Is c.Row AndAlso _editCell Is Nothing Then
+                        _view.CurrentCell = _view.Rows(c.Row.Index).Cells(c.Column.Index)
+                    End If
+                End Sub))
+        End Sub
 
         Public ReadOnly Property IsInEditMode As Boolean
             Get
@@ -363,10 +381,17 @@ Namespace Infragistics.Win.UltraWinGrid
 
         ' Every key pressed in the grid, editing or not, first goes to the grid's KeyDown handlers;
         ' a key they mark Handled goes no further.
+        ' Escape while editing, if no handler took it, cancels the edit here (the DataGridView's own
+        ' Escape does not end every edit the same way on every runtime).
         Friend Function ProcessKeyFromView(keyData As Keys) As Boolean
             Dim e As New KeyEventArgs(keyData)
             OnKeyDown(e)
-            Return e.Handled OrElse e.SuppressKeyPress
+            If e.Handled OrElse e.SuppressKeyPress Then Return True
+            If keyData = Keys.Escape AndAlso _editCell IsNot Nothing Then
+                ExitEditMode(True)
+                Return True
+            End If
+            Return False
         End Function
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)

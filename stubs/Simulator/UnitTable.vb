@@ -16,6 +16,7 @@ Public Module UnitTable
         "htc: W/m2/K 1; kW/m2/K 1000; Btu/h/ft2/F 5.67826334111348",
         "ua: W/K 1; kW/K 1000; kJ/h/K 0.277777777777778; Btu/h/F 0.527527926310",
         "cp: J/kg/K 1; kJ/kg/K 1000; Btu/lb/F 4186.8",
+        "specificenergy: J/kg 1; kJ/kg 1000; Btu/lb 2326",
         "molarcp: J/kmol/K 1; kJ/kmol/K 1000",
         "density: kg/m3 1; g/cm3 1000; lb/ft3 16.01846337",
         "conductivity: W/m/K 1; Btu/h/ft/F 1.73073467",
