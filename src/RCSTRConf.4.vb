@@ -104,9 +104,9 @@ Partial Public Class RCSTRConf
 	
 	Protected Overrides ReadOnly Property HelpID() As Integer
 		Get
-			' The help ID follows the selected position, and a page's position shifts as the
-			' catalyst and disengagement tabs are shown or hidden.
-			Select Case SSTabrcstrconfig.SelectedIndex
+			' The help ID follows the selected page (its designer number, the last digit of its
+			' name), whatever position it has while the catalyst and disengagement tabs are hidden.
+			Select Case Val(Strings.Right(SSTabrcstrconfig.SelectedTab.Name, 1))
 				Case 0
 					Return 2051
 				Case 1
