@@ -284,11 +284,12 @@ Partial Public Class RCSTRConf
 				lblpress.Enabled = False
 				cbopressuom.Enabled = False
 				
-				' The reset undoes whichever spec the checked branch freed; an empty inert name
-				' falls to energy, so mc is never indexed with it.
-				If Chktspec.Checked = False Or cboInert.Text = "None" Or cboInert.Text = "" Then
+				' The reset undoes whichever spec the checked branch freed; with temperature
+				' checked and no inert it freed nothing (energy is temperature's), so mc is never
+				' indexed with an empty name.
+				If Chktspec.Checked = False Then
 					ControlContext.E.Reset("spec")
-				Else
+				ElseIf cboInert.Text <> "None" And cboInert.Text <> "" Then
 					ControlContext.mc(cboInert.Text).Reset("spec")
 				End If
 				ControlContext.p.Reset("spec")
@@ -328,9 +329,10 @@ Partial Public Class RCSTRConf
 			txttemp.Enabled = False
 			lbltemp.Enabled = False
 			cbotempuom.Enabled = False
-			If Chkpspec.Checked = False Or cboInert.Text = "None" Or cboInert.Text = "" Then
+			' As in Chkpspec_Click: with pressure checked and no inert, energy stays pressure's.
+			If Chkpspec.Checked = False Then
 				ControlContext.E.Reset("spec")
-			Else
+			ElseIf cboInert.Text <> "None" And cboInert.Text <> "" Then
 				ControlContext.mc(cboInert.Text).Reset("spec")
 			End If
 			ControlContext.T.Reset("spec")

@@ -19,6 +19,24 @@ Partial Public Class RCSTRConf
         outphasevf = ControlContext.FlowVF(ControlContext.OutStream.Value)
         outphasebeta = ControlContext.FlowBeta(ControlContext.OutStream.Value)
 
+        ' The specs of the check boxes as the block holds them. The combo handlers below reset
+        ' the specs and put back those of the checked boxes, so the inert and the boxes are
+        ' loaded first, from these.
+        Dim pspec, tspec, mmspec, mspec, vlspec, adspec As String
+        pspec = ControlContext.p.spec
+        tspec = ControlContext.T.spec
+        mmspec = ControlContext.Mm.spec
+        mspec = ControlContext.m.spec
+        vlspec = ControlContext.Vl.spec
+        adspec = ControlContext.alpha_dash.spec
+        Utils.InitCbo(cboInert, ControlContext.inert)
+        If pspec = "Initial" Then Chkpspec.Checked = True
+        If tspec = "Initial" Then Chktspec.Checked = True
+        If mmspec = "Initial" Then Chktmass.Checked = True
+        If mspec = "Initial" Then chktmoles.Checked = True
+        If vlspec = "Initial" Then Chkvlspec.Checked = True
+        If adspec = "Initial" Then chkadspec.Checked = True
+
         ' Unit combos, read by Update_values.
         Utils.InitCboUOM(cbolenguom, ControlContext.l)
         Utils.InitCboUOM(cbodiamuom, ControlContext.diam)
@@ -81,7 +99,6 @@ Partial Public Class RCSTRConf
         _cboinitbasis_1.Items.Add("Holdup")
         Utils.SetCboText(_cboinitbasis_0, "Mole")
         Utils.SetCboText(_cboinitbasis_1, "Fraction")
-        Utils.InitCbo(cboInert, ControlContext.inert)
 
         ' Check boxes and the tabs they show. A deactivation constant other than 0 means the
         ' catalyst is modelled.

@@ -313,4 +313,30 @@ Public Class RCSTRConfTests
         win.Close()
         Assert.AreEqual("Initial Initial Free Initial Free", Specs("p", "Mm", "zm(Water)", "z(Ethanol)", "z(Water)"))
     End Sub
+
+    <Test>
+    Public Sub PressureAloneKeepsEnergyFreeWhenTotalsAreRespecified()
+        F("Chkpspec").Checked = True
+        F("Chktmass").Checked = True
+        Assert.AreEqual("Initial Free Initial", Specs("p", "E", "Mm"))
+        F("Chktmass").Checked = False
+        Assert.AreEqual("Initial Free Free", Specs("p", "E", "Mm"))
+        F("Chkpspec").Checked = False
+        Assert.AreEqual("Free Initial", Specs("p", "E"))
+    End Sub
+
+    <Test>
+    Public Sub ReopeningShowsTheSpecsLeftAtClose()
+        Pick("cboInert", "Water")
+        F("Chktspec").Checked = True
+        F("Chkpspec").Checked = True
+        F("chktmoles").Checked = True
+        win.Close()
+        win = Program.Open("LorraBex38_0.RCSTRConf", blk)
+        win.Show()
+        TestHost.Pump()
+        frm = TestHost.Ctl(win)
+        Assert.AreEqual({True, True, True, "Water"}, {F("Chkpspec").Checked, F("Chktspec").Checked, F("chktmoles").Checked, F("cboInert").Text})
+        Assert.AreEqual("Initial Initial Free Free Initial", Specs("p", "T", "E", "mc(Water)", "m"))
+    End Sub
 End Class
