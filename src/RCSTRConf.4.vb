@@ -192,6 +192,7 @@ Partial Public Class RCSTRConf
 			' A spherical vessel is stored in the model as "Horizontal", with its length forced to
 			' 0 and locked.
 			ControlContext.VsType.Value = "Horizontal"
+			ControlContext.l.Value = 0
 			txtlength.Text = Str(0)
 			txtlength.Enabled = False
 			cbolenguom.Enabled = False

@@ -108,6 +108,17 @@ Public Class RCSTRConfTests
     End Sub
 
     <Test>
+    Public Sub SphericalVesselIsAHorizontalOneOfNoLength()
+        Pick("cboVesTyp", "Spherical")
+        Assert.AreEqual("Horizontal", blk.VsType.value)
+        Assert.AreEqual(0.0, blk.l.value)
+        Assert.AreEqual({False, False}, Enabled("txtlength", "cbolenguom"))
+        Assert.AreEqual("Height:", F("lbllength").Text)
+        Pick("cboVesTyp", "Vertical")
+        Assert.IsTrue(F("txtlength").Enabled)
+    End Sub
+
+    <Test>
     Public Sub CatalystTabAndConstants()
         F("chkcat").Checked = True
         Assert.AreEqual("Vessel|Catalyst|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig"))
