@@ -285,12 +285,11 @@ Partial Public Class RCSTRConf
 				lblpress.Enabled = False
 				cbopressuom.Enabled = False
 				
-				' The reset undoes whichever spec the checked branch freed; with temperature
-				' checked and no inert it freed nothing (energy is temperature's), so mc is never
-				' indexed with an empty name.
-				If Chktspec.Checked = False Then
+				' The reset undoes whichever spec the checked branch freed; an empty inert name
+				' falls to energy, so mc is never indexed with it.
+				If Chktspec.Checked = False Or cboInert.Text = "None" Or cboInert.Text = "" Then
 					ControlContext.E.Reset("spec")
-				ElseIf cboInert.Text <> "None" And cboInert.Text <> "" Then
+				Else
 					ControlContext.mc(cboInert.Text).Reset("spec")
 				End If
 				ControlContext.p.Reset("spec")
@@ -330,10 +329,9 @@ Partial Public Class RCSTRConf
 			txttemp.Enabled = False
 			lbltemp.Enabled = False
 			cbotempuom.Enabled = False
-			' As in Chkpspec_Click: with pressure checked and no inert, energy stays pressure's.
-			If Chkpspec.Checked = False Then
+			If Chkpspec.Checked = False Or cboInert.Text = "None" Or cboInert.Text = "" Then
 				ControlContext.E.Reset("spec")
-			ElseIf cboInert.Text <> "None" And cboInert.Text <> "" Then
+			Else
 				ControlContext.mc(cboInert.Text).Reset("spec")
 			End If
 			ControlContext.T.Reset("spec")

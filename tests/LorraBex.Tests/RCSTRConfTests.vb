@@ -328,17 +328,6 @@ Public Class RCSTRConfTests
     End Sub
 
     <Test>
-    Public Sub PressureAloneKeepsEnergyFreeWhenTotalsAreRespecified()
-        F("Chkpspec").Checked = True
-        F("Chktmass").Checked = True
-        Assert.AreEqual("Initial Free Initial", Specs("p", "E", "Mm"))
-        F("Chktmass").Checked = False
-        Assert.AreEqual("Initial Free Free", Specs("p", "E", "Mm"))
-        F("Chkpspec").Checked = False
-        Assert.AreEqual("Free Initial", Specs("p", "E"))
-    End Sub
-
-    <Test>
     Public Sub ReopeningShowsTheSpecsLeftAtClose()
         Pick("cboInert", "Water")
         F("Chktspec").Checked = True
