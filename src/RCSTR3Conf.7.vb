@@ -48,7 +48,7 @@ Partial Public Class RCSTR3Conf
         Utils.InitCbo(cbodiseng, ControlContext.disengagement)
         Utils.InitCbo(cbocoup, ControlContext.coupling_calc)
         Utils.InitCbo(cboswell, ControlContext.alpha_calc)
-        Utils.InitCbo(cboStream, ControlContext.stream)
+        Utils.InitCbo(cboStream, ControlContext.OutStream)
 
         Utils.InitCboUOM(cboQruom, ControlContext.qr)
         Utils.InitCboUOM(cboflmuom, ControlContext.fl_med)
@@ -84,7 +84,7 @@ Partial Public Class RCSTR3Conf
         Utils.InitCboUOM(cbouwalluom, ControlContext.u_wall)
         ' EqpOpt before the internal option: its handler runs cboEqpOpt_Click again.
         Utils.InitCbo(cboEqpOpt, ControlContext.EqHeatOpt)
-        Utils.InitCbo(QCalComboBox, ControlContext.qcal)
+        Utils.InitCbo(QCalComboBox, ControlContext.IntHtOpt)
 
         ' The inert (pad) component is "None" or one of the components.
         cboInert.Items.Clear()

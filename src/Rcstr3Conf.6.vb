@@ -453,7 +453,7 @@ ErrHandler:
     End Sub
 
     Private Sub cboqcal_Click() Handles QCalComboBox.SelectedIndexChanged
-        ControlContext.qcal.value = QCalComboBox.Text
+        ControlContext.IntHtOpt.value = QCalComboBox.Text
         cboEqpOpt_Click()
     End Sub
 
@@ -468,15 +468,15 @@ ErrHandler:
     Private Sub cbohtopt_Click() Handles cbohtopt.SelectedIndexChanged
         Dim opt As String = cbohtopt.Text
         ControlContext.heatopt.value = opt
-        Utils.GrayOut(lblQr, opt <> "Duty")
-        Utils.GrayOut(txtQr, opt <> "Duty")
-        Utils.GrayOut(cboQruom, opt <> "Duty")
-        Utils.GrayOut(lblTmed, opt = "None" Or opt = "Duty")
-        Utils.GrayOut(txtTmed, opt = "None" Or opt = "Duty")
-        Utils.GrayOut(cboTmeduom, opt = "None" Or opt = "Duty")
-        Utils.GrayOut(UaLabel, opt = "None" Or opt = "Duty")
-        Utils.GrayOut(txtUA, opt = "None" Or opt = "Duty")
-        Utils.GrayOut(cboUAuom, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(lblQr, opt <> "Specified Duty")
+        Utils.GrayOut(txtQr, opt <> "Specified Duty")
+        Utils.GrayOut(cboQruom, opt <> "Specified Duty")
+        Utils.GrayOut(lblTmed, opt = "None" Or opt = "Specified Duty")
+        Utils.GrayOut(txtTmed, opt = "None" Or opt = "Specified Duty")
+        Utils.GrayOut(cboTmeduom, opt = "None" Or opt = "Specified Duty")
+        Utils.GrayOut(UaLabel, opt = "None" Or opt = "Specified Duty")
+        Utils.GrayOut(txtUA, opt = "None" Or opt = "Specified Duty")
+        Utils.GrayOut(cboUAuom, opt = "None" Or opt = "Specified Duty")
         Utils.GrayOut(lblflm, opt <> "LMTD" And opt <> "Dynamic" And opt <> "Condensing")
         Utils.GrayOut(txtflm, opt <> "LMTD" And opt <> "Dynamic" And opt <> "Condensing")
         Utils.GrayOut(cboflmuom, opt <> "LMTD" And opt <> "Dynamic" And opt <> "Condensing")
@@ -501,15 +501,15 @@ ErrHandler:
     Private Sub cbocoolopt_Click() Handles cbocoolopt.SelectedIndexChanged
         Dim opt As String = cbocoolopt.Text
         ControlContext.coolopt.value = opt
-        Utils.GrayOut(QCoolrLabel, opt <> "Duty")
-        Utils.GrayOut(QCoolrTextBox, opt <> "Duty")
-        Utils.GrayOut(QCoolrUomComboBox, opt <> "Duty")
-        Utils.GrayOut(lbltcool, opt = "None" Or opt = "Duty")
-        Utils.GrayOut(txtTcool, opt = "None" Or opt = "Duty")
-        Utils.GrayOut(cbotcooluom, opt = "None" Or opt = "Duty")
-        Utils.GrayOut(lbluacool, opt = "None" Or opt = "Duty")
-        Utils.GrayOut(txtuacool, opt = "None" Or opt = "Duty")
-        Utils.GrayOut(cbouacooluom, opt = "None" Or opt = "Duty")
+        Utils.GrayOut(QCoolrLabel, opt <> "Specified Duty")
+        Utils.GrayOut(QCoolrTextBox, opt <> "Specified Duty")
+        Utils.GrayOut(QCoolrUomComboBox, opt <> "Specified Duty")
+        Utils.GrayOut(lbltcool, opt = "None" Or opt = "Specified Duty")
+        Utils.GrayOut(txtTcool, opt = "None" Or opt = "Specified Duty")
+        Utils.GrayOut(cbotcooluom, opt = "None" Or opt = "Specified Duty")
+        Utils.GrayOut(lbluacool, opt = "None" Or opt = "Specified Duty")
+        Utils.GrayOut(txtuacool, opt = "None" Or opt = "Specified Duty")
+        Utils.GrayOut(cbouacooluom, opt = "None" Or opt = "Specified Duty")
         Utils.GrayOut(lblfmcool, opt <> "LMTD")
         Utils.GrayOut(FmCoolTextBox, opt <> "LMTD")
         Utils.GrayOut(FmCoolUomComboBox, opt <> "LMTD")
@@ -526,11 +526,11 @@ ErrHandler:
     ''' the flow type settings.
     ''' </summary>
     Private Sub cboStream_Click() Handles cboStream.SelectedIndexChanged
-        ControlContext.stream.value = cboStream.Text
-        outphase = ControlContext.StreamLoc(cboStream.Text).value
+        ControlContext.OutStream.value = cboStream.Text
+        outphase = ControlContext.FlowLoc(cboStream.Text).value
         outphasevar = ControlContext.FlowType(cboStream.Text)
-        outphasevf = ControlContext.vf(cboStream.Text)
-        outphasebeta = ControlContext.beta(cboStream.Text)
+        outphasevf = ControlContext.FlowVF(cboStream.Text)
+        outphasebeta = ControlContext.FlowBeta(cboStream.Text)
         If boolInitForm Then Exit Sub
         Update_values()
     End Sub
@@ -542,7 +542,7 @@ ErrHandler:
     Private Sub cboFlowType_Click() Handles cboFlowType.SelectedValueChanged
         If String.IsNullOrEmpty(cboFlowType.Text) Then Exit Sub
         outphasevar.value = cboFlowType.Text
-        If cboFlowType.Text.Substring(0, 4) = "User" Then
+        If cboFlowType.Text.StartsWith("User") Then
             lblFTvf.Enabled = True
             txtFTvf.Enabled = True
             lblFTbeta.Enabled = (cboValidPhase.Tag = "EnableBeta")

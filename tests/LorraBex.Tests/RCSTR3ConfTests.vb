@@ -75,7 +75,7 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual("RCSTR Configure : R3", win.Text)
         Dim empty = Combos(F("SSTabrcstrconfig")).Where(Function(c) c.Items.Count = 0 AndAlso c.Name <> "CboRxn").Select(Function(c) c.Name).ToList()
         Assert.IsEmpty(empty)
-        Assert.AreEqual({"Main", "Vapor-Liquid-Liquid", "LMTD", "Temperature", "bar", "2.0", "1200.0", "Internals & Wall", "Vent", "Vapor"},
+        Assert.AreEqual({"Main", "Vapor-Liquid-Liquid", "LMTD", "Constant Temperature", "bar", "2.0", "1200.0", "Internals & Wall", "Vent", "Vapor-only"},
                         {F("cboComponent").Text, F("cboValidPhase").Text, F("cbohtopt").Text, F("cbocoolopt").Text, F("cbopressuom").Text,
                          F("txtpress").Text, F("txtCatDens").Text, F("QCalComboBox").Text, F("cboStream").Text, F("cboFlowType").Text})
         Assert.AreEqual({True, True, True, True, False, False}, {F("chkLiqHead").Checked, F("chkcat").Checked, F("ChkDisengSwt").Checked,
@@ -171,20 +171,20 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual({"Bubbly", "Sheppard", "Local", 1.1}, {blk.disengagement.value, blk.coupling_calc.value, blk.alpha_calc.value, blk.C0.value})
         Assert.IsFalse(F("txtFTvf").Enabled)
         Sel("cboStream", "Drain")
-        Assert.AreEqual({"Drain", "Bottom", "User", "0.2"}, {blk.stream.value, F("txtFlowLoc").Text, F("cboFlowType").Text, F("txtFTvf").Text})
+        Assert.AreEqual({"Drain", "Bottom", "User-specified", "0.2"}, {blk.OutStream.value, F("txtFlowLoc").Text, F("cboFlowType").Text, F("txtFTvf").Text})
         TestHost.Type(F("txtFTvf"), "0.3")
         TestHost.Type(F("txtFTbeta"), "0.6")
-        Assert.AreEqual({0.3, 0.6}, {blk.vf("Drain").value, blk.beta("Drain").value})
-        Sel("cboFlowType", "Mixed")
-        Assert.AreEqual("Mixed", blk.FlowType("Drain").value)
+        Assert.AreEqual({0.3, 0.6}, {blk.FlowVF("Drain").value, blk.FlowBeta("Drain").value})
+        Sel("cboFlowType", "Homogeneous")
+        Assert.AreEqual("Homogeneous", blk.FlowType("Drain").value)
         Assert.IsFalse(F("txtFTvf").Enabled)
     End Sub
 
     ' 7
     <Test>
     Public Sub HeatingAndCoolingOptionsValuesAndUnits()
-        Sel("cbohtopt", "Duty")
-        Assert.AreEqual("Duty", blk.heatopt.value)
+        Sel("cbohtopt", "Specified Duty")
+        Assert.AreEqual("Specified Duty", blk.heatopt.value)
         Assert.AreEqual({True, False}, {F("txtQr").Enabled, F("txtUA").Enabled})
         TestHost.Type(F("txtQr"), "150")
         Assert.AreEqual(150.0, blk.qr.Value("kW"), 0.000001)
@@ -204,7 +204,7 @@ Public Class RCSTR3ConfTests
     <Test>
     Public Sub EquipmentHeatTransferAndInternals()
         Sel("QCalComboBox", "Internals Only")
-        Assert.AreEqual("Internals Only", blk.qcal.value)
+        Assert.AreEqual("Internals Only", blk.IntHtOpt.value)
         Assert.AreEqual({False, False}, {F("WetCheckBox").Enabled, F("txtuwall").Enabled})
         Sel("cboEqpOpt", "NoHeatTransfer")
         Assert.AreEqual("NoHeatTransfer", blk.EqHeatOpt.value)
