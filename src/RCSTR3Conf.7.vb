@@ -99,7 +99,8 @@ Partial Public Class RCSTR3Conf
         Utils.InitCboUOM(cbotmolesuom, ControlContext.m)
         Utils.InitCboUOM(cbovolluom, ControlContext.Vl)
 
-        If ControlContext.catswt.value = "Yes" Then chkcat.Checked = True Else chkcat.Checked = False
+        ' A deactivation constant other than 0 means the catalyst deactivation is modelled.
+        If ControlContext.Cat_deact.value <> 0 Then chkcat.Checked = True Else chkcat.Checked = False
         chkcat_Click()
         If ControlContext.IgnoreCatVol.value = "Yes" Then chkIgnoreCatVol.Checked = True Else chkIgnoreCatVol.Checked = False
         If ControlContext.disengswt.value = "Yes" Then ChkDisengSwt.Checked = True Else ChkDisengSwt.Checked = False

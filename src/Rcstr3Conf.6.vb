@@ -401,9 +401,10 @@ ErrHandler:
     ''' </summary>
     Private Sub chkcat_Click() Handles chkcat.CheckedChanged
         If chkcat.Checked = True Then
-            ControlContext.catswt.value = "Yes"
+            ' An empty deactivation constant leaves the model value unchanged.
+            If txtdeaconst.Text.Equals("") = False Then ControlContext.Cat_deact.value = txtdeaconst.Text
         Else
-            ControlContext.catswt.value = "No"
+            ControlContext.Cat_deact.reset("value")
         End If
         Frmcatdim.Enabled = chkcat.Checked
     End Sub

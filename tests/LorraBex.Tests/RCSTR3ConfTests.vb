@@ -155,7 +155,7 @@ Public Class RCSTR3ConfTests
         TestHost.Type(F("txtBedVoidage"), "0.35")
         Assert.AreEqual(0.35, blk.BedVoidage.value)
         F("chkcat").Checked = False
-        Assert.AreEqual("No", blk.catswt.value)
+        Assert.AreEqual(0.01, blk.Cat_deact.value)
         Assert.IsFalse(F("Frmcatdim").Enabled)
         F("chkIgnoreCatVol").Checked = True
         Assert.AreEqual("Yes", blk.IgnoreCatVol.value)
