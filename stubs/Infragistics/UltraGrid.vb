@@ -74,7 +74,8 @@ Namespace Infragistics.Win.UltraWinGrid
 #Region "Binding and object model"
 
         ''' <summary>An UltraDataSource (or Nothing). Setting it rebuilds columns and rows from the
-        ''' source and raises InitializeLayout.</summary>
+        ''' source (later changes to the source show after it is set again) and raises
+        ''' InitializeLayout (not for Nothing).</summary>
         Public Property DataSource As Object
             Get
                 Return _dataSource
@@ -137,7 +138,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _rebinding = False
             End Try
-            RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(_layout))
+            If _data IsNot Nothing Then RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(_layout))
         End Sub
 
         Friend Function GetCellValue(cell As UltraGridCell) As Object
@@ -292,6 +293,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 If be.Cancel OrElse _editCell Is Nothing Then Return False
                 text = GetCellText(_editCell)
             End If
+            Dim hadFocus = _view.ContainsFocus
             _selfExit = True
             Try
                 If cancel Then _view.CancelEdit()
@@ -299,6 +301,8 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _selfExit = False
             End Try
+            ' Closing the editor may drop the focus (Mono does on cancel): keep keys coming here.
+            If hadFocus AndAlso Not _view.ContainsFocus AndAlso _view.CanFocus Then _view.Focus()
             FinishEdit(Not cancel, text)
             Return True
         End Function

@@ -129,10 +129,10 @@ Public Class Node
         Return True
     End Function
 
-    ''' <summary>VB copies a late-bound ByRef argument such as cc.iRxnCfg(i) back after the call;
-    ''' it is the same variable object, so there is nothing to store.</summary>
+    ''' <summary>The copy-back of a by-reference argument (cc.iRxnCfg(i) passed ByRef) puts the
+    ''' same variable back: accepted, as the host does.</summary>
     Public Overrides Function TrySetIndex(ByVal binder As SetIndexBinder, ByVal indexes() As Object, ByVal value As Object) As Boolean
-        Return True
+        Return value Is Owner.Lookup(Prefix.TrimEnd("."c) & "(" & String.Join(",", indexes) & ")")
     End Function
 
     Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator

@@ -16,13 +16,13 @@ Public Module UnitTable
         "htc: W/m2/K 1; kW/m2/K 1000; Btu/h/ft2/F 5.67826334111348",
         "ua: W/K 1; kW/K 1000; kJ/h/K 0.277777777777778; Btu/h/F 0.527527926310",
         "cp: J/kg/K 1; kJ/kg/K 1000; Btu/lb/F 4186.8",
+        "specificenergy: J/kg 1; kJ/kg 1000; Btu/lb 2326",
         "molarcp: J/kmol/K 1; kJ/kmol/K 1000",
         "density: kg/m3 1; g/cm3 1000; lb/ft3 16.01846337",
         "conductivity: W/m/K 1; Btu/h/ft/F 1.73073467",
         "time: s 1; min 60; h 3600",
         "molarconc: kmol/m3 1; mol/L 1",
-        "fraction: frac 1; % 0.01",
-        "specificenergy: J/kg 1; kJ/kg 1000; Btu/lb 2326"}
+        "fraction: frac 1; % 0.01"}
 
     Private ReadOnly Factors As New Dictionary(Of String, Double())(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly Family As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
