@@ -231,8 +231,8 @@ Partial Class Flash2Conf
         Utils.InitCbo(cbodiseng, ControlContext.disengagement)
         Utils.InitCbo(cbocoup, ControlContext.coupling_calc)
         Utils.InitCbo(cboswell, ControlContext.alpha_calc)
-        Utils.InitCbo(QcalCombo, ControlContext.qcal)
-        Utils.InitCbo(cboStream, ControlContext.OutletStream)
+        Utils.InitCbo(QcalCombo, ControlContext.IntHtOpt)
+        Utils.InitCbo(cboStream, ControlContext.OutStream)
         ' The pad component is one of the block's components, or None.
         cboInert.Items.Clear()
         cboInert.Items.Add("None")

@@ -392,7 +392,7 @@ RxnError:
     End Sub
 
     Private Sub cboqcal_Click() Handles QcalCombo.SelectedIndexChanged
-        ControlContext.qcal.value = QcalCombo.Text
+        ControlContext.IntHtOpt.value = QcalCombo.Text
         ' The wall coefficient fields depend on the internal option.
         If Not boolInitForm Then cboEqpOpt_Click()
     End Sub
@@ -402,11 +402,11 @@ RxnError:
         Dim ua, medium, flowing As Boolean
         ControlContext.heatopt.value = opt
         ' Duty, process temperature and UA share one place on the frame: the option shows the one it uses.
-        ua = opt = "Constant" Or opt = "LMTD" Or opt = "Dynamic" Or opt = "Condensing"
+        ua = opt = "Constant Temperature" Or opt = "LMTD" Or opt = "Dynamic" Or opt = "Condensing"
         medium = opt = "LMTD" Or opt = "Dynamic"
         flowing = medium Or opt = "Condensing"
-        lblQr.Visible = (opt = "Duty") : txtQr.Visible = lblQr.Visible : cboQruom.Visible = lblQr.Visible
-        lblProcessTemp.Visible = (opt = "Temperature") : txtProcessTemp.Visible = lblProcessTemp.Visible : cboProcessTempuom.Visible = lblProcessTemp.Visible
+        lblQr.Visible = (opt = "Specified Duty") : txtQr.Visible = lblQr.Visible : cboQruom.Visible = lblQr.Visible
+        lblProcessTemp.Visible = (opt = "Specified Temperature") : txtProcessTemp.Visible = lblProcessTemp.Visible : cboProcessTempuom.Visible = lblProcessTemp.Visible
         lblUA.Visible = Not (lblQr.Visible Or lblProcessTemp.Visible) : txtUA.Visible = lblUA.Visible : cboUAuom.Visible = lblUA.Visible
         lblUA.Enabled = ua : txtUA.Enabled = ua : cboUAuom.Enabled = ua
         lblL_UA_Top.Enabled = ua And cboValidPhase.Text <> "Vapor-Only" : txtL_UA_Top.Enabled = lblL_UA_Top.Enabled : cboL_UA_Topuom.Enabled = lblL_UA_Top.Enabled
@@ -430,29 +430,29 @@ RxnError:
 
     Private Sub cbocoolopt_Click() Handles cbocoolopt.SelectedIndexChanged
         Dim opt As String = cbocoolopt.Text
-        Dim ua As Boolean = opt = "Constant" Or opt = "Dynamic"
+        Dim ua As Boolean = opt = "Constant Temperature" Or opt = "LMTD"
         ControlContext.coolopt.value = opt
         ' Duty and UA share one place, as do the medium temperature and the medium flow.
-        QcoolRoomLabel.Visible = (opt = "Duty") : QcoolRoomTextBox.Visible = QcoolRoomLabel.Visible : QcoolRoomUnitCombo.Visible = QcoolRoomLabel.Visible
+        QcoolRoomLabel.Visible = (opt = "Specified Duty") : QcoolRoomTextBox.Visible = QcoolRoomLabel.Visible : QcoolRoomUnitCombo.Visible = QcoolRoomLabel.Visible
         lbluacool.Visible = Not QcoolRoomLabel.Visible : txtuacool.Visible = lbluacool.Visible : cbouacooluom.Visible = lbluacool.Visible
         lbluacool.Enabled = ua : txtuacool.Enabled = ua : cbouacooluom.Enabled = ua
         lblL_UACool_Top.Enabled = ua And cboValidPhase.Text <> "Vapor-Only" : txtL_UACool_Top.Enabled = lblL_UACool_Top.Enabled : cboL_UACool_Topuom.Enabled = lblL_UACool_Top.Enabled
         lblL_UACool_Bot.Enabled = lblL_UACool_Top.Enabled : txtL_UACool_Bot.Enabled = lblL_UACool_Top.Enabled : cboL_UACool_Botuom.Enabled = lblL_UACool_Top.Enabled
-        lblfmcool.Visible = (opt = "Dynamic") : FmcoolTextBox.Visible = lblfmcool.Visible : FmcoolUnitCombo.Visible = lblfmcool.Visible
+        lblfmcool.Visible = (opt = "LMTD") : FmcoolTextBox.Visible = lblfmcool.Visible : FmcoolUnitCombo.Visible = lblfmcool.Visible
         lbltcool.Visible = Not lblfmcool.Visible : txtTcool.Visible = lbltcool.Visible : cbotcooluom.Visible = lbltcool.Visible
-        lbltcool.Enabled = (opt = "Constant") : txtTcool.Enabled = lbltcool.Enabled : cbotcooluom.Enabled = lbltcool.Enabled
-        CpcoolLabel.Enabled = (opt = "Dynamic") : CpcoolTextBox.Enabled = CpcoolLabel.Enabled : CpcoolUnitCombo.Enabled = CpcoolLabel.Enabled
-        lbltcool_in.Enabled = (opt = "Dynamic") : txttcool_in.Enabled = lbltcool_in.Enabled : cbotcool_inuom.Enabled = lbltcool_in.Enabled
+        lbltcool.Enabled = (opt = "Constant Temperature") : txtTcool.Enabled = lbltcool.Enabled : cbotcooluom.Enabled = lbltcool.Enabled
+        CpcoolLabel.Enabled = (opt = "LMTD") : CpcoolTextBox.Enabled = CpcoolLabel.Enabled : CpcoolUnitCombo.Enabled = CpcoolLabel.Enabled
+        lbltcool_in.Enabled = (opt = "LMTD") : txttcool_in.Enabled = lbltcool_in.Enabled : cbotcool_inuom.Enabled = lbltcool_in.Enabled
     End Sub
 
     Private Sub cboStream_Click() Handles cboStream.SelectedIndexChanged
         ' The flow-type fields belong to the outlet stream chosen here; "None" as its location
         ' means the block has no such outlet.
-        ControlContext.OutletStream.value = cboStream.Text
-        outphase = ControlContext.PortLocation(cboStream.Text).value
+        ControlContext.OutStream.value = cboStream.Text
+        outphase = ControlContext.FlowLoc(cboStream.Text).value
         outphasevar = ControlContext.FlowType(cboStream.Text)
-        outphasevf = ControlContext.VapFrac(cboStream.Text)
-        outphasebeta = ControlContext.Beta(cboStream.Text)
+        outphasevf = ControlContext.FlowVF(cboStream.Text)
+        outphasebeta = ControlContext.FlowBeta(cboStream.Text)
         If boolInitForm Then Exit Sub
         Update_values()
     End Sub
@@ -603,10 +603,17 @@ RxnError:
         BuildTable2()
     End Sub
 
+    ' Initialize applies the specs the boxes call for and shows the degrees of freedom left as
+    ' the run status (as RCSTRConf's).
     Private Sub cmdRun_Click() Handles cmdRun.Click
-        ' Initialize loads the form again from the block, as when it is shown.
-        init_form()
-        BuildTable()
-        chkspec_enable()
+        mass_spec_reset()
+        mass_spec()
+        If ControlContext.Application.Simulation.degrees > 0 Then
+            lblrunstat.Text = "Underspecified"
+        ElseIf ControlContext.Application.Simulation.degrees < 0 Then
+            lblrunstat.Text = "Overspecified"
+        Else
+            lblrunstat.Text = "OK"
+        End If
     End Sub
 End Class

@@ -39,6 +39,12 @@ Public Class Flash2ConfTests
         TestHost.Pump()
     End Sub
 
+    ''' <summary>A double click on the form's frame loads it again from the block.</summary>
+    Private Sub Reload()
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F("FrmMain"), {EventArgs.Empty})
+        TestHost.Pump()
+    End Sub
+
     Private Function Items(ByVal list As String) As String()
         Dim c As Object = F(list)
         Return CType(c.Items, IEnumerable).Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
@@ -106,7 +112,7 @@ Public Class Flash2ConfTests
         Assert.AreEqual({False, False, False}, {F("txtTvent").Enabled, F("txtL_UA_Top").Enabled, F("txtL_UACool_Bot").Enabled})
 
         ' Beta applies to a user flow type where two liquids may leave.
-        Pick("cboFlowType", "User-Specified")
+        Pick("cboFlowType", "User-specified")
         Assert.IsFalse(F("txtFTbeta").Enabled)
         Pick("cboValidPhase", "Vapor-Liquid-Liquid")
         Assert.IsTrue(F("txtFTbeta").Enabled)
@@ -183,22 +189,22 @@ Public Class Flash2ConfTests
 
         Assert.AreEqual({"Top", "Homogeneous"}, {F("txtFlowLoc").Text, F("cboFlowType").Text})
         Pick("cboStream", "Liquid")
-        Assert.AreEqual("Liquid", blk.OutletStream.value)
-        Assert.AreEqual({"Bottom", "Phase-Separated", "0"}, {F("txtFlowLoc").Text, F("cboFlowType").Text, F("txtFTvf").Text})
+        Assert.AreEqual("Liquid", blk.OutStream.value)
+        Assert.AreEqual({"Bottom", "Liquid-only", "0"}, {F("txtFlowLoc").Text, F("cboFlowType").Text, F("txtFTvf").Text})
         Assert.IsFalse(F("txtFTvf").Enabled)
-        Pick("cboFlowType", "User-Specified")
-        Assert.AreEqual("User-Specified", blk.FlowType("Liquid").value)
+        Pick("cboFlowType", "User-specified")
+        Assert.AreEqual("User-specified", blk.FlowType("Liquid").value)
         Assert.IsTrue(F("txtFTvf").Enabled)
         TestHost.Type(F("txtFTvf"), "0.2")
-        Assert.AreEqual(0.2, blk.VapFrac("Liquid").value)
+        Assert.AreEqual(0.2, blk.FlowVF("Liquid").value)
         Assert.AreEqual("Homogeneous", blk.FlowType("Vapor").value)
     End Sub
 
     <Test>
     Public Sub HeatingAndCoolingOptionsEnableTheirFields()
         ShowTab("SSTabrcstrconfig", "Heat Transfer")
-        Pick("cbohtopt", "Duty")
-        Assert.AreEqual("Duty", blk.heatopt.value)
+        Pick("cbohtopt", "Specified Duty")
+        Assert.AreEqual("Specified Duty", blk.heatopt.value)
         Assert.AreEqual({True, False, False}, {F("txtQr").Visible, F("txtUA").Visible, F("txtTmed").Enabled})
         TestHost.Type(F("txtQr"), "75")
         Assert.AreEqual(75000, blk.qr.Value("W"), 0.000001)
@@ -216,8 +222,8 @@ Public Class Flash2ConfTests
         Assert.AreEqual("2000.0", F("txtUA").Text)
 
         ShowTab("tabHeating", "Cooling")
-        Pick("cbocoolopt", "Dynamic")
-        Assert.AreEqual("Dynamic", blk.coolopt.value)
+        Pick("cbocoolopt", "LMTD")
+        Assert.AreEqual("LMTD", blk.coolopt.value)
         Assert.AreEqual({False, True, True, False}, {F("QcoolRoomTextBox").Visible, F("FmcoolTextBox").Visible, F("CpcoolTextBox").Enabled, F("txtTcool").Visible})
         Pick("cbouacooluom", "W/K")
         Assert.AreEqual("1500.0", F("txtuacool").Text)
@@ -237,7 +243,7 @@ Public Class Flash2ConfTests
         Pick("cboEqpOpt", "HeatTransferVarTemp")
         Assert.AreEqual("Heating,Cooling,Equipment,Internals", Tabs("tabHeating"))
         Pick("QcalCombo", "Internals Only")
-        Assert.AreEqual("Internals Only", blk.qcal.value)
+        Assert.AreEqual("Internals Only", blk.IntHtOpt.value)
         Assert.AreEqual({False, False}, {F("WetPointCheckBox").Enabled, F("txtuwall").Enabled})
         Pick("QcalCombo", "Internals & Wall")
 
@@ -270,7 +276,7 @@ Public Class Flash2ConfTests
         Check("chktmoles", True)
         Assert.AreEqual({"Initial", "Free", "Initial"}, {blk.m.spec, blk.z("Water").spec, blk.z("Ethanol").spec})
         Assert.IsFalse(F("Chktmass").Enabled)
-        CType(F("cmdRun"), Button).PerformClick()
+        Reload()
         Assert.AreEqual({"Fraction"}, Items("_cboinitbasis_1"))
         Assert.IsTrue(F("chktmoles").Checked)
         Check("chktmoles", False)
@@ -383,11 +389,15 @@ Public Class Flash2ConfTests
         Click(F("lblrunstat"))
         Assert.AreEqual("6.0", F("txtlength").Text)
 
-        ' Initialize loads the form again from the block.
-        blk.Orientation.value = "Horizontal"
-        blk.heatopt.value = "Dynamic"
+        ' Initialize applies the checked specs and shows the degrees of freedom as the run status.
+        Check("Chkpspec", True)
+        Check("chktmoles", True)
+        blk.m.spec = "Free"
         CType(F("cmdRun"), Button).PerformClick()
-        Assert.AreEqual({"Horizontal", "Dynamic", "Length:"}, {F("cboVesTyp").Text, F("cbohtopt").Text, F("lbllength").Text})
+        Assert.AreEqual({"Initial", "Free", "OK"}, {blk.m.spec, blk.z("Water").spec, F("lblrunstat").Text})
+        blk.L_Tank.spec = "Fixed"
+        CType(F("cmdRun"), Button).PerformClick()
+        Assert.AreEqual("Overspecified", F("lblrunstat").Text)
 
         win.Close()
         win = Nothing
@@ -400,8 +410,8 @@ Public Class Flash2ConfTests
     <Test>
     Public Sub InconsistentSpecsWarnAndHideTheHoldups()
         blk.z("Nitrogen").spec = "Initial"
-        ' Initialize loads the form again from the block, now with three of three fractions Initial.
-        Dim boxes = TestHost.CloseModals(Sub() CType(F("cmdRun"), Button).PerformClick())
+        ' Loaded again from the block, now with three of three fractions Initial.
+        Dim boxes = TestHost.CloseModals(AddressOf Reload)
         StringAssert.StartsWith("Specification change detected", boxes.Single())
         Assert.AreEqual("Vessel,Catalyst,Heat Transfer,Reactions,Fire", Tabs("SSTabrcstrconfig"))
     End Sub
@@ -429,7 +439,7 @@ Public Class Flash2ConfTests
 
     <Test>
     Public Sub OutletWithoutPortDisablesTheFlowFrame()
-        blk.PortLocation("Liquid").value = "None"
+        blk.FlowLoc("Liquid").value = "None"
         Pick("cboStream", "Liquid")
         Assert.IsFalse(F("FrmPortFlow").Enabled)
         Pick("cboStream", "Vapor")
