@@ -244,7 +244,7 @@ Partial Class Flash2Conf
         'check boxes
         ChkDisengSwt.Checked = (ControlContext.disengswt.value = "Yes")
         ChkFireCalcs.Checked = (ControlContext.fireswt.value = "Yes")
-        chkcat.Checked = (ControlContext.CatDeact.value = "Yes")
+        chkcat.Checked = (ControlContext.Cat_deact.value <> 0)
         chkIgnoreCatVol.Checked = (ControlContext.IgnoreCatVol.value = "Yes")
         RCSTRext_update()
         chkcat_Click()

@@ -85,10 +85,7 @@ Partial Public Class Flash2Conf
     ''' Public plain field, so code in any assembly can read it or replace the instance. Replacing
     ''' it raises no event and runs no code here, because it is neither WithEvents nor a property.
     ''' </summary>
-    Public HoldupGrid As ADFlash2HoldupGrid
-    ' The holdup grid's own class is not part of this project; the field is unused.
-    Public Class ADFlash2HoldupGrid
-    End Class
+    Public HoldupGrid As System.Windows.Forms.DataGrid
 
 #End Region
 

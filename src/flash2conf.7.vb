@@ -370,11 +370,12 @@ RxnError:
     End Sub
 
     Private Sub chkcat_Click() Handles chkcat.CheckStateChanged
-        ' The deactivation settings apply only while deactivation is modelled.
+        ' A deactivation constant other than 0 means deactivation is modelled (as RCSTRConf's);
+        ' its settings apply only then.
         If chkcat.Checked = True Then
-            ControlContext.CatDeact.value = "Yes"
+            If txtdeaconst.Text.Equals("") = False Then ControlContext.Cat_deact.value = txtdeaconst.Text
         Else
-            ControlContext.CatDeact.value = "No"
+            ControlContext.Cat_deact.reset("value")
         End If
         Frmcatdim.Enabled = chkcat.Checked
     End Sub

@@ -159,7 +159,6 @@ Public Class Flash2ConfTests
     Public Sub CatalystSettingsAreStored()
         Assert.IsFalse(F("Frmcatdim").Enabled)
         Check("chkcat", True)
-        Assert.AreEqual("Yes", blk.CatDeact.value)
         Assert.IsTrue(F("Frmcatdim").Enabled)
         Assert.IsFalse(F("txtconstk1").Enabled)
         Pick("cboCatalyst", "Time-dependant")
@@ -168,6 +167,8 @@ Public Class Flash2ConfTests
         TestHost.Type(F("txtconstk1"), "0.15")
         TestHost.Type(F("txtdeaconst"), "0.02")
         Assert.AreEqual({0.15, 0.02}, {blk.Cat_k1.value, blk.Cat_deact.value})
+        Check("chkcat", False)
+        Assert.AreEqual({0.0, False}, {blk.Cat_deact.value, F("Frmcatdim").Enabled})
 
         Pick("cboDensUOM", "g/cm3")
         Assert.AreEqual("1.2", F("txtCatDens").Text)
