@@ -120,7 +120,7 @@ Partial Public Class Flash2Conf
         ControlContext.componentlist.value = cboComponent.Text
         ' compset must be refreshed from the new component list before the basis at index 1 is
         ' redisplayed, or that basis would show the old components.
-        Utils.compset = ControlContext.componentlist.components
+        compset = ControlContext.componentlist.components
         intValue = 1
         cboinitbasis_Click(intValue)
 
@@ -130,14 +130,14 @@ Partial Public Class Flash2Conf
     Private Sub cbocpcooluom_Click() Handles CpcoolUnitCombo.SelectedIndexChanged
         'Display Cooling Ht. capacity
         ControlContext.cpcool.Units = CpcoolUnitCombo.Text
-        CpcoolTextBox.Text = FormatAsString(ControlContext.cpcool.value("CurrentUnits"), Utils.numform)
+        CpcoolTextBox.Text = FormatAsString(ControlContext.cpcool.value("CurrentUnits"), numform)
     End Sub
 
 
     Private Sub cboDensUOM_Click() Handles cboDensUOM.SelectedIndexChanged
         'Display Catalyst Density
         ControlContext.CatDensity.Units = cboDensUOM.Text
-        txtCatDens.Text = FormatAsString(ControlContext.CatDensity.value("CurrentUnits"), Utils.numform)
+        txtCatDens.Text = FormatAsString(ControlContext.CatDensity.value("CurrentUnits"), numform)
     End Sub
 
 
@@ -155,28 +155,28 @@ Partial Public Class Flash2Conf
         ' Same order as the other unit handlers: set Units first, then reformat the displayed
         ' value.
         ControlContext.A_int.Units = cboaintuom.Text
-        txtaint.Text = FormatAsString(ControlContext.A_int.value("CurrentUnits"), Utils.numform)
+        txtaint.Text = FormatAsString(ControlContext.A_int.value("CurrentUnits"), numform)
     End Sub
 
     Private Sub cboawalluom_Click() Handles cboawalluom.SelectedIndexChanged
         ControlContext.Aenv.Units = cboawalluom.Text
-        txtawall.Text = FormatAsString(ControlContext.Aenv.value("CurrentUnits"), Utils.numform)
+        txtawall.Text = FormatAsString(ControlContext.Aenv.value("CurrentUnits"), numform)
     End Sub
 
 
     Private Sub cbocpintuom_Click() Handles cbocpintuom.SelectedIndexChanged
         ControlContext.Cp_int.Units = cbocpintuom.Text
-        txtcpint.Text = FormatAsString(ControlContext.Cp_int.value("CurrentUnits"), Utils.numform)
+        txtcpint.Text = FormatAsString(ControlContext.Cp_int.value("CurrentUnits"), numform)
     End Sub
 
     Private Sub cbocpwalluom_Click() Handles CpwallUnitCombo.SelectedIndexChanged
         ControlContext.Cp_Vessel.Units = CpwallUnitCombo.Text
-        CpwallTextBox.Text = FormatAsString(ControlContext.Cp_Vessel.value("CurrentUnits"), Utils.numform)
+        CpwallTextBox.Text = FormatAsString(ControlContext.Cp_Vessel.value("CurrentUnits"), numform)
     End Sub
 
     Private Sub cbodiamuom_Click() Handles cbodiamuom.SelectedIndexChanged
         ControlContext.D_Tank.Units = cbodiamuom.Text
-        txtdiam.Text = FormatAsString(ControlContext.D_Tank.value("CurrentUnits"), Utils.numform)
+        txtdiam.Text = FormatAsString(ControlContext.D_Tank.value("CurrentUnits"), numform)
     End Sub
 
 End Class
