@@ -107,7 +107,7 @@ Partial Public Class RCSTR3Conf
 	End Sub
 	
 	
-	Private Sub lblrunstat_Click()
+	Private Sub lblrunstat_Click() Handles lblrunstat.Click
 		
 		Update_values()
 	End Sub

@@ -696,12 +696,11 @@ ErrHandler:
     End Sub
 
     ''' <summary>
-    ''' Initialize: the host brings the block's variables up to date, and the form shows them.
+    ''' Initialize applies the start specs the boxes call for; mass_spec shows the degrees of
+    ''' freedom left.
     ''' </summary>
     Private Sub cmdRun_Click() Handles cmdRun.Click
-        ControlContext.UpdateVariables()
-        Update_values()
-        BuildTable()
-        Check_DOF()
+        mass_spec_reset()
+        mass_spec()
     End Sub
 End Class

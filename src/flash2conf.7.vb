@@ -604,17 +604,10 @@ RxnError:
         BuildTable2()
     End Sub
 
-    ' Initialize applies the specs the boxes call for and shows the degrees of freedom left as
-    ' the run status (as RCSTRConf's).
+    ' Initialize applies the start specs the boxes call for; mass_spec shows the degrees of
+    ' freedom left.
     Private Sub cmdRun_Click() Handles cmdRun.Click
         mass_spec_reset()
         mass_spec()
-        If ControlContext.Application.Simulation.degrees > 0 Then
-            lblrunstat.Text = "Underspecified"
-        ElseIf ControlContext.Application.Simulation.degrees < 0 Then
-            lblrunstat.Text = "Overspecified"
-        Else
-            lblrunstat.Text = "OK"
-        End If
     End Sub
 End Class

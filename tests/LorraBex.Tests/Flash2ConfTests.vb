@@ -390,15 +390,15 @@ Public Class Flash2ConfTests
         Click(F("lblrunstat"))
         Assert.AreEqual("6.0", F("txtlength").Text)
 
-        ' Initialize applies the checked specs and shows the degrees of freedom as the run status.
+        ' Initialize applies the checked specs and shows the degrees of freedom.
         Check("Chkpspec", True)
         Check("chktmoles", True)
         blk.m.spec = "Free"
         CType(F("cmdRun"), Button).PerformClick()
-        Assert.AreEqual({"Initial", "Free", "OK"}, {blk.m.spec, blk.z("Water").spec, F("lblrunstat").Text})
+        Assert.AreEqual({"Initial", "Free", "OK"}, {blk.m.spec, blk.z("Water").spec, F("lblDOF").Text})
         blk.L_Tank.spec = "Fixed"
         CType(F("cmdRun"), Button).PerformClick()
-        Assert.AreEqual("Overspecified", F("lblrunstat").Text)
+        Assert.AreEqual("Overspecified", F("lblDOF").Text)
 
         win.Close()
         win = Nothing

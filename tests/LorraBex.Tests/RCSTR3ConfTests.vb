@@ -325,11 +325,15 @@ Public Class RCSTR3ConfTests
         Tab(5)
         F("cmdHelp").PerformClick()
         Assert.AreEqual(2061, frm.LastHelpID)
-        Dim file As String = blk.GetType().GetField("file", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(blk)
-        IO.File.WriteAllLines(file, IO.File.ReadAllLines(file).Select(Function(l) If(l.StartsWith("p ="), "p = 3 bar", l)))
-        IO.File.SetLastWriteTimeUtc(file, Date.UtcNow.AddSeconds(5))
-        F("cmdRun").PerformClick()
+        ' A click on the run status shows the block's values again.
+        blk.p.Value("bar") = 3
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F("lblrunstat"), {EventArgs.Empty})
         Assert.AreEqual("3.0", F("txtpress").Text)
+        ' Initialize fixes the holdup of every component but the inert (the block's basis is holdup).
+        blk.mc("WATER").spec = "Free"
+        F("cmdRun").PerformClick()
+        Assert.AreEqual({"Initial", "Initial", "Initial"}, {blk.mc("WATER").spec, blk.mc("METHANOL").spec, blk.mc("TOLUENE").spec})
+        Assert.AreEqual(If(blk.Application.Simulation.degrees = 0, "OK", If(blk.Application.Simulation.degrees > 0, "Underspecified", "Overspecified")), F("lblDOF").Text)
         Dim user As Object = F("Form_User")
         win.Close()
         win = Nothing
