@@ -11,10 +11,10 @@ Partial Public Class Flash2Conf
         Dim i As Short
         Dim c As New Collection
 
-        ' i stays 0 and c stays empty when there are no reaction configurations. Only
-        ' configuration 1 is read.
+        ' i stays 0 and c stays empty when there are no reaction configurations. The
+        ' configuration read is the one chosen in CboRxn.
         If ControlContext.NRxnCfg.value > 0 Then
-            i = 1
+            i = CboRxn.FindStringExact(CboRxn.Text) + 1
             GetRxnActName(i, c)
         End If
 
@@ -59,8 +59,7 @@ Partial Public Class Flash2Conf
 
             For j = 1 To c.Count
                 .Rows(0).Cells("c" & CStr(j + 1)).Value = c(j)
-                ' i is 1 here because c is only filled when i was set. Each reaction name is the
-                ' key into RxnAct.
+                ' c is only filled when i was set. Each reaction name is the key into RxnAct.
                 .Rows(1).Cells("c" & CStr(j + 1)).Value = ControlContext.IRxnCfgModel(i).RxnAct(c(j)).value
                 .Rows(0).Cells("c" & CStr(j + 1)).Activation = Activation.NoEdit
                 .Rows(0).Cells("c" & CStr(j + 1)).Appearance.ForeColorDisabled = Color.Black

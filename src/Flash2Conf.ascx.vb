@@ -24,7 +24,7 @@ Partial Public Class Flash2Conf
 
                 Dim Arr As New Collection
                 If ControlContext.NRxnCfg.value > 0 Then
-                    Reaction = 1
+                    Reaction = CboRxn.FindStringExact(CboRxn.Text) + 1
                     GetRxnActName(Reaction, Arr)
                 End If
 

@@ -369,6 +369,11 @@ Public Class Flash2ConfTests
         EditCell("UltraGrid_Reaction", 1, 2, "0.1", Keys.Escape)
         Assert.AreEqual(0.75, blk.IRxnCfgModel(1).RxnAct("R2").value)
         Assert.AreEqual("0.75", Cell("UltraGrid_Reaction", 1, 2))
+        ' The configuration combo chooses the set shown and edited.
+        F("CboRxn").SelectedIndex = F("CboRxn").FindStringExact("Hydration")
+        Assert.AreEqual("0.8", Cell("UltraGrid_Reaction", 1, 1))
+        EditCell("UltraGrid_Reaction", 1, 1, "0.6", Keys.Enter)
+        Assert.AreEqual(0.6, blk.IRxnCfgModel(2).RxnAct("R1").value)
     End Sub
 
     <Test>
