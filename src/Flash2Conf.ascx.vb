@@ -62,6 +62,10 @@ Partial Public Class Flash2Conf
         cboinitbasis_Click(1)
     End Sub
     Private Sub cbocompuom_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbocompuom.SelectedIndexChanged
+        ' The basis variables take the unit shown, so an edited cell is stored in it.
+        For Each comp In Utils.compset
+            GetIniVar(CStr(comp)).Units = cbocompuom.Text
+        Next
         BuildTable()
     End Sub
 

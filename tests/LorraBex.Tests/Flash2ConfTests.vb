@@ -307,6 +307,8 @@ Public Class Flash2ConfTests
         Assert.IsFalse(F("cmdNormalize").Enabled)
         Pick("cbocompuom", "mol")
         Assert.AreEqual("10000.000", Cell("UltraGrid1", 0, 1))
+        EditCell("UltraGrid1", 1, 1, "500", Keys.Enter)
+        Assert.AreEqual(0.5, blk.mc("Ethanol").Value("kmol"), 0.000001)
         Pick("cbocompuom", "kmol")
         Pick("_cboinitbasis_0", "Mass")
         Assert.AreEqual({"180.000", "kg"}, {Cell("UltraGrid1", 0, 1), F("cbocompuom").Text})
