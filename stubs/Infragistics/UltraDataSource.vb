@@ -54,61 +54,37 @@ Namespace Infragistics.Win.UltraWinDataSource
     End Class
 
     Public Class UltraDataColumnsCollection
-        Implements IEnumerable(Of UltraDataColumn)
-
-        Private ReadOnly _list As New List(Of UltraDataColumn)
+        Inherits System.Collections.ObjectModel.Collection(Of UltraDataColumn)
 
         ''' <summary>Adds a column; without a type the column holds strings.</summary>
-        Public Function Add(key As String, Optional dataType As Type = Nothing) As UltraDataColumn
+        Public Overloads Function Add(key As String, Optional dataType As Type = Nothing) As UltraDataColumn
             If String.IsNullOrEmpty(key) Then Throw New ArgumentException("A column needs a key.", NameOf(key))
             If IndexOf(key) >= 0 Then Throw New ArgumentException("Column '" & key & "' already exists.", NameOf(key))
             Dim c As New UltraDataColumn(key, dataType)
-            _list.Add(c)
+            Items.Add(c)
             Return c
         End Function
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _list.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As UltraDataColumn
-            Get
-                Return _list(index)
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(key As String) As UltraDataColumn
+        Default Public Overloads ReadOnly Property Item(key As String) As UltraDataColumn
             Get
                 Dim i = IndexOf(key)
                 If i < 0 Then Throw New ArgumentException("No column '" & key & "'.", NameOf(key))
-                Return _list(i)
+                Return Items(i)
             End Get
         End Property
 
-        Public Function IndexOf(key As String) As Integer
-            Return _list.FindIndex(Function(c) String.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase))
-        End Function
-
-        Friend Sub Clear()
-            _list.Clear()
-        End Sub
-
-        Public Function GetEnumerator() As IEnumerator(Of UltraDataColumn) Implements IEnumerable(Of UltraDataColumn).GetEnumerator
-            Return _list.GetEnumerator()
-        End Function
-
-        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _list.GetEnumerator()
+        Public Overloads Function IndexOf(key As String) As Integer
+            For i As Integer = 0 To Items.Count - 1
+                If String.Equals(Items(i).Key, key, StringComparison.OrdinalIgnoreCase) Then Return i
+            Next
+            Return -1
         End Function
     End Class
 
     Public Class UltraDataRowsCollection
-        Implements IEnumerable(Of UltraDataRow)
+        Inherits System.Collections.ObjectModel.Collection(Of UltraDataRow)
 
         Private ReadOnly _band As UltraDataBand
-        Private ReadOnly _list As New List(Of UltraDataRow)
 
         Friend Sub New(band As UltraDataBand)
             _band = band
@@ -117,31 +93,13 @@ Namespace Infragistics.Win.UltraWinDataSource
         ''' <summary>Makes the table hold n rows: new rows are empty, rows past n are dropped.</summary>
         Public Sub SetCount(n As Integer)
             If n < 0 Then Throw New ArgumentOutOfRangeException(NameOf(n))
-            If n < _list.Count Then _list.RemoveRange(n, _list.Count - n)
-            While _list.Count < n
-                _list.Add(New UltraDataRow(_band, _list.Count))
+            While Items.Count > n
+                Items.RemoveAt(n)
+            End While
+            While Items.Count < n
+                Items.Add(New UltraDataRow(_band, Items.Count))
             End While
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _list.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As UltraDataRow
-            Get
-                Return _list(index)
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator(Of UltraDataRow) Implements IEnumerable(Of UltraDataRow).GetEnumerator
-            Return _list.GetEnumerator()
-        End Function
-
-        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _list.GetEnumerator()
-        End Function
     End Class
 
     Public Class UltraDataRow

@@ -130,42 +130,16 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class ColumnsCollection
-        Implements IEnumerable(Of UltraGridColumn)
+        Inherits System.Collections.ObjectModel.Collection(Of UltraGridColumn)
 
-        Private ReadOnly _list As New List(Of UltraGridColumn)
-
-        Friend Sub Add(column As UltraGridColumn)
-            _list.Add(column)
-        End Sub
-
-        Public ReadOnly Property Count As Integer
+        Default Public Overloads ReadOnly Property Item(key As String) As UltraGridColumn
             Get
-                Return _list.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As UltraGridColumn
-            Get
-                Return _list(index)
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(key As String) As UltraGridColumn
-            Get
-                For Each c In _list
+                For Each c In Items
                     If String.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase) Then Return c
                 Next
                 Throw New ArgumentException("No column '" & key & "'.", NameOf(key))
             End Get
         End Property
-
-        Public Function GetEnumerator() As IEnumerator(Of UltraGridColumn) Implements IEnumerable(Of UltraGridColumn).GetEnumerator
-            Return _list.GetEnumerator()
-        End Function
-
-        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _list.GetEnumerator()
-        End Function
     End Class
 
     Public Class UltraGridColumn
@@ -253,37 +227,7 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class RowsCollection
-        Implements IEnumerable(Of UltraGridRow)
-
-        Private ReadOnly _list As New List(Of UltraGridRow)
-
-        Friend Sub Add(row As UltraGridRow)
-            _list.Add(row)
-        End Sub
-
-        Friend Sub Clear()
-            _list.Clear()
-        End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _list.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As UltraGridRow
-            Get
-                Return _list(index)
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator(Of UltraGridRow) Implements IEnumerable(Of UltraGridRow).GetEnumerator
-            Return _list.GetEnumerator()
-        End Function
-
-        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _list.GetEnumerator()
-        End Function
+        Inherits System.Collections.ObjectModel.Collection(Of UltraGridRow)
     End Class
 
     Public Class UltraGridRow
@@ -300,42 +244,16 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class CellsCollection
-        Implements IEnumerable(Of UltraGridCell)
+        Inherits System.Collections.ObjectModel.Collection(Of UltraGridCell)
 
-        Private ReadOnly _list As New List(Of UltraGridCell)
-
-        Friend Sub Add(cell As UltraGridCell)
-            _list.Add(cell)
-        End Sub
-
-        Public ReadOnly Property Count As Integer
+        Default Public Overloads ReadOnly Property Item(key As String) As UltraGridCell
             Get
-                Return _list.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As UltraGridCell
-            Get
-                Return _list(index)
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(key As String) As UltraGridCell
-            Get
-                For Each c In _list
+                For Each c In Items
                     If String.Equals(c.Column.Key, key, StringComparison.OrdinalIgnoreCase) Then Return c
                 Next
                 Throw New ArgumentException("No column '" & key & "'.", NameOf(key))
             End Get
         End Property
-
-        Public Function GetEnumerator() As IEnumerator(Of UltraGridCell) Implements IEnumerable(Of UltraGridCell).GetEnumerator
-            Return _list.GetEnumerator()
-        End Function
-
-        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _list.GetEnumerator()
-        End Function
     End Class
 
     Public Class UltraGridCell
