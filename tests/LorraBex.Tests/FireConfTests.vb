@@ -3,24 +3,11 @@ Imports Simulator
 ''' <summary>FireConf opened alone on a block, as the host opens it by its ProgId.</summary>
 <TestFixture>
 Public Class FireConfTests
-    Private win As Form
-    Private blk As Object
-    Private frm As Object
+    Inherits FormTests
 
-    <SetUp>
-    Public Sub OpenForm()
-        win = TestHost.Open("LorraBex38_0.FireConf", "fire.blk", blk)
-        frm = TestHost.Ctl(win)
+    Public Sub New()
+        MyBase.New("LorraBex38_0.FireConf", "fire.blk")
     End Sub
-
-    <TearDown>
-    Public Sub CloseForm()
-        win.Close()
-    End Sub
-
-    Private Function F(ByVal name As String) As Object
-        Return TestHost.Field(frm, name)
-    End Function
 
     <Test>
     Public Sub OpeningLoadsStandardValuesAndFlags()

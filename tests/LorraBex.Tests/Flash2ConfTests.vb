@@ -4,38 +4,14 @@ Imports System.Reflection
 ''' the form, then the rules and error paths they rest on.</summary>
 <TestFixture>
 Public Class Flash2ConfTests
-    Private win As Form
-    Private blk As Object
-    Private frm As Object
+    Inherits FormTests
 
-    <SetUp>
-    Public Sub OpenForm()
-        win = TestHost.Open("LorraBex38_0.Flash2Conf", "flash2.blk", blk)
-        frm = TestHost.Ctl(win)
-    End Sub
-
-    <TearDown>
-    Public Sub CloseForm()
-        If win IsNot Nothing Then win.Close()
-    End Sub
-
-    Private Function F(ByVal name As String) As Object
-        Return TestHost.Field(frm, name)
-    End Function
-
-    Private Sub Pick(ByVal combo As String, ByVal text As String)
-        F(combo).SelectedIndex = F(combo).FindStringExact(text)
-        TestHost.Pump()
+    Public Sub New()
+        MyBase.New("LorraBex38_0.Flash2Conf", "flash2.blk")
     End Sub
 
     Private Sub Check(ByVal box As String, ByVal value As Boolean)
         F(box).CheckState = If(value, CheckState.Checked, CheckState.Unchecked)
-        TestHost.Pump()
-    End Sub
-
-    ''' <summary>A click as the user makes it (for handlers of Click).</summary>
-    Private Sub Click(ByVal ctl As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ctl, {EventArgs.Empty})
         TestHost.Pump()
     End Sub
 
@@ -45,34 +21,11 @@ Public Class Flash2ConfTests
         TestHost.Pump()
     End Sub
 
-    Private Function Items(ByVal list As String) As String()
-        Dim c As Object = F(list)
-        Return CType(c.Items, IEnumerable).Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
-    End Function
-
-    Private Function Tabs(ByVal tab As String) As String
-        Return String.Join(",", CType(F(tab), TabControl).TabPages.Cast(Of TabPage).Select(Function(p) p.Text.Trim()))
-    End Function
-
     Private Sub ShowTab(ByVal tab As String, ByVal page As String)
         Dim t As TabControl = F(tab)
         t.SelectedTab = t.TabPages.Cast(Of TabPage).First(Function(p) p.Text.Trim() = page)
         TestHost.Pump()
     End Sub
-
-    ''' <summary>Edits a grid cell as the user does: enters edit mode, types, presses a key.</summary>
-    Private Sub EditCell(ByVal grid As String, ByVal row As Integer, ByVal col As Integer, ByVal text As String, ByVal key As Keys)
-        Dim g As Object = F(grid)
-        g.ActiveCell = g.Rows(row).Cells(col)
-        g.EnterEditMode()
-        CType(g, Control).Controls.OfType(Of DataGridView)().First().EditingControl.Text = text
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, {New KeyEventArgs(key)})
-        TestHost.Pump()
-    End Sub
-
-    Private Function Cell(ByVal grid As String, ByVal row As Integer, ByVal col As Integer) As String
-        Return CStr(F(grid).Rows(row).Cells(col).Value)
-    End Function
 
     <Test>
     Public Sub OpeningFillsTheFormFromTheBlock()

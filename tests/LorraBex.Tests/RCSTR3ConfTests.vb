@@ -1,47 +1,13 @@
-Imports System.Reflection
 Imports Simulator
 
 ''' <summary>RCSTR3Conf opened on a three-phase reactor block, as the host opens it.</summary>
 <TestFixture>
 Public Class RCSTR3ConfTests
-    Private win As Form
-    Private blk As Object
-    Private frm As Object
+    Inherits FormTests
 
-    <SetUp>
-    Public Sub OpenForm()
-        win = TestHost.Open("LorraBex38_0.RCSTR3Conf", "rcstr3.blk", blk)
-        frm = TestHost.Ctl(win)
+    Public Sub New()
+        MyBase.New("LorraBex38_0.RCSTR3Conf", "rcstr3.blk")
     End Sub
-
-    <TearDown>
-    Public Sub CloseForm()
-        If win IsNot Nothing Then win.Close()
-    End Sub
-
-    Private Function F(ByVal name As String) As Object
-        Return TestHost.Field(frm, name)
-    End Function
-
-    Private Sub Sel(ByVal cbo As String, ByVal text As String)
-        F(cbo).SelectedIndex = F(cbo).FindStringExact(text)
-        TestHost.Pump()
-    End Sub
-
-    ''' <summary>Types text into a grid cell and ends the edit with a key (Enter or Escape).</summary>
-    Private Sub EditCell(ByVal grid As String, ByVal row As Integer, ByVal col As Integer, ByVal text As String, ByVal key As Keys)
-        Dim g As Object = F(grid)
-        g.ActiveCell = g.Rows(row).Cells(col)
-        g.EnterEditMode()
-        Dim view As DataGridView = g.GetType().GetField("_view", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(g)
-        view.EditingControl.Text = text
-        g.GetType().GetMethod("ProcessKeyFromView", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {key})
-        TestHost.Pump()
-    End Sub
-
-    Private Function Cell(ByVal grid As String, ByVal row As Integer, ByVal col As Integer) As String
-        Return CStr(F(grid).Rows(row).Cells(col).Value)
-    End Function
 
     Private Function Combos(ByVal c As Control) As IEnumerable(Of ComboBox)
         ' FireConf fills its own combos when its tab is shown.
@@ -53,7 +19,7 @@ Public Class RCSTR3ConfTests
     Private Sub Redisplays(ByVal ParamArray specs() As String)
         For Each u In specs
             Dim w = u.Split(" "c)
-            Sel(w(0), w(3))
+            Pick(w(0), w(3))
             Assert.AreEqual(w(3), blk.Resolve(w(1)).Units, w(0))
             Assert.AreEqual(DynamicsShared.VBUtils_class.FormatAsString(blk.Resolve(w(1)).Value(w(3)), "#0.0######"), F(w(2)).Text, w(0))
         Next
@@ -82,8 +48,8 @@ Public Class RCSTR3ConfTests
                          F("ChkFireCalcs").Checked, F("chkenvht").Checked, F("Chkpspec").Checked})
         Assert.AreEqual({"Mole", "Holdup", "Total"}, {F("_cboinitbasis_0").Text, F("_cboinitbasis_1").Text, F("_cboinitbasis_2").Text})
         Assert.AreEqual({"WATER", "15.000"}, {Cell("UltraGrid1", 0, 0), Cell("UltraGrid1", 0, 1)})
-        Assert.AreEqual({"Rx2", "Rx3"}, DirectCast(F("List1"), ListBox).Items.Cast(Of String).ToArray())
-        Assert.AreEqual({"Rx1"}, DirectCast(F("List2"), ListBox).Items.Cast(Of String).ToArray())
+        Assert.AreEqual({"Rx2", "Rx3"}, Items("List1"))
+        Assert.AreEqual({"Rx1"}, Items("List2"))
         Assert.AreEqual("Rx1", F("CboRxn").Text)
         Assert.AreEqual({"R1", "R2", "1", "0.5"}, {Cell("UltraGrid_Reaction", 0, 1), Cell("UltraGrid_Reaction", 0, 2),
                          Cell("UltraGrid_Reaction", 1, 1), Cell("UltraGrid_Reaction", 1, 2)})
@@ -93,16 +59,16 @@ Public Class RCSTR3ConfTests
     ' 2
     <Test>
     Public Sub ComponentListAndPhasesAreStoredAndTheFieldsFollow()
-        Sel("cboComponent", "Light")
+        Pick("cboComponent", "Light")
         Assert.AreEqual("Light", blk.componentlist.value)
         Assert.AreEqual(2, F("UltraGrid1").Rows.Count)
-        Sel("cboStream", "Drain")
+        Pick("cboStream", "Drain")
         Assert.IsTrue(F("txtFTbeta").Enabled)
-        Sel("cboValidPhase", "Liquid-Only")
+        Pick("cboValidPhase", "Liquid-Only")
         Assert.AreEqual("Liquid-Only", blk.ValidPhases.value)
         Assert.IsTrue(F("txtTvent").Enabled)
         Assert.IsFalse(F("txtFTbeta").Enabled)
-        Sel("cboValidPhase", "Vapor-Only")
+        Pick("cboValidPhase", "Vapor-Only")
         Assert.IsFalse(F("txtTvent").Enabled)
         Assert.IsFalse(F("txtL_UA_Top").Enabled)
         Assert.IsFalse(F("cboL_UACool_Botuom").Enabled)
@@ -111,13 +77,13 @@ Public Class RCSTR3ConfTests
     ' 3
     <Test>
     Public Sub VesselGeometryIsStored()
-        Sel("cboVesTyp", "Horizontal")
+        Pick("cboVesTyp", "Horizontal")
         Assert.AreEqual({"Horizontal", "Length:"}, {blk.VsType.value, F("lbllength").Text})
-        Sel("cboHeadTyp", "Flat")
+        Pick("cboHeadTyp", "Flat")
         Assert.AreEqual("Flat", blk.HeadType.value)
         TestHost.Type(F("txtlength"), "5")
         Assert.AreEqual(5.0, blk.l.Value("m"))
-        Sel("cbodiamuom", "ft")
+        Pick("cbodiamuom", "ft")
         Assert.AreEqual("4.9212598", F("txtdiam").Text)
         TestHost.Type(F("txtdiam"), "10")
         Assert.AreEqual(3.048, blk.diam.Value("m"), 0.000001)
@@ -143,12 +109,12 @@ Public Class RCSTR3ConfTests
     ' 5
     <Test>
     Public Sub CatalystSettingsAreStored()
-        Sel("cboCatalyst", "Constant")
+        Pick("cboCatalyst", "Constant")
         Assert.AreEqual("Constant", blk.Cat_calc.value)
         Assert.IsFalse(F("txtconstk1").Enabled)
         TestHost.Type(F("txtdeaconst"), "0.02")
         Assert.AreEqual(0.02, blk.Cat_deact.value)
-        Sel("cboDensUOM", "g/cm3")
+        Pick("cboDensUOM", "g/cm3")
         Assert.AreEqual("1.2", F("txtCatDens").Text)
         TestHost.Type(F("txtCatDens"), "1.5")
         Assert.AreEqual(1500.0, blk.CatDensity.Value("kg/m3"), 0.000001)
@@ -164,18 +130,18 @@ Public Class RCSTR3ConfTests
     ' 6
     <Test>
     Public Sub DisengagementSwellingAndOutletFlowAreStored()
-        Sel("cbodiseng", "Bubbly")
-        Sel("cbocoup", "Sheppard")
-        Sel("cboswell", "Local")
+        Pick("cbodiseng", "Bubbly")
+        Pick("cbocoup", "Sheppard")
+        Pick("cboswell", "Local")
         TestHost.Type(F("txtC0"), "1.1")
         Assert.AreEqual({"Bubbly", "Sheppard", "Local", 1.1}, {blk.disengagement.value, blk.coupling_calc.value, blk.alpha_calc.value, blk.C0.value})
         Assert.IsFalse(F("txtFTvf").Enabled)
-        Sel("cboStream", "Drain")
+        Pick("cboStream", "Drain")
         Assert.AreEqual({"Drain", "Bottom", "User-specified", "0.2"}, {blk.OutStream.value, F("txtFlowLoc").Text, F("cboFlowType").Text, F("txtFTvf").Text})
         TestHost.Type(F("txtFTvf"), "0.3")
         TestHost.Type(F("txtFTbeta"), "0.6")
         Assert.AreEqual({0.3, 0.6}, {blk.FlowVF("Drain").value, blk.FlowBeta("Drain").value})
-        Sel("cboFlowType", "Homogeneous")
+        Pick("cboFlowType", "Homogeneous")
         Assert.AreEqual("Homogeneous", blk.FlowType("Drain").value)
         Assert.IsFalse(F("txtFTvf").Enabled)
     End Sub
@@ -183,14 +149,14 @@ Public Class RCSTR3ConfTests
     ' 7
     <Test>
     Public Sub HeatingAndCoolingOptionsValuesAndUnits()
-        Sel("cbohtopt", "Specified Duty")
+        Pick("cbohtopt", "Specified Duty")
         Assert.AreEqual("Specified Duty", blk.heatopt.value)
         Assert.AreEqual({True, False}, {F("txtQr").Enabled, F("txtUA").Enabled})
         TestHost.Type(F("txtQr"), "150")
         Assert.AreEqual(150.0, blk.qr.Value("kW"), 0.000001)
-        Sel("cbohtopt", "Dynamic")
+        Pick("cbohtopt", "Dynamic")
         Assert.AreEqual({"140.0", "True"}, {F("txtTmed").Text, F("txtMassMed").Enabled.ToString})
-        Sel("cbocoolopt", "LMTD")
+        Pick("cbocoolopt", "LMTD")
         Assert.AreEqual({"LMTD", "True"}, {blk.coolopt.value, F("FmCoolTextBox").Enabled.ToString})
         Redisplays("cboQruom qr txtQr MW", "cboflmuom fl_med txtflm kg/s", "cboTmeduom Tmed_out txtTmed K", "cbolamdauom lambdaheat txtlamda J/kg",
                    "cboUAuom UA txtUA W/K", "cboheatcpuom heatcp txtheatcp J/kg/K", "cboTmedinuom Tmed_in txtTmedin F", "cboL_UA_Topuom L_UA_Top txtL_UA_Top ft",
@@ -203,23 +169,23 @@ Public Class RCSTR3ConfTests
     ' 8
     <Test>
     Public Sub EquipmentHeatTransferAndInternals()
-        Sel("QCalComboBox", "Internals Only")
+        Pick("QCalComboBox", "Internals Only")
         Assert.AreEqual("Internals Only", blk.IntHtOpt.value)
         Assert.AreEqual({False, False}, {F("WetCheckBox").Enabled, F("txtuwall").Enabled})
-        Sel("cboEqpOpt", "NoHeatTransfer")
+        Pick("cboEqpOpt", "NoHeatTransfer")
         Assert.AreEqual("NoHeatTransfer", blk.EqHeatOpt.value)
         Assert.IsFalse(F("MWallTextBox").Enabled)
         Assert.IsFalse(Shown("tabHeating", "_tabHeating_TabPage3"))
         F("chkenvht").Checked = True
         Assert.AreEqual({"Yes", "True"}, {blk.EnvHtTrans.value, F("txtuamb").Enabled.ToString})
-        Sel("cboEqpOpt", "HeatTransferVarTemp")
-        Sel("QCalComboBox", "Internals & Wall")
+        Pick("cboEqpOpt", "HeatTransferVarTemp")
+        Pick("QCalComboBox", "Internals & Wall")
         Assert.IsTrue(Shown("tabHeating", "_tabHeating_TabPage3"))
         F("WetCheckBox").Checked = True
         Assert.AreEqual({"Yes", "True", "False"}, {blk.WallWetHtc.value, F("txtuvwall").Enabled.ToString, F("txtuwall").Enabled.ToString})
         TestHost.Type(F("MWallTextBox"), "2500")
         TestHost.Type(F("txtuint"), "600")
-        Sel("cbouintuom", "kW/m2/K")
+        Pick("cbouintuom", "kW/m2/K")
         Assert.AreEqual({2500.0, 600.0, "0.6"}, {blk.M_Vessel.Value("kg"), blk.U_int.Value("W/m2/K"), F("txtuint").Text})
         Redisplays("cbouambuom Uenv txtuamb kW/m2/K", "cbouwalluom u_wall txtuwall kW/m2/K", "cboulwalluom ul_wall txtulwall kW/m2/K", "cbouvwalluom uv_wall txtuvwall kW/m2/K")
     End Sub
@@ -228,13 +194,13 @@ Public Class RCSTR3ConfTests
     <Test>
     Public Sub InitialConditionSpecsSetTheBlockSpecs()
         Tab(4)
-        Sel("_cboinitbasis_1", "Fraction")
+        Pick("_cboinitbasis_1", "Fraction")
         Assert.IsFalse(F("Chktmass").Enabled)
         F("Chkpspec").Checked = True
         Assert.AreEqual({"Initial", "Free", "True", "True"}, {blk.p.spec, blk.E.spec, F("txtpress").Enabled.ToString, F("Chktmass").Enabled.ToString})
         F("Chktspec").Checked = True
         Assert.AreEqual({"Initial", "Free", "Free", "False"}, {blk.T.spec, blk.p.spec, blk.E.spec, F("Chkpspec").Checked.ToString})
-        Sel("cboInert", "TOLUENE")
+        Pick("cboInert", "TOLUENE")
         Assert.AreEqual("TOLUENE", blk.inert.value)
         F("Chkpspec").Checked = True
         Assert.AreEqual({"Initial", "Initial", "Free"}, {blk.p.spec, blk.T.spec, blk.mc("TOLUENE").spec})
@@ -254,15 +220,15 @@ Public Class RCSTR3ConfTests
     Public Sub CompositionGridShowsStoresAndNormalises()
         Tab(4)
         Assert.AreEqual({"kmol", "15.000"}, {F("cbocompuom").Text, Cell("UltraGrid1", 0, 1)})
-        Sel("_cboinitbasis_0", "Mass")
-        Sel("cbocompuom", "tonne")
+        Pick("_cboinitbasis_0", "Mass")
+        Pick("cbocompuom", "tonne")
         Assert.AreEqual("0.270", Cell("UltraGrid1", 0, 1))
         EditCell("UltraGrid1", 1, 1, "0.5", Keys.Enter)
         Assert.AreEqual(500.0, blk.mmc("METHANOL").Value("kg"), 0.000001)
         EditCell("UltraGrid1", 1, 1, "0.9", Keys.Escape)
         Assert.AreEqual({500.0, "0.500"}, {blk.mmc("METHANOL").Value("kg"), Cell("UltraGrid1", 1, 1)})
-        Sel("_cboinitbasis_1", "Fraction")
-        Sel("_cboinitbasis_0", "Mole")
+        Pick("_cboinitbasis_1", "Fraction")
+        Pick("_cboinitbasis_0", "Mole")
         EditCell("UltraGrid1", 0, 1, "0.9", Keys.Enter)
         Assert.AreEqual(0.9, blk.z("WATER").value)
         F("cmdNormalize").PerformClick()
@@ -303,7 +269,7 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual(0.7, blk.IRxnCfgModel(1).RxnAct("R2").value)
         F("List1").SelectedIndex = 0
         F("cmdSel").PerformClick()
-        Sel("CboRxn", "Rx2")
+        Pick("CboRxn", "Rx2")
         Assert.AreEqual({"R3", "0.8"}, {Cell("UltraGrid_Reaction", 0, 1), Cell("UltraGrid_Reaction", 1, 1)})
         EditCell("UltraGrid_Reaction", 1, 1, "0.25", Keys.Enter)
         Assert.AreEqual(0.25, blk.IRxnCfgModel(2).RxnAct("R3").value)
@@ -327,7 +293,7 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual(2061, frm.LastHelpID)
         ' A click on the run status shows the block's values again.
         blk.p.Value("bar") = 3
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F("lblrunstat"), {EventArgs.Empty})
+        Click(F("lblrunstat"))
         Assert.AreEqual("3.0", F("txtpress").Text)
         ' Initialize fixes the holdup of every component but the inert (the block's basis is holdup).
         blk.mc("WATER").spec = "Free"
@@ -345,17 +311,17 @@ Public Class RCSTR3ConfTests
     <Test>
     Public Sub HoldupBasisDropsTheTotalSpecsAndPhaseBasisDropsHoldup()
         Tab(4)
-        Sel("_cboinitbasis_1", "Fraction")
+        Pick("_cboinitbasis_1", "Fraction")
         F("Chkpspec").Checked = True
         F("chktmoles").Checked = True
         Assert.AreEqual("Initial", blk.m.spec)
         F("chktmoles").Checked = False
-        Sel("_cboinitbasis_1", "Holdup")
+        Pick("_cboinitbasis_1", "Holdup")
         Assert.AreEqual({False, False, False}, {F("chktmoles").Enabled, F("VolumeSpecCheck").Enabled, F("cmdNormalize").Enabled})
         Assert.AreEqual({"Initial", "Free"}, {blk.mc("TOLUENE").spec, blk.z("TOLUENE").spec})
-        Sel("_cboinitbasis_1", "Fraction")
-        Sel("_cboinitbasis_2", "Liquid1")
-        Assert.AreEqual({"Fraction"}, DirectCast(F("_cboinitbasis_1"), ComboBox).Items.Cast(Of String).ToArray())
+        Pick("_cboinitbasis_1", "Fraction")
+        Pick("_cboinitbasis_2", "Liquid1")
+        Assert.AreEqual({"Fraction"}, Items("_cboinitbasis_1"))
         Assert.AreEqual({"Initial", "Free"}, {blk.X1("METHANOL").spec, blk.X1("WATER").spec})
     End Sub
 
@@ -387,7 +353,7 @@ Public Class RCSTR3ConfTests
         Tab(5)
         EditCell("UltraGrid_Reaction", 1, 1, "9", Keys.Escape)
         Assert.AreEqual({1.0, "1"}, {blk.IRxnCfgModel(1).RxnAct("R1").value, Cell("UltraGrid_Reaction", 1, 1)})
-        Sel("cboVesTyp", "Spherical")
+        Pick("cboVesTyp", "Spherical")
         Assert.AreEqual({"Horizontal", "0", "False", "Height:"}, {blk.VsType.value, F("txtlength").Text.Trim, F("txtlength").Enabled.ToString, F("lbllength").Text})
     End Sub
 End Class

@@ -3,33 +3,11 @@ Imports Simulator
 ''' <summary>RCSTRConf opened on a reactor block, as the host opens it by its ProgId.</summary>
 <TestFixture>
 Public Class RCSTRConfTests
-    Private win As Form
-    Private blk As Object
-    Private frm As Object
+    Inherits FormTests
 
-    <SetUp>
-    Public Sub OpenForm()
-        win = TestHost.Open("LorraBex38_0.RCSTRConf", "rcstr.blk", blk)
-        frm = TestHost.Ctl(win)
+    Public Sub New()
+        MyBase.New("LorraBex38_0.RCSTRConf", "rcstr.blk")
     End Sub
-
-    <TearDown>
-    Public Sub CloseForm()
-        If Not win.IsDisposed Then win.Close()
-    End Sub
-
-    Private Function F(ByVal name As String) As Object
-        Return TestHost.Field(frm, name)
-    End Function
-
-    Private Sub Pick(ByVal combo As String, ByVal text As String)
-        F(combo).SelectedIndex = F(combo).FindStringExact(text)
-        Assert.AreEqual(text, F(combo).Text, combo)
-    End Sub
-
-    Private Function Tabs(ByVal tab As String) As String
-        Return String.Join("|", CType(F(tab), TabControl).TabPages.Cast(Of TabPage).Select(Function(p) p.Text.Trim()))
-    End Function
 
     Private Function Enabled(ParamArray names As String()) As Boolean()
         Return names.Select(Function(n) CBool(F(n).Enabled)).ToArray()
@@ -43,16 +21,6 @@ Public Class RCSTRConfTests
         Dim g = F("UltraGrid1")
         Return String.Join(" ", Enumerable.Range(0, g.Rows.Count).Select(Function(i) CStr(g.Rows(i).Cells(0).Value) & "=" & CStr(g.Rows(i).Cells(1).Value)))
     End Function
-
-    ''' <summary>Edits a Value cell of the composition grid and ends the edit with a key.</summary>
-    Private Sub EditCell(ByVal row As Integer, ByVal text As String, ByVal key As Keys)
-        Dim g = F("UltraGrid1")
-        g.ActiveCell = g.Rows(row).Cells(1)
-        Assert.IsTrue(g.EnterEditMode())
-        CType(g.Controls(0), DataGridView).EditingControl.Text = text
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, {New KeyEventArgs(key)})
-        TestHost.Pump()
-    End Sub
 
     <Test>
     Public Sub OpeningTitlesFillsAndShowsTheBlock()
@@ -69,8 +37,8 @@ Public Class RCSTRConfTests
         Assert.AreEqual({False, False, False, False, False, False},
                         {F("chkcat").Checked, F("ChkDisengSwt").Checked, F("chkLiqHead").Checked, F("chkRcstrswt").Checked,
                          F("Chkpspec").Checked, F("chkenvht").Checked})
-        Assert.AreEqual("Vessel|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig"))
-        Assert.AreEqual("Heating|Cooling|Equipment", Tabs("tabHeating"))
+        Assert.AreEqual("Vessel|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig", "|"))
+        Assert.AreEqual("Heating|Cooling|Equipment", Tabs("tabHeating", "|"))
     End Sub
 
     <Test>
@@ -121,7 +89,7 @@ Public Class RCSTRConfTests
     <Test>
     Public Sub CatalystTabAndConstants()
         F("chkcat").Checked = True
-        Assert.AreEqual("Vessel|Catalyst|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig"))
+        Assert.AreEqual("Vessel|Catalyst|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig", "|"))
         Assert.IsFalse(F("txtconstk1").Enabled)
         Pick("cboCatalyst", "Time-dependant")
         Assert.AreEqual("Time-dependant", blk.Cat_calc.value)
@@ -131,7 +99,7 @@ Public Class RCSTRConfTests
         TestHost.Type(F("txtdeaconst"), "0.05")
         Assert.AreEqual({0.7, 2.0, 0.05}, {blk.Cat_k3.value, blk.Cat_n.value, blk.Cat_deact.value})
         F("chkcat").Checked = False
-        Assert.AreEqual("Vessel|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig"))
+        Assert.AreEqual("Vessel|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig", "|"))
         Assert.AreEqual(0.0, blk.Cat_deact.value)
     End Sub
 
@@ -139,7 +107,7 @@ Public Class RCSTRConfTests
     Public Sub DisengagementTabAndMethods()
         F("ChkDisengSwt").Checked = True
         Assert.AreEqual("Yes", blk.disengswt.value)
-        Assert.AreEqual("Vessel|Disengagement|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig"))
+        Assert.AreEqual("Vessel|Disengagement|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig", "|"))
         Pick("cbodiseng", "Bubbly")
         Pick("cbocoup", "Omega")
         Pick("cboswell", "DIERS")
@@ -148,7 +116,7 @@ Public Class RCSTRConfTests
         Assert.AreEqual(0.9, blk.C0.value, 0.000001)
         F("ChkDisengSwt").Checked = False
         Assert.AreEqual("No", blk.disengswt.value)
-        Assert.AreEqual("Vessel|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig"))
+        Assert.AreEqual("Vessel|Heat Transfer|Holdups|Reactions", Tabs("SSTabrcstrconfig", "|"))
     End Sub
 
     <Test>
@@ -213,7 +181,7 @@ Public Class RCSTRConfTests
     Public Sub EquipmentHeatTransferAndInternals()
         Pick("cboEqpOpt", "HeatTransferVarTemp")
         Assert.AreEqual("HeatTransferVarTemp", blk.EqHeatOpt.value)
-        Assert.AreEqual("Heating|Cooling|Equipment|Internals", Tabs("tabHeating"))
+        Assert.AreEqual("Heating|Cooling|Equipment|Internals", Tabs("tabHeating", "|"))
         Assert.AreEqual({True, True, True, False}, Enabled("cboqcal", "chkwetp", "txtawall", "txtuamb"))
         F("chkwetp").Checked = True
         Assert.AreEqual("Yes", blk.WallWetHtc.value)
@@ -229,7 +197,7 @@ Public Class RCSTRConfTests
         Pick("cbouintuom", "W/m2/K")
         Assert.AreEqual("600.0", F("txtuint").Text)
         Pick("cboEqpOpt", "NoHeatTransfer")
-        Assert.AreEqual("Heating|Cooling|Equipment", Tabs("tabHeating"))
+        Assert.AreEqual("Heating|Cooling|Equipment", Tabs("tabHeating", "|"))
         Assert.AreEqual({False, True}, Enabled("txtmwall", "txtuamb"))
     End Sub
 
@@ -265,10 +233,10 @@ Public Class RCSTRConfTests
         Assert.AreEqual("Water=360.000 Ethanol=690.000 AceticAcid=300.000", GridValues())
         Pick("cbocompuom", "lb")
         Assert.AreEqual("793.664", F("UltraGrid1").Rows(0).Cells(1).Value)
-        EditCell(1, "1000", Keys.Enter)
+        EditCell("UltraGrid1", 1, 1, "1000", Keys.Enter)
         Assert.AreEqual(1000.0, blk.mmc("Ethanol").Value("lb"), 0.000001)
         Assert.AreEqual("1000.000", F("UltraGrid1").Rows(1).Cells(1).Value)
-        EditCell(2, "5", Keys.Escape)
+        EditCell("UltraGrid1", 2, 1, "5", Keys.Escape)
         Assert.AreEqual(300.0, blk.mmc("AceticAcid").Value("kg"), 0.000001)
         Assert.AreEqual("661.387", F("UltraGrid1").Rows(2).Cells(1).Value)
 
@@ -316,7 +284,7 @@ Public Class RCSTRConfTests
         Assert.AreEqual("OK", F("lblrunstat").Text)
 
         blk.T.Value("C") = 95
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(F("lblrunstat"), {EventArgs.Empty})
+        Click(F("lblrunstat"))
         Assert.AreEqual("95.0", F("txttemp").Text)
 
         ' Closing drops the component spec, keeps the pressure and total mass specs.

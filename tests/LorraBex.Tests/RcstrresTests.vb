@@ -4,29 +4,15 @@ Imports Simulator
 ''' <summary>Rcstrres opened on a reactor's results block, as the host opens it.</summary>
 <TestFixture>
 Public Class RcstrresTests
-    Private win As Form
-    Private blk As Object
-    Private frm As Object
-    Private file As String
+    Inherits FormTests
 
-    <SetUp>
-    Public Sub OpenForm()
-        win = TestHost.Open("LorraBex38_0.RCSTRRes", "rcstrres.blk", blk)
-        frm = TestHost.Ctl(win)
-        file = blk.GetType().GetField("file", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(blk)
+    Public Sub New()
+        MyBase.New("LorraBex38_0.RCSTRRes", "rcstrres.blk")
     End Sub
-
-    <TearDown>
-    Public Sub CloseForm()
-        win.Close()
-    End Sub
-
-    Private Function F(ByVal name As String) As Object
-        Return TestHost.Field(frm, name)
-    End Function
 
     ''' <summary>Changes a line of the block file, as the simulator does while it runs.</summary>
     Private Sub Rewrite(ByVal name As String, ByVal line As String)
+        Dim file As String = blk.GetType().GetField("file", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(blk)
         Dim lines = IO.File.ReadAllLines(file).Select(Function(l) If(l.StartsWith(name & " ="), line, l)).ToArray()
         IO.File.WriteAllLines(file, lines)
         IO.File.SetLastWriteTimeUtc(file, Date.UtcNow.AddSeconds(5))
