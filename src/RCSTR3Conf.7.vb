@@ -82,6 +82,10 @@ Partial Public Class RCSTR3Conf
         Utils.InitCboUOM(cboulwalluom, ControlContext.ul_wall)
         Utils.InitCboUOM(cbouvwalluom, ControlContext.uv_wall)
         Utils.InitCboUOM(cbouwalluom, ControlContext.u_wall)
+        ' The wet-wall box before EqpOpt, whose handler reads it; its handler sets the wall
+        ' coefficient fields also when the box stays unchecked.
+        WetCheckBox.Checked = (ControlContext.WallWetHtc.value = "Yes")
+        chkwetp_Click()
         ' EqpOpt before the internal option: its handler runs cboEqpOpt_Click again.
         Utils.InitCbo(cboEqpOpt, ControlContext.EqHeatOpt)
         Utils.InitCbo(QCalComboBox, ControlContext.IntHtOpt)

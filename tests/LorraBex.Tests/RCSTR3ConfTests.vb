@@ -149,15 +149,19 @@ Public Class RCSTR3ConfTests
     ' 7
     <Test>
     Public Sub HeatingAndCoolingOptionsValuesAndUnits()
+        Tab(3)
         Pick("cbohtopt", "Specified Duty")
         Assert.AreEqual("Specified Duty", blk.heatopt.value)
-        Assert.AreEqual({True, False}, {F("txtQr").Enabled, F("txtUA").Enabled})
+        Assert.AreEqual({True, False, True, False}, {F("txtQr").Enabled, F("txtUA").Enabled, F("txtQr").Visible, F("txtUA").Visible})
         TestHost.Type(F("txtQr"), "150")
         Assert.AreEqual(150.0, blk.qr.Value("kW"), 0.000001)
         Pick("cbohtopt", "Dynamic")
         Assert.AreEqual({"140.0", "True"}, {F("txtTmed").Text, F("txtMassMed").Enabled.ToString})
+        Assert.AreEqual({True, True, False}, {F("txtUA").Visible, F("txtTmedin").Visible, F("txtlamda").Visible})
+        F("tabHeating").SelectedIndex = 1
         Pick("cbocoolopt", "LMTD")
         Assert.AreEqual({"LMTD", "True"}, {blk.coolopt.value, F("FmCoolTextBox").Enabled.ToString})
+        Assert.AreEqual({True, False, True, False}, {F("txtuacool").Visible, F("QCoolrTextBox").Visible, F("FmCoolTextBox").Visible, F("txtTcool").Visible})
         Redisplays("cboQruom qr txtQr MW", "cboflmuom fl_med txtflm kg/s", "cboTmeduom Tmed_out txtTmed K", "cbolamdauom lambdaheat txtlamda J/kg",
                    "cboUAuom UA txtUA W/K", "cboheatcpuom heatcp txtheatcp J/kg/K", "cboTmedinuom Tmed_in txtTmedin F", "cboL_UA_Topuom L_UA_Top txtL_UA_Top ft",
                    "cboL_UA_Botuom L_UA_Bot txtL_UA_Bot cm", "cboMassMedUOM Mass_med txtMassMed lb", "cboTventuom tvent txtTvent K",
@@ -169,6 +173,8 @@ Public Class RCSTR3ConfTests
     ' 8
     <Test>
     Public Sub EquipmentHeatTransferAndInternals()
+        ' The block's wall is not wet: the wet-wall coefficients are off from the start.
+        Assert.AreEqual({False, False, True}, {F("txtuvwall").Enabled, F("txtulwall").Enabled, F("txtuwall").Enabled})
         Pick("QCalComboBox", "Internals Only")
         Assert.AreEqual("Internals Only", blk.IntHtOpt.value)
         Assert.AreEqual({False, False}, {F("WetCheckBox").Enabled, F("txtuwall").Enabled})
