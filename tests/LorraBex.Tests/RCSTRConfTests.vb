@@ -139,10 +139,14 @@ Public Class RCSTRConfTests
 
     <Test>
     Public Sub HeatingOptionFieldsAndUnits()
+        F("SSTabrcstrconfig").SelectedTab = F("_SSTabrcstrconfig_TabPage3")
+        TestHost.Pump()
         Assert.AreEqual({True, False, False}, Enabled("txtQr", "txtUA", "txtflm"))
+        Assert.AreEqual({True, False}, {F("txtQr").Visible, F("txtUA").Visible})
         Pick("cbohtopt", "LMTD")
         Assert.AreEqual("LMTD", blk.heatopt.value)
         Assert.AreEqual({False, False, True, True, True, True, False}, Enabled("txtQr", "txtTmed", "txtUA", "txtflm", "txtheatcp", "txtTmedin", "txtlamda"))
+        Assert.AreEqual({False, True, True, False}, {F("txtQr").Visible, F("txtUA").Visible, F("txtheatcp").Visible, F("txtlamda").Visible})
         TestHost.Type(F("txtflm"), "500")
         Assert.AreEqual(500.0, blk.fl_med.Value("kg/h"), 0.000001)
         Pick("cboTmedinuom", "K")
@@ -153,6 +157,7 @@ Public Class RCSTRConfTests
         Assert.AreEqual("5000.0", F("txtUA").Text)
         Pick("cbohtopt", "Condensing")
         Assert.AreEqual({True, True, False}, Enabled("txtTmed", "txtlamda", "txtflm"))
+        Assert.AreEqual({True, False}, {F("txtlamda").Visible, F("txtheatcp").Visible})
         TestHost.Type(F("txtlamda"), "2000")
         Assert.AreEqual(2000.0, blk.lambdaheat.Value("kJ/kg"), 0.000001)
     End Sub
@@ -160,9 +165,13 @@ Public Class RCSTRConfTests
     <Test>
     Public Sub CoolingOptionFieldsAndVentTemperature()
         Assert.AreEqual({False, False, False}, Enabled("txtQcoolr", "txtTcool", "txtfmcool"))
+        F("SSTabrcstrconfig").SelectedTab = F("_SSTabrcstrconfig_TabPage3")
+        F("tabHeating").SelectedTab = F("_tabHeating_TabPage1")
+        TestHost.Pump()
         Pick("cbocoolopt", "Constant Temperature")
         Assert.AreEqual("Constant Temperature", blk.coolopt.value)
         Assert.AreEqual({False, True, True, False}, Enabled("txtQcoolr", "txtTcool", "txtuacool", "txtfmcool"))
+        Assert.AreEqual({False, True, True, False}, {F("txtQcoolr").Visible, F("txtTcool").Visible, F("txtuacool").Visible, F("txtfmcool").Visible})
         Pick("cbotcooluom", "K")
         Assert.AreEqual("293.15", F("txtTcool").Text)
         TestHost.Type(F("txtTcool"), "300")
