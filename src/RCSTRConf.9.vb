@@ -105,7 +105,6 @@ Partial Public Class RCSTRConf
         If ControlContext.Cat_deact.Value <> 0 Then chkcat.Checked = True Else chkcat.Checked = False
         chkcat_Click()
         If ControlContext.disengswt.Value = "Yes" Then ChkDisengSwt.Checked = True Else ChkDisengSwt.Checked = False
-        RCSTRext_update()
 
         Update_values()
     End Sub
