@@ -220,11 +220,12 @@ Partial Class Flash2Conf
         Utils.InitCboUOM(cbotmolesuom, ControlContext.m)
         Utils.InitCboUOM(cbovolluom, ControlContext.Vl)
 
-        'option combos (cbohtopt also fills the medium temperature unit)
-        Utils.InitCbo(cbohtopt, ControlContext.heatopt)
-        Utils.InitCbo(cbocoolopt, ControlContext.coolopt)
+        'option combos (the heating and cooling options, after the phases, enable their level
+        'fields; cbohtopt also fills the medium temperature unit)
         Utils.InitCbo(cboComponent, ControlContext.componentlist)
         Utils.InitCbo(cboValidPhase, ControlContext.ValidPhases)
+        Utils.InitCbo(cbohtopt, ControlContext.heatopt)
+        Utils.InitCbo(cbocoolopt, ControlContext.coolopt)
         Utils.InitCbo(cboVesTyp, ControlContext.Orientation)
         Utils.InitCbo(cboHeadTyp, ControlContext.HeadType)
         Utils.InitCbo(cboCatalyst, ControlContext.Cat_calc)

@@ -157,6 +157,8 @@ Public Class Flash2ConfTests
     <Test>
     Public Sub HeatingAndCoolingOptionsEnableTheirFields()
         ShowTab("SSTabrcstrconfig", "Heat Transfer")
+        ' As loaded, while the tab was hidden: UA for Constant Temperature, the inlet temperature.
+        Assert.AreEqual({True, True}, {F("txtUA").Visible, F("txtTmedin").Visible})
         Pick("cbohtopt", "Specified Duty")
         Assert.AreEqual("Specified Duty", blk.heatopt.value)
         Assert.AreEqual({True, False, False}, {F("txtQr").Visible, F("txtUA").Visible, F("txtTmed").Enabled})
@@ -176,6 +178,7 @@ Public Class Flash2ConfTests
         Assert.AreEqual("2000.0", F("txtUA").Text)
 
         ShowTab("tabHeating", "Cooling")
+        Assert.AreEqual({True, True, False}, {F("QcoolRoomTextBox").Visible, F("txtTcool").Visible, F("txtL_UACool_Top").Enabled})
         Pick("cbocoolopt", "LMTD")
         Assert.AreEqual("LMTD", blk.coolopt.value)
         Assert.AreEqual({False, True, True, False}, {F("QcoolRoomTextBox").Visible, F("FmcoolTextBox").Visible, F("CpcoolTextBox").Enabled, F("txtTcool").Visible})
