@@ -556,9 +556,10 @@ RxnError:
 
     Private Sub chkspec_enable()
         Dim mflg, enable_flg As Boolean
-        ' Totals are offered when the inert is "None" and pressure or temperature is checked, or
-        ' when both are checked; once one is checked only that one stays enabled.
-        enable_flg = (cboInert.Text = "None" And (Chkpspec.Checked Or Chktspec.Checked)) Or (Chkpspec.Checked And Chktspec.Checked)
+        ' Totals are offered on a Fraction basis only (as cboinitbasis_Click leaves them), when the
+        ' inert is "None" and pressure or temperature is checked, or when both are checked; once
+        ' one is checked only that one stays enabled.
+        enable_flg = _cboinitbasis_1.Text <> "Holdup" And ((cboInert.Text = "None" And (Chkpspec.Checked Or Chktspec.Checked)) Or (Chkpspec.Checked And Chktspec.Checked))
         mflg = Not (Chktmass.Checked Or chktmoles.Checked Or Chkvlspec.Checked Or chkadspec.Checked)
         Chktmass.Enabled = enable_flg And (mflg Or Chktmass.Checked)
         chktmoles.Enabled = enable_flg And (mflg Or chktmoles.Checked)

@@ -261,6 +261,8 @@ Public Class Flash2ConfTests
         Assert.AreEqual({"Total"}, Items("_cboinitbasis_2"))
         Assert.AreEqual({"10.000", "kmol"}, {Cell("UltraGrid1", 0, 1), F("cbocompuom").Text})
         Assert.IsFalse(F("cmdNormalize").Enabled)
+        Check("Chkpspec", True)
+        Assert.IsFalse(F("Chktmass").Enabled)
         Pick("cbocompuom", "mol")
         Assert.AreEqual("10000.000", Cell("UltraGrid1", 0, 1))
         EditCell("UltraGrid1", 1, 1, "500", Keys.Enter)
