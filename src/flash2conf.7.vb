@@ -581,7 +581,7 @@ RxnError:
     End Sub
 
     ' Each total spec box: the boxes follow, then the component specs are reset and, for a
-    ' checked box, set again with that total.
+    ' checked box, set again with that total; the degrees label follows either way.
     Private Sub Chktmass_Click() Handles Chktmass.CheckStateChanged
         TotalSpec_Click(Chktmass)
     End Sub
@@ -602,7 +602,7 @@ RxnError:
         If boolInitForm Then Exit Sub
         chkspec_enable()
         mass_spec_reset()
-        If chk.Checked = True Then mass_spec()
+        If chk.Checked = True Then mass_spec() Else Check_DOF()
     End Sub
 
     Private Sub CboRxn_Click() Handles CboRxn.SelectedIndexChanged

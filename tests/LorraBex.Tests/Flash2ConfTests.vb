@@ -236,8 +236,9 @@ Public Class Flash2ConfTests
         Reload()
         Assert.AreEqual({"Fraction"}, Items("_cboinitbasis_1"))
         Assert.IsTrue(F("chktmoles").Checked)
+        blk.L_Tank.spec = "Fixed"
         Check("chktmoles", False)
-        Assert.AreEqual({"Free", "Initial"}, {blk.m.spec, blk.z("Water").spec})
+        Assert.AreEqual({"Free", "Initial", "Overspecified"}, {blk.m.spec, blk.z("Water").spec, F("lblDOF").Text})
 
         ' Without a pad component, pressure and temperature exclude each other.
         Check("Chktspec", True)
