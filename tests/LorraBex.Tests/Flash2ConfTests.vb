@@ -157,6 +157,8 @@ Public Class Flash2ConfTests
     <Test>
     Public Sub HeatingAndCoolingOptionsEnableTheirFields()
         ShowTab("SSTabrcstrconfig", "Heat Transfer")
+        ' As loaded, while the tab was hidden: UA for Constant Temperature, the inlet temperature.
+        Assert.AreEqual({True, True}, {F("txtUA").Visible, F("txtTmedin").Visible})
         Pick("cbohtopt", "Specified Duty")
         Assert.AreEqual("Specified Duty", blk.heatopt.value)
         Assert.AreEqual({True, False, False}, {F("txtQr").Visible, F("txtUA").Visible, F("txtTmed").Enabled})
@@ -176,6 +178,7 @@ Public Class Flash2ConfTests
         Assert.AreEqual("2000.0", F("txtUA").Text)
 
         ShowTab("tabHeating", "Cooling")
+        Assert.AreEqual({True, True, False}, {F("QcoolRoomTextBox").Visible, F("txtTcool").Visible, F("txtL_UACool_Top").Enabled})
         Pick("cbocoolopt", "LMTD")
         Assert.AreEqual("LMTD", blk.coolopt.value)
         Assert.AreEqual({False, True, True, False}, {F("QcoolRoomTextBox").Visible, F("FmcoolTextBox").Visible, F("CpcoolTextBox").Enabled, F("txtTcool").Visible})
@@ -233,8 +236,9 @@ Public Class Flash2ConfTests
         Reload()
         Assert.AreEqual({"Fraction"}, Items("_cboinitbasis_1"))
         Assert.IsTrue(F("chktmoles").Checked)
+        blk.L_Tank.spec = "Fixed"
         Check("chktmoles", False)
-        Assert.AreEqual({"Free", "Initial"}, {blk.m.spec, blk.z("Water").spec})
+        Assert.AreEqual({"Free", "Initial", "Overspecified"}, {blk.m.spec, blk.z("Water").spec, F("lblDOF").Text})
 
         ' Without a pad component, pressure and temperature exclude each other.
         Check("Chktspec", True)
@@ -258,6 +262,8 @@ Public Class Flash2ConfTests
         Assert.AreEqual({"Total"}, Items("_cboinitbasis_2"))
         Assert.AreEqual({"10.000", "kmol"}, {Cell("UltraGrid1", 0, 1), F("cbocompuom").Text})
         Assert.IsFalse(F("cmdNormalize").Enabled)
+        Check("Chkpspec", True)
+        Assert.IsFalse(F("Chktmass").Enabled)
         Pick("cbocompuom", "mol")
         Assert.AreEqual("10000.000", Cell("UltraGrid1", 0, 1))
         EditCell("UltraGrid1", 1, 1, "500", Keys.Enter)
