@@ -90,23 +90,9 @@ Partial Public Class VBUtils_class
     ''' to be saved, just puts the stored value back.</summary>
     Public Sub GridEdit_CheckandSet(ByVal cell As UltraGridCell, ByVal var As Object, ByVal units As Object, ByVal format As String, ByVal saveChanges As Boolean)
         If cell Is Nothing OrElse var Is Nothing Then Exit Sub
-        Dim u As String = If(units Is Nothing, "", CStr(units))
-        Dim current As Boolean = (u = "" OrElse String.Equals(u.Replace(" ", ""), "CurrentUnits", StringComparison.OrdinalIgnoreCase))
-        Dim text As String = cell.Text
-        If saveChanges AndAlso IsNumeric(text) Then
-            If current Then
-                var.value = CDbl(text)
-            Else
-                var.Value(u) = CDbl(text)
-            End If
-        End If
-        Dim stored As Object
-        If current Then
-            stored = var.value
-        Else
-            stored = var.Value(u)
-        End If
-        cell.Value = FormatAsString(stored, format)
+        Dim u As String = CStr(units)
+        If saveChanges AndAlso IsNumeric(cell.Text) Then StoreValue(var, u, cell.Text)
+        cell.Value = FormatAsString(ReadValue(var, u), format)
     End Sub
 
 End Class

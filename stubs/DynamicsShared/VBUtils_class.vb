@@ -58,14 +58,24 @@ Public Class VBUtils_class
         Return GetOCXWhWnd(New IntPtr(hWnd))
     End Function
 
+    ''' <summary>"", "CurrentUnits" or "Current Units": the variable's own units.</summary>
     Private Shared Function IsCurrent(ByVal units As String) As Boolean
-        Return units Is Nothing OrElse units = "" OrElse units.Replace(" ", "") = CurrentUnits
+        Return units Is Nothing OrElse units = "" OrElse String.Equals(units.Replace(" ", ""), CurrentUnits, StringComparison.OrdinalIgnoreCase)
     End Function
 
     Private Shared Function ReadValue(ByVal var As Object, ByVal units As String) As Object
         If IsCurrent(units) Then Return var.value
         Return var.Value(units)
     End Function
+
+    ''' <summary>Stores a typed number in the variable, in the given units.</summary>
+    Private Shared Sub StoreValue(ByVal var As Object, ByVal units As String, ByVal text As String)
+        If IsCurrent(units) Then
+            var.value = CDbl(text)
+        Else
+            var.Value(units) = CDbl(text)
+        End If
+    End Sub
 
     ''' <summary>Fills the combo with the variable's allowed values and selects its value.</summary>
     Public Sub InitCbo(ByVal cbo As ComboBox, ByVal var As Object)
@@ -113,13 +123,7 @@ Public Class VBUtils_class
     ''' <summary>Stores a typed number in the given units and shows the stored value; any other
     ''' text is replaced by the stored value.</summary>
     Public Sub Numbox_CheckandSet(ByVal txt As TextBox, ByVal var As Object, ByVal units As String)
-        If IsNumeric(txt.Text) Then
-            If IsCurrent(units) Then
-                var.value = CDbl(txt.Text)
-            Else
-                var.Value(units) = CDbl(txt.Text)
-            End If
-        End If
+        If IsNumeric(txt.Text) Then StoreValue(var, units, txt.Text)
         txt.Text = FormatAsString(ReadValue(var, units), numform)
     End Sub
 

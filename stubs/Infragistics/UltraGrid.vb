@@ -22,7 +22,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Private ReadOnly _view As GridView
         Private ReadOnly _layout As New UltraGridLayout()
         Private ReadOnly _rows As New RowsCollection()
-        Private _dataSource As Object
         Private _data As UltraDataSource
 
         Private _editCell As UltraGridCell      ' cell in edit mode
@@ -78,13 +77,12 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' InitializeLayout (not for Nothing).</summary>
         Public Property DataSource As Object
             Get
-                Return _dataSource
+                Return _data
             End Get
             Set(value As Object)
                 If value IsNot Nothing AndAlso TypeOf value IsNot UltraDataSource Then
                     Throw New NotSupportedException("This grid binds to an UltraDataSource only.")
                 End If
-                _dataSource = value
                 _data = CType(value, UltraDataSource)
                 Rebind()
             End Set
@@ -283,14 +281,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim text As String = Nothing
             If Not cancel Then
                 If _inBeforeExit Then Return False
-                Dim be As New BeforeExitEditModeEventArgs()
-                _inBeforeExit = True
-                Try
-                    RaiseEvent BeforeExitEditMode(Me, be)
-                Finally
-                    _inBeforeExit = False
-                End Try
-                If be.Cancel OrElse _editCell Is Nothing Then Return False
+                If Not AllowExit() OrElse _editCell Is Nothing Then Return False
                 text = GetCellText(_editCell)
             End If
             Dim hadFocus = _view.ContainsFocus
@@ -332,6 +323,15 @@ Namespace Infragistics.Win.UltraWinGrid
                 e.Cancel = True
                 Return
             End If
+            If AllowExit() Then
+                _pendingText = GetCellText(_editCell)
+            Else
+                e.Cancel = True
+            End If
+        End Sub
+
+        ' Raises BeforeExitEditMode; True when no handler cancels the end of the edit.
+        Private Function AllowExit() As Boolean
             Dim be As New BeforeExitEditModeEventArgs()
             _inBeforeExit = True
             Try
@@ -339,12 +339,8 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _inBeforeExit = False
             End Try
-            If be.Cancel Then
-                e.Cancel = True
-            Else
-                _pendingText = GetCellText(_editCell)
-            End If
-        End Sub
+            Return Not be.Cancel
+        End Function
 
         Private Sub View_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs)
             If _rebinding OrElse _selfExit OrElse _editCell Is Nothing Then Return
