@@ -42,7 +42,6 @@ Public Class Variable
             Else
                 m_value = v
             End If
-            Parent.Changed()
         End Set
     End Property
 
@@ -74,7 +73,6 @@ Public Class Variable
 
     Public Sub Reset(ByVal what As String)
         If what.ToLower() = "spec" Then spec = fileSpec Else m_value = fileValue
-        Parent.Changed()
     End Sub
 
     ''' <summary>Takes a value, spec and flags as read from the block file.</summary>
@@ -147,15 +145,12 @@ Public Class Block
     Private ReadOnly vars As New Dictionary(Of String, Variable)(StringComparer.OrdinalIgnoreCase)
     Private ReadOnly file As String
     Private loaded As Date
-    Private updatesOff As Integer
 
     Public Property name As String = ""
     Public Property TypeName As String = ""
     Public Property Path As String = ""
     Public ReadOnly Property Parent As New Flowsheet
     Public ReadOnly Property Application As New HostApplication
-    ''' <summary>How many times the block told the host its variables changed.</summary>
-    Public Property Updates As Integer
 
     Private Sub New(ByVal file As String)
         MyBase.New(Nothing, "")
@@ -183,17 +178,12 @@ Public Class Block
         If IO.File.GetLastWriteTimeUtc(file) > loaded Then Read()
     End Sub
 
+    ''' <summary>The stand-in applies each change at once: batching changes between these two
+    ''' calls is accepted and changes nothing.</summary>
     Public Sub DisableIncrementalUpdate()
-        updatesOff += 1
     End Sub
 
     Public Sub EnableIncrementalUpdate()
-        updatesOff -= 1
-        Changed()
-    End Sub
-
-    Friend Sub Changed()
-        If updatesOff = 0 Then Updates += 1
     End Sub
 
     Public ReadOnly Property Variables As IEnumerable(Of Variable)
@@ -240,8 +230,8 @@ Public Class Block
         For Each raw As String In IO.File.ReadAllLines(file)
             Dim line As String = raw.Trim()
             If line = "" OrElse line.StartsWith("#") Then Continue For
-            Dim words As List(Of String) = Split(line.TrimStart("@"c))
             If line.StartsWith("@") Then
+                Dim words As List(Of String) = Split(line.TrimStart("@"c))
                 If Not firstRead Then Continue For
                 Select Case words(0).ToLower()
                     Case "name" : name = words(1)

@@ -56,8 +56,12 @@ Public Class Flowsheet
     Public ReadOnly Property name As String = "Flowsheet"
     Public ReadOnly Property StructureContainers As New List(Of StructureContainer)
 
+    Private Function Container(ByVal name As String) As StructureContainer
+        Return StructureContainers.Find(Function(c) String.Equals(c.name, name, StringComparison.OrdinalIgnoreCase))
+    End Function
+
     Public Function AddStructureContainer(ByVal name As String) As StructureContainer
-        Dim found As StructureContainer = StructureContainers.Find(Function(c) String.Equals(c.name, name, StringComparison.OrdinalIgnoreCase))
+        Dim found As StructureContainer = Container(name)
         If found Is Nothing Then
             found = New StructureContainer(name)
             StructureContainers.Add(found)
@@ -68,12 +72,12 @@ Public Class Flowsheet
     ''' <summary>The structure at "Container.Name".</summary>
     Public Function resolve(ByVal path As String) As FlowsheetStructure
         Dim parts As String() = path.Split("."c)
-        Return AddStructureContainer(parts(0)).structures.Find(Function(s) String.Equals(s.name, parts(1), StringComparison.OrdinalIgnoreCase))
+        Return Container(parts(0)).structures.Find(Function(s) String.Equals(s.name, parts(1), StringComparison.OrdinalIgnoreCase))
     End Function
 
     ''' <summary>A container by its name, as in Flowsheet.Reactions.</summary>
     Public Overrides Function TryGetMember(ByVal binder As Dynamic.GetMemberBinder, ByRef result As Object) As Boolean
-        result = StructureContainers.Find(Function(c) String.Equals(c.name, binder.Name, StringComparison.OrdinalIgnoreCase))
+        result = Container(binder.Name)
         Return result IsNot Nothing
     End Function
 End Class
