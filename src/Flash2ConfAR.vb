@@ -176,6 +176,7 @@ Partial Public Class Flash2Conf
             Next j
             ControlContext.iRxnCfg(i).value = StructureName
         Next i
+        BuildTable2()
     End Sub
 
     Public Sub AddStructure(ByRef StructName As String)

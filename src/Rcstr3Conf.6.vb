@@ -646,9 +646,10 @@ ErrHandler:
             txttemp.Enabled = False
             lbltemp.Enabled = False
             cbotempuom.Enabled = False
-            If Chkpspec.Checked = False Or cboInert.Text = "None" Or cboInert.Text = "" Then
+            ' Undoes what the checked branch freed: energy, unless an initial pressure holds it.
+            If Chkpspec.Checked = False Or ControlContext.p.spec = "Fixed" Then
                 ControlContext.E.Reset("spec")
-            Else
+            ElseIf cboInert.Text <> "None" And cboInert.Text <> "" Then
                 ControlContext.mc(cboInert.Text).Reset("spec")
             End If
             ControlContext.T.Reset("spec")

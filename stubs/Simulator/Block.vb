@@ -1,20 +1,24 @@
 ' Stand-in for the process simulator's block objects, which the forms get as ControlContext. A
 ' block is read from a plain text file, one variable a line:
 '   name = value [unit] [spec=Free|Initial|Fixed] [kind=algebraic|state] [allowed=A|B|C]
-' (a value with spaces in double quotes; names may be indexed, e.g. mc(Water) or
-' IRxnCfgModel(1).RxnAct("R1")), and a few lines for the block and its flowsheet:
+'          [default=value] [defaultspec=Free|Initial|Fixed]
+' (a value with spaces in double quotes; names may be indexed, e.g. mc(Water); the defaults, which
+' Reset puts back, are the saved value and spec where a line gives none). A reaction set's
+' variables stand under its name, e.g. Reactions.R1.RxnAct("A"); IRxnCfgModel(i) reaches those of
+' the set that iRxnCfg(i) names. A few lines for the block and its flowsheet:
 '   @name R1   @path Flowsheet.R1   @type RCSTR   @specs <specs the block needs>
 '   @complist <list> <component> ...   @structure <container> <name> <type>
 ' Members are reached by late binding, as the host's are: cc.T, cc.mc("Water"), cc.Resolve("T").
 Imports System.Dynamic
 Imports System.IO
 Imports System.Globalization
+Imports System.Text.RegularExpressions
 
 ''' <summary>A variable of a block: its value in base units, the units it is shown in, its spec.</summary>
 Public Class Variable
     Private m_value As Object
-    Private fileValue As Object
-    Private fileSpec As String
+    Private defaultValue As Object
+    Private defaultSpec As String
 
     Public ReadOnly Property name As String
     Public ReadOnly Property Parent As Block
@@ -72,32 +76,33 @@ Public Class Variable
     End Property
 
     Public Sub Reset(ByVal what As String)
-        If what.ToLower() = "spec" Then spec = fileSpec Else m_value = fileValue
+        If what.ToLower() = "spec" Then spec = defaultSpec Else m_value = defaultValue
     End Sub
 
-    ''' <summary>Takes a value, spec and flags as read from the block file.</summary>
+    ''' <summary>Takes a value, spec, defaults and flags as read from the block file.</summary>
     Friend Sub Load(ByVal text As String, ByVal unit As String, ByVal attrs As Dictionary(Of String, String))
-        Dim d As Double
         If Units = "" Then Units = unit
-        If Double.TryParse(text, NumberStyles.Float, CultureInfo.InvariantCulture, d) Then
-            m_value = UnitTable.ToBase(d, unit)
-        Else
-            m_value = text
-        End If
-        fileValue = m_value
+        m_value = Parse(text, unit)
+        defaultValue = If(attrs.ContainsKey("default"), Parse(attrs("default"), unit), m_value)
         If attrs.ContainsKey("spec") Then spec = attrs("spec")
-        fileSpec = spec
+        defaultSpec = If(attrs.ContainsKey("defaultspec"), attrs("defaultspec"), spec)
         IsAlgebraicVariable = attrs.ContainsKey("kind") AndAlso attrs("kind") = "algebraic"
         IsStateVariable = attrs.ContainsKey("kind") AndAlso attrs("kind") = "state"
         If attrs.ContainsKey("allowed") Then ValidValues = New List(Of String)(attrs("allowed").Split("|"c))
     End Sub
 
+    Private Shared Function Parse(ByVal text As String, ByVal unit As String) As Object
+        Dim d As Double
+        If Double.TryParse(text, NumberStyles.Float, CultureInfo.InvariantCulture, d) Then Return UnitTable.ToBase(d, unit)
+        Return text
+    End Function
+
     Friend Sub LoadLike(ByVal other As Variable)
         m_value = If(TypeOf other.m_value Is Double, CObj(0.0), CObj(""))
-        fileValue = m_value
+        defaultValue = m_value
         Units = other.Units
-        spec = other.spec
-        fileSpec = spec
+        defaultSpec = other.defaultSpec
+        spec = defaultSpec
     End Sub
 End Class
 
@@ -192,8 +197,14 @@ Public Class Block
         End Get
     End Property
 
-    Private Shared Function Key(ByVal path As String) As String
-        Return path.Replace("""", "").Replace(" ", "")
+    ''' <summary>The key of a path; IRxnCfgModel(i) stands for the reaction set iRxnCfg(i) names.</summary>
+    Private Function Key(ByVal path As String) As String
+        Dim k As String = path.Replace("""", "").Replace(" ", "")
+        Dim model As Match = Regex.Match(k, "^IRxnCfgModel(\(\d+\))", RegexOptions.IgnoreCase)
+        If model.Success AndAlso vars.ContainsKey("iRxnCfg" & model.Groups(1).Value) Then
+            k = CStr(vars("iRxnCfg" & model.Groups(1).Value).Value) & k.Substring(model.Length)
+        End If
+        Return k
     End Function
 
     ''' <summary>The variable at this path; a new entry of an indexed array that exists already;
@@ -260,7 +271,7 @@ Public Class Block
     ''' <summary>Splits a line at blanks; double quotes keep blanks in a word.</summary>
     Private Shared Function Split(ByVal text As String) As List(Of String)
         Dim words As New List(Of String)
-        For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(text, """([^""]*)""|(\S+)")
+        For Each m As Match In Regex.Matches(text, """([^""]*)""|(\S+)")
             words.Add(If(m.Groups(1).Success, m.Groups(1).Value, m.Groups(2).Value))
         Next
         Return words

@@ -22,10 +22,10 @@ Public Class Simulation
     Public Property SpecsNeeded As Integer
     Public ReadOnly Property Properties As New SimProperties
 
-    ''' <summary>Degrees of freedom: the specs the block needs less those it fixes.</summary>
+    ''' <summary>Degrees of freedom: the specs the block needs less those given, Initial or Fixed.</summary>
     Public ReadOnly Property degrees As Integer
         Get
-            Return SpecsNeeded - Block.Variables.Count(Function(v) v.spec = "Fixed")
+            Return SpecsNeeded - Block.Variables.Count(Function(v) v.spec = "Initial" OrElse v.spec = "Fixed")
         End Get
     End Property
 End Class

@@ -45,10 +45,10 @@ Public Class Flash2ConfTests
         Assert.AreEqual("Esterification", F("CboRxn").Text)
         Assert.AreEqual({"R1", "1", "R3", "0.25"}, {Cell("UltraGrid_Reaction", 0, 1), Cell("UltraGrid_Reaction", 1, 1),
                                                     Cell("UltraGrid_Reaction", 0, 3), Cell("UltraGrid_Reaction", 1, 3)})
-        ' z(Water) and z(Ethanol) are Initial: mole fractions of the whole content.
+        ' z(Water), z(Ethanol) and m are Initial: mole fractions of the whole content and its moles.
         Assert.AreEqual({"Mole", "Fraction", "Total"}, {F("_cboinitbasis_0").Text, F("_cboinitbasis_1").Text, F("_cboinitbasis_2").Text})
         Assert.AreEqual({"Water", "0.50000", "Nitrogen", "0.20000"}, {Cell("UltraGrid1", 0, 0), Cell("UltraGrid1", 0, 1), Cell("UltraGrid1", 2, 0), Cell("UltraGrid1", 2, 1)})
-        Assert.AreEqual("OK", F("lblDOF").Text)
+        Assert.AreEqual({"OK", 0}, {F("lblDOF").Text, blk.Application.Simulation.degrees})
     End Sub
 
     <Test>
@@ -221,6 +221,7 @@ Public Class Flash2ConfTests
 
     <Test>
     Public Sub InitialConditionsSetTheSpecs()
+        Check("chktmoles", False)
         Assert.IsFalse(F("Chktmass").Enabled)
         Check("Chkpspec", True)
         Assert.AreEqual({"Initial", "Free"}, {blk.p.spec, blk.E.spec})
@@ -238,7 +239,7 @@ Public Class Flash2ConfTests
         Assert.IsTrue(F("chktmoles").Checked)
         blk.L_Tank.spec = "Fixed"
         Check("chktmoles", False)
-        Assert.AreEqual({"Free", "Initial", "Overspecified"}, {blk.m.spec, blk.z("Water").spec, F("lblDOF").Text})
+        Assert.AreEqual({"Free", "Initial", "Overspecified"}, {blk.m.spec, blk.mc("Water").spec, F("lblDOF").Text})
 
         ' Without a pad component, pressure and temperature exclude each other.
         Check("Chktspec", True)
@@ -258,6 +259,9 @@ Public Class Flash2ConfTests
     <Test>
     Public Sub CompositionGridShowsStoresAndNormalises()
         ShowTab("SSTabrcstrconfig", "Holdups")
+        Check("chktmoles", False)
+        Reload()
+        Pick("_cboinitbasis_1", "Fraction")
         Pick("_cboinitbasis_1", "Holdup")
         Assert.AreEqual({"Total"}, Items("_cboinitbasis_2"))
         Assert.AreEqual({"10.000", "kmol"}, {Cell("UltraGrid1", 0, 1), F("cbocompuom").Text})
@@ -310,6 +314,12 @@ Public Class Flash2ConfTests
         CType(F("cmdUnsel"), Button).PerformClick()
         Assert.AreEqual({2, "Reactions.Hydration", "Reactions.Cracking"}, {blk.NRxnCfg.value, blk.iRxnCfg(1).value, blk.iRxnCfg(2).value})
         Assert.AreEqual("Hydration", F("CboRxn").Text)
+        ' Each set keeps its own activities, whatever its place in the list.
+        Assert.AreEqual({"R1", "0.8"}, {Cell("UltraGrid_Reaction", 0, 1), Cell("UltraGrid_Reaction", 1, 1)})
+        F("CboRxn").SelectedIndex = F("CboRxn").FindStringExact("Cracking")
+        Assert.AreEqual({"R4", "0.6", "R5"}, {Cell("UltraGrid_Reaction", 0, 1), Cell("UltraGrid_Reaction", 1, 1), Cell("UltraGrid_Reaction", 0, 2)})
+        EditCell("UltraGrid_Reaction", 1, 2, "0.7", Keys.Enter)
+        Assert.AreEqual(0.7, blk.Resolve("Reactions.Cracking.RxnAct(""R5"")").value)
 
         F("List2").SelectedIndex = 1
         CType(F("cmdEditRxn"), Button).PerformClick()

@@ -21,6 +21,14 @@ Public MustInherit Class FormTests
         frm = TestHost.Ctl(win)
     End Sub
 
+    ''' <summary>Opens the form again on a copy of its block file whose text edit changes: a block
+    ''' saved otherwise.</summary>
+    Protected Sub Reopen(ByVal edit As Func(Of String, String))
+        CloseForm()
+        win = TestHost.Open(progId, blockFile, blk, edit)
+        frm = TestHost.Ctl(win)
+    End Sub
+
     ''' <summary>Closes the window, unless the test closed it itself and set win to Nothing.</summary>
     <TearDown>
     Public Sub CloseForm()

@@ -53,7 +53,7 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual("Rx1", F("CboRxn").Text)
         Assert.AreEqual({"R1", "R2", "1", "0.5"}, {Cell("UltraGrid_Reaction", 0, 1), Cell("UltraGrid_Reaction", 0, 2),
                          Cell("UltraGrid_Reaction", 1, 1), Cell("UltraGrid_Reaction", 1, 2)})
-        Assert.AreEqual("OK", F("lblDOF").Text)
+        Assert.AreEqual({"OK", 0}, {F("lblDOF").Text, blk.Application.Simulation.degrees})
     End Sub
 
     ' 2
@@ -121,7 +121,7 @@ Public Class RCSTR3ConfTests
         TestHost.Type(F("txtBedVoidage"), "0.35")
         Assert.AreEqual(0.35, blk.BedVoidage.value)
         F("chkcat").Checked = False
-        Assert.AreEqual(0.01, blk.Cat_deact.value)
+        Assert.AreEqual(0.0, blk.Cat_deact.value)
         Assert.IsFalse(F("Frmcatdim").Enabled)
         F("chkIgnoreCatVol").Checked = True
         Assert.AreEqual("Yes", blk.IgnoreCatVol.value)
@@ -201,7 +201,7 @@ Public Class RCSTR3ConfTests
     Public Sub InitialConditionSpecsSetTheBlockSpecs()
         Tab(4)
         Pick("_cboinitbasis_1", "Fraction")
-        Assert.IsFalse(F("Chktmass").Enabled)
+        Assert.AreEqual({False, "Underspecified"}, {F("Chktmass").Enabled, F("lblDOF").Text})
         F("Chkpspec").Checked = True
         Assert.AreEqual({"Initial", "Free", "True", "True"}, {blk.p.spec, blk.E.spec, F("txtpress").Enabled.ToString, F("Chktmass").Enabled.ToString})
         F("Chktspec").Checked = True
@@ -216,9 +216,9 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual(900.0, blk.Mm.Value("kg"))
         Redisplays("cbotmassuom Mm txttmass lb", "cbotempuom T txttemp K", "cbotmolesuom m txttmoles mol", "cbovolluom Vl txtvoll L")
         Assert.AreEqual("OK", F("lblDOF").Text)
-        blk.l.spec = "Free"
+        ' Unchecking the total puts back the model's default specs: every mole holdup, inert too.
         F("Chktmass").Checked = False
-        Assert.AreEqual({"Free", "Underspecified"}, {blk.Mm.spec, F("lblDOF").Text})
+        Assert.AreEqual({"Free", "Initial", "Overspecified"}, {blk.Mm.spec, blk.mc("TOLUENE").spec, F("lblDOF").Text})
     End Sub
 
     ' 10
@@ -301,11 +301,13 @@ Public Class RCSTR3ConfTests
         blk.p.Value("bar") = 3
         Click(F("lblrunstat"))
         Assert.AreEqual("3.0", F("txtpress").Text)
-        ' Initialize fixes the holdup of every component but the inert (the block's basis is holdup).
+        ' Initialize fixes the holdup of every component but the inert (the block's basis is holdup)
+        ' and counts the specs again: energy, freed here behind the form's back, is missing.
         blk.mc("WATER").spec = "Free"
+        blk.E.spec = "Free"
         F("cmdRun").PerformClick()
         Assert.AreEqual({"Initial", "Initial", "Initial"}, {blk.mc("WATER").spec, blk.mc("METHANOL").spec, blk.mc("TOLUENE").spec})
-        Assert.AreEqual(If(blk.Application.Simulation.degrees = 0, "OK", If(blk.Application.Simulation.degrees > 0, "Underspecified", "Overspecified")), F("lblDOF").Text)
+        Assert.AreEqual("Underspecified", F("lblDOF").Text)
         Dim user As Object = F("Form_User")
         win.Close()
         win = Nothing

@@ -289,8 +289,7 @@ Public Class RCSTRConfTests
         F("Chktmass").Checked = True
         blk.Mm.spec = "Free"
         F("cmdRun").PerformClick()
-        Assert.AreEqual("Initial", blk.Mm.spec)
-        Assert.AreEqual("OK", F("lblrunstat").Text)
+        Assert.AreEqual({"Initial", "Initial", "Free", "OK"}, {blk.Mm.spec, blk.p.spec, blk.E.spec, F("lblrunstat").Text})
 
         blk.T.Value("C") = 95
         Click(F("lblrunstat"))
@@ -302,6 +301,14 @@ Public Class RCSTRConfTests
         Assert.AreEqual("Initial", blk.zm("Water").spec)
         win.Close()
         Assert.AreEqual("Initial Initial Free Initial Free", Specs("p", "Mm", "zm(Water)", "z(Ethanol)", "z(Water)"))
+    End Sub
+
+    <Test>
+    Public Sub UncheckingASpecRestoresTheModelsDefault()
+        Reopen(Function(t) t.Replace("T = 80 C kind", "T = 80 C spec=Initial kind").Replace("E = 5000 kJ spec=Initial", "E = 5000 kJ spec=Free"))
+        Assert.IsTrue(F("Chktspec").Checked)
+        F("Chktspec").Checked = False
+        Assert.AreEqual("Free Initial", Specs("T", "E"))
     End Sub
 
     <Test>

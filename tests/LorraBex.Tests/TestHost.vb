@@ -5,16 +5,18 @@ Imports Simulator
 ''' ControlContext set to a block read from a copy of a shipped block file), and closes the modal
 ''' boxes a test reaches.</summary>
 Public Module TestHost
-    ''' <summary>A fresh copy of a shipped block file, so a test may change it.</summary>
-    Public Function CopyBlock(ByVal blockFile As String) As String
+    ''' <summary>A fresh copy of a shipped block file, so a test may change it; edit, where given,
+    ''' changes the copy's text.</summary>
+    Public Function CopyBlock(ByVal blockFile As String, Optional ByVal edit As Func(Of String, String) = Nothing) As String
         Dim copy As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & "_" & blockFile)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "blocks", blockFile), copy)
+        If edit IsNot Nothing Then File.WriteAllText(copy, edit(File.ReadAllText(copy)))
         Return copy
     End Function
 
     ''' <summary>Shows the form of this ProgId on a copy of the block file.</summary>
-    Public Function Open(ByVal progId As String, ByVal blockFile As String, ByRef blk As Object) As Form
-        blk = Block.Load(CopyBlock(blockFile))
+    Public Function Open(ByVal progId As String, ByVal blockFile As String, ByRef blk As Object, Optional ByVal edit As Func(Of String, String) = Nothing) As Form
+        blk = Block.Load(CopyBlock(blockFile, edit))
         Dim win As Form = Program.Open(progId, blk)
         win.Show()
         Pump()
