@@ -539,10 +539,18 @@ ErrHandler:
 		cbolamdauom.Enabled = latent
 		' The duty and UA rows, and the latent heat and medium heat capacity rows, share a place:
 		' only the one the option uses shows.
-		lblQr.Visible = duty : txtQr.Visible = duty : cboQruom.Visible = duty
-		lblUA.Visible = Not duty : txtUA.Visible = Not duty : cboUAuom.Visible = Not duty
-		lbllamda.Visible = latent : txtlamda.Visible = latent : cbolamdauom.Visible = latent
-		lblheatcp.Visible = Not latent : txtheatcp.Visible = Not latent : cboheatcpuom.Visible = Not latent
+		lblQr.Visible = duty
+		txtQr.Visible = duty
+		cboQruom.Visible = duty
+		lblUA.Visible = Not duty
+		txtUA.Visible = Not duty
+		cboUAuom.Visible = Not duty
+		lbllamda.Visible = latent
+		txtlamda.Visible = latent
+		cbolamdauom.Visible = latent
+		lblheatcp.Visible = Not latent
+		txtheatcp.Visible = Not latent
+		cboheatcpuom.Visible = Not latent
 	End Sub
 	
 	' Each cooling option enables the fields it uses and disables the others.
@@ -578,10 +586,18 @@ ErrHandler:
 		txttcool_in.Enabled = flow
 		cbotcool_inuom.Enabled = flow
 		' The duty and UA rows, and the medium temperature and flow rate rows, share a place.
-		lblQcoolr.Visible = duty : txtQcoolr.Visible = duty : cboQcoolruom.Visible = duty
-		lbluacool.Visible = Not duty : txtuacool.Visible = Not duty : cbouacooluom.Visible = Not duty
-		lblfmcool.Visible = flow : txtfmcool.Visible = flow : cbofmcooluom.Visible = flow
-		lbltcool.Visible = Not flow : txtTcool.Visible = Not flow : cbotcooluom.Visible = Not flow
+		lblQcoolr.Visible = duty
+		txtQcoolr.Visible = duty
+		cboQcoolruom.Visible = duty
+		lbluacool.Visible = Not duty
+		txtuacool.Visible = Not duty
+		cbouacooluom.Visible = Not duty
+		lblfmcool.Visible = flow
+		txtfmcool.Visible = flow
+		cbofmcooluom.Visible = flow
+		lbltcool.Visible = Not flow
+		txtTcool.Visible = Not flow
+		cbotcooluom.Visible = Not flow
 	End Sub
 	
 	' The internal heat-transfer choice decides the wall fields, as cboEqpOpt_Click and

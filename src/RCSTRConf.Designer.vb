@@ -627,7 +627,7 @@ Partial Class RCSTRConf
 		Me.txtawall.Cursor = System.Windows.Forms.Cursors.IBeam
 		Me.txtawall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.txtawall.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.txtawall.Location = New System.Drawing.Point(248, 75)
+		Me.txtawall.Location = New System.Drawing.Point(248, 99)
 		Me.txtawall.MaxLength = 0
 		Me.txtawall.Name = "txtawall"
 		Me.txtawall.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -641,7 +641,7 @@ Partial Class RCSTRConf
 		Me.cboawalluom.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.cboawalluom.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.cboawalluom.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.cboawalluom.Location = New System.Drawing.Point(344, 75)
+		Me.cboawalluom.Location = New System.Drawing.Point(344, 99)
 		Me.cboawalluom.Name = "cboawalluom"
 		Me.cboawalluom.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.cboawalluom.Size = New System.Drawing.Size(57, 21)
@@ -734,7 +734,7 @@ Partial Class RCSTRConf
 		Me.lblawall.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lblawall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lblawall.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.lblawall.Location = New System.Drawing.Point(12, 79)
+		Me.lblawall.Location = New System.Drawing.Point(12, 103)
 		Me.lblawall.Name = "lblawall"
 		Me.lblawall.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.lblawall.Size = New System.Drawing.Size(230, 17)
@@ -1545,7 +1545,7 @@ Partial Class RCSTRConf
 		Me.lblrunstat.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lblrunstat.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lblrunstat.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.lblrunstat.Location = New System.Drawing.Point(8, 388)
+		Me.lblrunstat.Location = New System.Drawing.Point(8, 422)
 		Me.lblrunstat.Name = "lblrunstat"
 		Me.lblrunstat.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.lblrunstat.Size = New System.Drawing.Size(265, 17)

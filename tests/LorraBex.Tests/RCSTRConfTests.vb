@@ -198,6 +198,8 @@ Public Class RCSTRConfTests
         F("chkenvht").Checked = True
         Assert.AreEqual("Yes", blk.EnvHtTrans.value)
         Assert.IsTrue(F("txtuamb").Enabled)
+        ' The vessel area row has a place of its own below the ambient U row.
+        Assert.IsFalse(F("txtawall").Bounds.IntersectsWith(F("txtuamb").Bounds) Or F("lblawall").Bounds.IntersectsWith(F("lbluamb").Bounds))
         Pick("cboqcal", "Internals Only")
         Assert.AreEqual("Internals Only", blk.IntHtOpt.value)
         Assert.IsFalse(F("chkwetp").Enabled)
@@ -290,6 +292,7 @@ Public Class RCSTRConfTests
         blk.Mm.spec = "Free"
         F("cmdRun").PerformClick()
         Assert.AreEqual({"Initial", "Initial", "Free", "OK"}, {blk.Mm.spec, blk.p.spec, blk.E.spec, F("lblrunstat").Text})
+        Assert.IsFalse(F("lblrunstat").Bounds.IntersectsWith(F("SSTabrcstrconfig").Bounds))
 
         blk.T.Value("C") = 95
         Click(F("lblrunstat"))
