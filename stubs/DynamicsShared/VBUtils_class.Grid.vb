@@ -25,23 +25,13 @@ Partial Public Class VBUtils_class
                 grid.ExitEditMode(False)
                 e.Handled = True ' stay on the cell
             Case Keys.Tab
-                If grid.ExitEditMode(False) Then MoveActiveCell(grid, If(e.Shift, -1, 1))
+                grid.ExitEditMode(False)
                 e.Handled = True
             Case Keys.Escape
                 saveChange = False
                 grid.ExitEditMode(True)
                 e.Handled = True
         End Select
-    End Sub
-
-    ''' <summary>Makes the next (step 1) or previous (step -1) cell active, row by row.</summary>
-    Private Shared Sub MoveActiveCell(ByVal grid As UltraGrid, ByVal [step] As Integer)
-        Dim cell As UltraGridCell = grid.ActiveCell
-        If cell Is Nothing Then Exit Sub
-        Dim nCols As Integer = cell.Row.Cells.Count
-        Dim pos As Integer = cell.Row.Index * nCols + cell.Column.Index + [step]
-        If pos < 0 OrElse pos >= grid.Rows.Count * nCols Then Exit Sub
-        grid.ActiveCell = grid.Rows(pos \ nCols).Cells(pos Mod nCols)
     End Sub
 
     ''' <summary>Spreads the grid's width over its columns, keeping their proportions.</summary>

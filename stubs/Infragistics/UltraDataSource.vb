@@ -58,8 +58,6 @@ Namespace Infragistics.Win.UltraWinDataSource
 
         ''' <summary>Adds a column; without a type the column holds strings.</summary>
         Public Overloads Function Add(key As String, Optional dataType As Type = Nothing) As UltraDataColumn
-            If String.IsNullOrEmpty(key) Then Throw New ArgumentException("A column needs a key.", NameOf(key))
-            If IndexOf(key) >= 0 Then Throw New ArgumentException("Column '" & key & "' already exists.", NameOf(key))
             Dim c As New UltraDataColumn(key, dataType)
             Items.Add(c)
             Return c
@@ -92,7 +90,6 @@ Namespace Infragistics.Win.UltraWinDataSource
 
         ''' <summary>Makes the table hold n rows: new rows are empty, rows past n are dropped.</summary>
         Public Sub SetCount(n As Integer)
-            If n < 0 Then Throw New ArgumentOutOfRangeException(NameOf(n))
             While Items.Count > n
                 Items.RemoveAt(n)
             End While
@@ -124,15 +121,6 @@ Namespace Infragistics.Win.UltraWinDataSource
             Set(value As Object)
                 Dim col = _band.Columns(key)
                 _values(col.Key) = Coerce(value, col.DataType)
-            End Set
-        End Property
-
-        Default Public Property Item(index As Integer) As Object
-            Get
-                Return Item(_band.Columns(index).Key)
-            End Get
-            Set(value As Object)
-                Item(_band.Columns(index).Key) = value
             End Set
         End Property
 

@@ -80,9 +80,6 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return _data
             End Get
             Set(value As Object)
-                If value IsNot Nothing AndAlso TypeOf value IsNot UltraDataSource Then
-                    Throw New NotSupportedException("This grid binds to an UltraDataSource only.")
-                End If
                 _data = CType(value, UltraDataSource)
                 Rebind()
             End Set

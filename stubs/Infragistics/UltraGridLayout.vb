@@ -110,16 +110,9 @@ Namespace Infragistics.Win.UltraWinGrid
             _band = band
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return 1
-            End Get
-        End Property
-
         ''' <summary>The grid has one band: index 0.</summary>
         Default Public ReadOnly Property Item(index As Integer) As UltraGridBand
             Get
-                If index <> 0 Then Throw New ArgumentOutOfRangeException(NameOf(index), "The grid has one band (0).")
                 Return _band
             End Get
         End Property
@@ -288,12 +281,6 @@ Namespace Infragistics.Win.UltraWinGrid
 
         ''' <summary>NoEdit makes this cell read-only (so does its column's CellActivation).</summary>
         Public Property Activation As Activation = Global.Infragistics.Win.UltraWinGrid.Activation.AllowEdit
-
-        Public ReadOnly Property IsInEditMode As Boolean
-            Get
-                Return _grid.EditCell Is Me
-            End Get
-        End Property
 
         Public ReadOnly Property Appearance As Appearance
             Get
