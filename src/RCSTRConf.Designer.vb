@@ -627,7 +627,7 @@ Partial Class RCSTRConf
 		Me.txtawall.Cursor = System.Windows.Forms.Cursors.IBeam
 		Me.txtawall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.txtawall.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.txtawall.Location = New System.Drawing.Point(248, 99)
+		Me.txtawall.Location = New System.Drawing.Point(248, 96)
 		Me.txtawall.MaxLength = 0
 		Me.txtawall.Name = "txtawall"
 		Me.txtawall.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -641,7 +641,7 @@ Partial Class RCSTRConf
 		Me.cboawalluom.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.cboawalluom.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.cboawalluom.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.cboawalluom.Location = New System.Drawing.Point(344, 99)
+		Me.cboawalluom.Location = New System.Drawing.Point(344, 96)
 		Me.cboawalluom.Name = "cboawalluom"
 		Me.cboawalluom.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.cboawalluom.Size = New System.Drawing.Size(57, 21)
@@ -654,7 +654,7 @@ Partial Class RCSTRConf
 		Me.txtmwall.Cursor = System.Windows.Forms.Cursors.IBeam
 		Me.txtmwall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.txtmwall.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.txtmwall.Location = New System.Drawing.Point(248, 27)
+		Me.txtmwall.Location = New System.Drawing.Point(248, 24)
 		Me.txtmwall.MaxLength = 0
 		Me.txtmwall.Name = "txtmwall"
 		Me.txtmwall.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -668,7 +668,7 @@ Partial Class RCSTRConf
 		Me.cbomwalluom.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.cbomwalluom.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.cbomwalluom.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.cbomwalluom.Location = New System.Drawing.Point(345, 25)
+		Me.cbomwalluom.Location = New System.Drawing.Point(345, 22)
 		Me.cbomwalluom.Name = "cbomwalluom"
 		Me.cbomwalluom.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.cbomwalluom.Size = New System.Drawing.Size(57, 21)
@@ -681,7 +681,7 @@ Partial Class RCSTRConf
 		Me.txtcpwall.Cursor = System.Windows.Forms.Cursors.IBeam
 		Me.txtcpwall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.txtcpwall.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.txtcpwall.Location = New System.Drawing.Point(248, 51)
+		Me.txtcpwall.Location = New System.Drawing.Point(248, 48)
 		Me.txtcpwall.MaxLength = 0
 		Me.txtcpwall.Name = "txtcpwall"
 		Me.txtcpwall.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -695,7 +695,7 @@ Partial Class RCSTRConf
 		Me.cbocpwalluom.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.cbocpwalluom.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.cbocpwalluom.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.cbocpwalluom.Location = New System.Drawing.Point(344, 50)
+		Me.cbocpwalluom.Location = New System.Drawing.Point(344, 47)
 		Me.cbocpwalluom.Name = "cbocpwalluom"
 		Me.cbocpwalluom.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.cbocpwalluom.Size = New System.Drawing.Size(57, 21)
@@ -708,7 +708,7 @@ Partial Class RCSTRConf
 		Me.txtuamb.Cursor = System.Windows.Forms.Cursors.IBeam
 		Me.txtuamb.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.txtuamb.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.txtuamb.Location = New System.Drawing.Point(248, 75)
+		Me.txtuamb.Location = New System.Drawing.Point(248, 72)
 		Me.txtuamb.MaxLength = 0
 		Me.txtuamb.Name = "txtuamb"
 		Me.txtuamb.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -722,7 +722,7 @@ Partial Class RCSTRConf
 		Me.cbouambuom.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.cbouambuom.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.cbouambuom.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.cbouambuom.Location = New System.Drawing.Point(344, 75)
+		Me.cbouambuom.Location = New System.Drawing.Point(344, 72)
 		Me.cbouambuom.Name = "cbouambuom"
 		Me.cbouambuom.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.cbouambuom.Size = New System.Drawing.Size(57, 21)
@@ -734,7 +734,7 @@ Partial Class RCSTRConf
 		Me.lblawall.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lblawall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lblawall.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.lblawall.Location = New System.Drawing.Point(12, 103)
+		Me.lblawall.Location = New System.Drawing.Point(12, 100)
 		Me.lblawall.Name = "lblawall"
 		Me.lblawall.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.lblawall.Size = New System.Drawing.Size(230, 17)
@@ -747,7 +747,7 @@ Partial Class RCSTRConf
 		Me.lblmwall.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lblmwall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lblmwall.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.lblmwall.Location = New System.Drawing.Point(12, 31)
+		Me.lblmwall.Location = New System.Drawing.Point(12, 28)
 		Me.lblmwall.Name = "lblmwall"
 		Me.lblmwall.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.lblmwall.Size = New System.Drawing.Size(164, 17)
@@ -787,7 +787,7 @@ Partial Class RCSTRConf
 		Me.lblcpwall.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lblcpwall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lblcpwall.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.lblcpwall.Location = New System.Drawing.Point(12, 55)
+		Me.lblcpwall.Location = New System.Drawing.Point(12, 52)
 		Me.lblcpwall.Name = "lblcpwall"
 		Me.lblcpwall.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.lblcpwall.Size = New System.Drawing.Size(185, 17)
@@ -925,7 +925,7 @@ Partial Class RCSTRConf
 		Me.lbluamb.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lbluamb.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lbluamb.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.lbluamb.Location = New System.Drawing.Point(12, 79)
+		Me.lbluamb.Location = New System.Drawing.Point(12, 76)
 		Me.lbluamb.Name = "lbluamb"
 		Me.lbluamb.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.lbluamb.Size = New System.Drawing.Size(246, 17)
