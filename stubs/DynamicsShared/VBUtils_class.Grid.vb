@@ -10,7 +10,6 @@ Partial Public Class VBUtils_class
 
     ''' <summary>Puts the grid's active cell into edit mode (nothing if it is read-only).</summary>
     Public Shared Sub EnterGridEditMode(ByVal grid As UltraGrid)
-        If grid Is Nothing OrElse grid.ActiveCell Is Nothing Then Exit Sub
         grid.EnterEditMode()
     End Sub
 
@@ -19,7 +18,7 @@ Partial Public Class VBUtils_class
     ''' the form's AfterExitEditMode handler puts the stored value back. Other keys, and any key
     ''' while no cell is edited, are left alone.</summary>
     Public Shared Sub UltraGrid_KeyDown(ByVal cell As UltraGridCell, ByRef grid As UltraGrid, ByVal e As KeyEventArgs, ByRef saveChange As Boolean)
-        If grid Is Nothing OrElse Not grid.IsInEditMode Then Exit Sub
+        If Not grid.IsInEditMode Then Exit Sub
         Select Case e.KeyCode
             Case Keys.Enter
                 grid.ExitEditMode(False)
@@ -36,9 +35,7 @@ Partial Public Class VBUtils_class
 
     ''' <summary>Spreads the grid's width over its columns, keeping their proportions.</summary>
     Public Shared Sub ResizeGrid(ByVal grid As UltraGrid)
-        If grid Is Nothing Then Exit Sub
         Dim cols = grid.DisplayLayout.Bands(0).Columns
-        If cols.Count = 0 Then Exit Sub
         Dim avail As Integer = grid.ClientSize.Width - 3
         Dim rowHeight As Integer = grid.Font.Height + 9
         If (grid.Rows.Count + 1) * rowHeight > grid.ClientSize.Height Then avail -= SystemInformation.VerticalScrollBarWidth
@@ -62,7 +59,6 @@ Partial Public Class VBUtils_class
 
     ''' <summary>The usual look of an edit grid (component/holdup grids).</summary>
     Public Shared Sub Set_Grid_Layout(ByVal layout As UltraGridLayout)
-        If layout Is Nothing Then Exit Sub
         layout.CaptionVisible = DefaultableBoolean.False
         layout.Override.RowSelectors = DefaultableBoolean.False
         layout.Override.CellClickAction = CellClickAction.EditAndSelectText
@@ -79,7 +75,6 @@ Partial Public Class VBUtils_class
     ''' shows the stored value in the cell, formatted. Text that is not a number, or an edit not
     ''' to be saved, just puts the stored value back.</summary>
     Public Sub GridEdit_CheckandSet(ByVal cell As UltraGridCell, ByVal var As Object, ByVal units As Object, ByVal format As String, ByVal saveChanges As Boolean)
-        If cell Is Nothing OrElse var Is Nothing Then Exit Sub
         Dim u As String = CStr(units)
         If saveChanges AndAlso IsNumeric(cell.Text) Then StoreValue(var, u, cell.Text)
         cell.Value = FormatAsString(ReadValue(var, u), format)

@@ -60,7 +60,7 @@ Public Class VBUtils_class
 
     ''' <summary>"", "CurrentUnits" or "Current Units": the variable's own units.</summary>
     Private Shared Function IsCurrent(ByVal units As String) As Boolean
-        Return units Is Nothing OrElse units = "" OrElse String.Equals(units.Replace(" ", ""), CurrentUnits, StringComparison.OrdinalIgnoreCase)
+        Return units = "" OrElse String.Equals(units.Replace(" ", ""), CurrentUnits, StringComparison.OrdinalIgnoreCase)
     End Function
 
     Private Shared Function ReadValue(ByVal var As Object, ByVal units As String) As Object

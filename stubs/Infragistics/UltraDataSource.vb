@@ -94,7 +94,7 @@ Namespace Infragistics.Win.UltraWinDataSource
                 Items.RemoveAt(n)
             End While
             While Items.Count < n
-                Items.Add(New UltraDataRow(_band, Items.Count))
+                Items.Add(New UltraDataRow(_band))
             End While
         End Sub
     End Class
@@ -103,12 +103,9 @@ Namespace Infragistics.Win.UltraWinDataSource
         Private ReadOnly _band As UltraDataBand
         Private ReadOnly _values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 
-        Friend Sub New(band As UltraDataBand, index As Integer)
+        Friend Sub New(band As UltraDataBand)
             _band = band
-            Me.Index = index
         End Sub
-
-        Public ReadOnly Property Index As Integer
 
         ''' <summary>The value in the column with this key (Nothing until set).</summary>
         Default Public Property Item(key As String) As Object

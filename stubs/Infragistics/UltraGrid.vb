@@ -64,12 +64,6 @@ Namespace Infragistics.Win.UltraWinGrid
             Controls.Add(_view)
         End Sub
 
-        Protected Overrides ReadOnly Property DefaultSize As Size
-            Get
-                Return New Size(200, 100)
-            End Get
-        End Property
-
 #Region "Binding and object model"
 
         ''' <summary>An UltraDataSource (or Nothing). Setting it rebuilds columns and rows from the
@@ -178,12 +172,6 @@ Namespace Infragistics.Win.UltraWinGrid
             Return row.Cells(columnIndex)
         End Function
 
-        Friend ReadOnly Property EditCell As UltraGridCell
-            Get
-                Return _editCell
-            End Get
-        End Property
-
         Friend Sub RepaintView()
             _view.Invalidate()
         End Sub
@@ -203,8 +191,6 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim own = cell.AppearanceIfAny, col = cell.Column.CellAppearanceIfAny
             Dim back = Pick(Function(a) a.BackColor, own, col)
             If Not back.IsEmpty Then e.CellStyle.BackColor = back
-            Dim fore = Pick(Function(a) a.ForeColor, own, col)
-            If Not fore.IsEmpty Then e.CellStyle.ForeColor = fore
             Dim align = HAlign.Default
             If own IsNot Nothing Then align = own.TextHAlign
             If align = HAlign.Default AndAlso col IsNot Nothing Then align = col.TextHAlign
@@ -231,11 +217,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return CellAt(c.RowIndex, c.ColumnIndex)
             End Get
             Set(value As UltraGridCell)
-                If value Is Nothing Then
-                    _view.CurrentCell = Nothing
-                Else
-                    _view.CurrentCell = _view.Rows(value.Row.Index).Cells(value.Column.Index)
-                End If
+                _view.CurrentCell = _view.Rows(value.Row.Index).Cells(value.Column.Index)
                 _wantedActive = If(_view.IsHandleCreated, Nothing, value)
             End Set
         End Property
@@ -383,7 +365,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Function ProcessKeyFromView(keyData As Keys) As Boolean
             Dim e As New KeyEventArgs(keyData)
             OnKeyDown(e)
-            If e.Handled OrElse e.SuppressKeyPress Then Return True
+            If e.Handled Then Return True
             If keyData = Keys.Escape AndAlso _editCell IsNot Nothing Then
                 ExitEditMode(True)
                 Return True

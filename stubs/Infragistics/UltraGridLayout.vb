@@ -124,15 +124,6 @@ Namespace Infragistics.Win.UltraWinGrid
 
     Public Class ColumnsCollection
         Inherits System.Collections.ObjectModel.Collection(Of UltraGridColumn)
-
-        Default Public Overloads ReadOnly Property Item(key As String) As UltraGridColumn
-            Get
-                For Each c In Items
-                    If String.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase) Then Return c
-                Next
-                Throw New ArgumentException("No column '" & key & "'.", NameOf(key))
-            End Get
-        End Property
     End Class
 
     Public Class UltraGridColumn
@@ -213,7 +204,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Private Sub ApplyAppearance()
             Dim style = _column.ViewColumn.HeaderCell.Style
             If Not _appearance.BackColor.IsEmpty Then style.BackColor = _appearance.BackColor
-            If Not _appearance.ForeColor.IsEmpty Then style.ForeColor = _appearance.ForeColor
             Dim a = UltraGrid.ToAlignment(_appearance.TextHAlign)
             If a <> DataGridViewContentAlignment.NotSet Then style.Alignment = a
         End Sub
