@@ -219,6 +219,10 @@ Public Class RCSTR3ConfTests
         ' Unchecking the total puts back the model's default specs: every mole holdup, inert too.
         F("Chktmass").Checked = False
         Assert.AreEqual({"Free", "Initial", "Overspecified"}, {blk.Mm.spec, blk.mc("TOLUENE").spec, F("lblDOF").Text})
+        ' Setting the pad to None keeps pressure the one initial spec in place of energy.
+        F("Chktspec").Checked = False
+        Pick("cboInert", "None")
+        Assert.AreEqual({"Initial", "Free"}, {blk.p.spec, blk.E.spec})
     End Sub
 
     ' 10
