@@ -2309,7 +2309,7 @@ Partial Class RCSTR3Conf
         Me.txtawall.BackColor = System.Drawing.SystemColors.Window
         Me.txtawall.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.txtawall.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.txtawall.Location = New System.Drawing.Point(244, 73)
+        Me.txtawall.Location = New System.Drawing.Point(244, 96)
         Me.txtawall.MaxLength = 0
         Me.txtawall.Name = "txtawall"
         Me.txtawall.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -2322,7 +2322,7 @@ Partial Class RCSTR3Conf
         Me.cboawalluom.Cursor = System.Windows.Forms.Cursors.Default
         Me.cboawalluom.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboawalluom.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.cboawalluom.Location = New System.Drawing.Point(339, 72)
+        Me.cboawalluom.Location = New System.Drawing.Point(339, 95)
         Me.cboawalluom.Name = "cboawalluom"
         Me.cboawalluom.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.cboawalluom.Size = New System.Drawing.Size(85, 21)
@@ -2408,7 +2408,7 @@ Partial Class RCSTR3Conf
         Me.lblawall.BackColor = System.Drawing.SystemColors.Control
         Me.lblawall.Cursor = System.Windows.Forms.Cursors.Default
         Me.lblawall.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblawall.Location = New System.Drawing.Point(12, 77)
+        Me.lblawall.Location = New System.Drawing.Point(12, 100)
         Me.lblawall.Name = "lblawall"
         Me.lblawall.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.lblawall.Size = New System.Drawing.Size(185, 17)

@@ -184,6 +184,8 @@ Public Class RCSTR3ConfTests
         Assert.IsFalse(Shown("tabHeating", "_tabHeating_TabPage3"))
         F("chkenvht").Checked = True
         Assert.AreEqual({"Yes", "True"}, {blk.EnvHtTrans.value, F("txtuamb").Enabled.ToString})
+        ' The vessel area row has its own place, off the ambient U row.
+        Assert.IsFalse(F("txtawall").Bounds.IntersectsWith(F("txtuamb").Bounds) Or F("lblawall").Bounds.IntersectsWith(F("lbluamb").Bounds))
         Pick("cboEqpOpt", "HeatTransferVarTemp")
         Pick("QCalComboBox", "Internals & Wall")
         Assert.IsTrue(Shown("tabHeating", "_tabHeating_TabPage3"))
