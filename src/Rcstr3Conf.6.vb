@@ -338,6 +338,7 @@ ErrHandler:
             ControlContext.VsType.value = "Horizontal" 'Spherical is treated the same as Horizontal vessel
             ' A spherical vessel has its length forced to 0 and locked, because it is stored as
             ' Horizontal.
+            ControlContext.l.value = 0
             txtlength.Text = Str(0)
             txtlength.Enabled = False
             cbolenguom.Enabled = False

@@ -368,6 +368,6 @@ Public Class RCSTR3ConfTests
         EditCell("UltraGrid_Reaction", 1, 1, "9", Keys.Escape)
         Assert.AreEqual({1.0, "1"}, {blk.IRxnCfgModel(1).RxnAct("R1").value, Cell("UltraGrid_Reaction", 1, 1)})
         Pick("cboVesTyp", "Spherical")
-        Assert.AreEqual({"Horizontal", "0", "False", "Height:"}, {blk.VsType.value, F("txtlength").Text.Trim, F("txtlength").Enabled.ToString, F("lbllength").Text})
+        Assert.AreEqual({"Horizontal", 0.0, "0", "False", "Height:"}, {blk.VsType.value, blk.l.Value("m"), F("txtlength").Text.Trim, F("txtlength").Enabled.ToString, F("lbllength").Text})
     End Sub
 End Class
