@@ -246,6 +246,13 @@ Public Class RCSTR3ConfTests
         F("cmdNormalize").PerformClick()
         Assert.AreEqual(0.9 / 1.4, blk.z("WATER").value, 0.000001)
         Assert.AreEqual("0.64286", Cell("UltraGrid1", 0, 1))
+        ' With % shown: 100 % stays, another sum is rescaled to fractions summing to 1.
+        Pick("cbocompuom", "%")
+        F("cmdNormalize").PerformClick()
+        Assert.AreEqual(0.9 / 1.4, blk.z("WATER").Value("frac"), 0.000001)
+        EditCell("UltraGrid1", 0, 1, "90", Keys.Enter)
+        F("cmdNormalize").PerformClick()
+        Assert.AreEqual(1.0, blk.z("WATER").Value("frac") + blk.z("METHANOL").Value("frac") + blk.z("TOLUENE").Value("frac"), 0.000001)
     End Sub
 
     ' 11
