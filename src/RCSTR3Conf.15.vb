@@ -176,9 +176,11 @@ Partial Public Class RCSTR3Conf
         ' Only row 1 holds reaction values; row 0 holds their names.
         If UltraGrid_Reaction.ActiveCell.Row.Index = 1 Then 'If the edited cell has a key activcell
 
-            ' With no reactions configured, rxn stays 0 and rxnacts stays empty.
+            ' With no reactions configured, rxn stays 0 and rxnacts stays empty. A typed text
+            ' that names no set falls back to set 1.
             If ControlContext.NRxnCfg.value > 0 Then
                 rxn = CboRxn.FindStringExact(CboRxn.Text) + 1
+                If rxn = 0 Then rxn = 1
                 GetRxnActName(rxn, rxnacts)
             End If
 

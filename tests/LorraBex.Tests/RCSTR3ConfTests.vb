@@ -292,6 +292,10 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual({"R3", "0.8"}, {Cell("UltraGrid_Reaction", 0, 1), Cell("UltraGrid_Reaction", 1, 1)})
         EditCell("UltraGrid_Reaction", 1, 1, "0.25", Keys.Enter)
         Assert.AreEqual(0.25, blk.IRxnCfgModel(2).RxnAct("R3").value)
+        ' A typed text that names no set: the edit goes to set 1.
+        F("CboRxn").Text = "Dealkx"
+        EditCell("UltraGrid_Reaction", 1, 1, "0.4", Keys.Enter)
+        Assert.AreEqual(0.4, blk.IRxnCfgModel(1).RxnAct("R1").value)
     End Sub
 
     ' 13
