@@ -62,6 +62,7 @@ Public Class RCSTR3ConfTests
         Pick("cboComponent", "Light")
         Assert.AreEqual("Light", blk.componentlist.value)
         Assert.AreEqual(2, F("UltraGrid1").Rows.Count)
+        Assert.AreEqual({"None", "WATER", "METHANOL"}, Items("cboInert"))
         Pick("cboStream", "Drain")
         Assert.IsTrue(F("txtFTbeta").Enabled)
         Pick("cboValidPhase", "Liquid-Only")
