@@ -241,7 +241,7 @@ ErrHandler:
         UpdateRxnCfg()
     End Sub
 
-    Private Sub FrmMain_DblClick()
+    Private Sub FrmMain_DblClick() Handles FrmMain.DoubleClick
         init_form()
     End Sub
 
