@@ -497,10 +497,18 @@ ErrHandler:
         Utils.GrayOut(cboMassMedUOM, opt <> "Dynamic")
         ' Duty and UA share one place on the frame, as do the latent heat and the inlet
         ' temperature: the option shows the one it uses.
-        lblQr.Visible = (opt = "Specified Duty") : txtQr.Visible = (opt = "Specified Duty") : cboQruom.Visible = (opt = "Specified Duty")
-        UaLabel.Visible = (opt <> "Specified Duty") : txtUA.Visible = (opt <> "Specified Duty") : cboUAuom.Visible = (opt <> "Specified Duty")
-        lbllamda.Visible = (opt = "Condensing") : txtlamda.Visible = (opt = "Condensing") : cbolamdauom.Visible = (opt = "Condensing")
-        lblTmedin.Visible = (opt <> "Condensing") : txtTmedin.Visible = (opt <> "Condensing") : cboTmedinuom.Visible = (opt <> "Condensing")
+        lblQr.Visible = (opt = "Specified Duty")
+        txtQr.Visible = (opt = "Specified Duty")
+        cboQruom.Visible = (opt = "Specified Duty")
+        UaLabel.Visible = (opt <> "Specified Duty")
+        txtUA.Visible = (opt <> "Specified Duty")
+        cboUAuom.Visible = (opt <> "Specified Duty")
+        lbllamda.Visible = (opt = "Condensing")
+        txtlamda.Visible = (opt = "Condensing")
+        cbolamdauom.Visible = (opt = "Condensing")
+        lblTmedin.Visible = (opt <> "Condensing")
+        txtTmedin.Visible = (opt <> "Condensing")
+        cboTmedinuom.Visible = (opt <> "Condensing")
         cboTmeduom_Click()
     End Sub
 
@@ -529,10 +537,18 @@ ErrHandler:
         Utils.GrayOut(txttcool_in, opt <> "LMTD")
         Utils.GrayOut(cbotcool_inuom, opt <> "LMTD")
         ' Duty and UA share one place, as do the medium temperature and the medium flow.
-        QCoolrLabel.Visible = (opt = "Specified Duty") : QCoolrTextBox.Visible = (opt = "Specified Duty") : QCoolrUomComboBox.Visible = (opt = "Specified Duty")
-        lbluacool.Visible = (opt <> "Specified Duty") : txtuacool.Visible = (opt <> "Specified Duty") : cbouacooluom.Visible = (opt <> "Specified Duty")
-        lblfmcool.Visible = (opt = "LMTD") : FmCoolTextBox.Visible = (opt = "LMTD") : FmCoolUomComboBox.Visible = (opt = "LMTD")
-        lbltcool.Visible = (opt <> "LMTD") : txtTcool.Visible = (opt <> "LMTD") : cbotcooluom.Visible = (opt <> "LMTD")
+        QCoolrLabel.Visible = (opt = "Specified Duty")
+        QCoolrTextBox.Visible = (opt = "Specified Duty")
+        QCoolrUomComboBox.Visible = (opt = "Specified Duty")
+        lbluacool.Visible = (opt <> "Specified Duty")
+        txtuacool.Visible = (opt <> "Specified Duty")
+        cbouacooluom.Visible = (opt <> "Specified Duty")
+        lblfmcool.Visible = (opt = "LMTD")
+        FmCoolTextBox.Visible = (opt = "LMTD")
+        FmCoolUomComboBox.Visible = (opt = "LMTD")
+        lbltcool.Visible = (opt <> "LMTD")
+        txtTcool.Visible = (opt <> "LMTD")
+        cbotcooluom.Visible = (opt <> "LMTD")
     End Sub
 
     ''' <summary>
