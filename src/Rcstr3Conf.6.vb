@@ -143,10 +143,11 @@ ErrHandler:
         If _cboinitbasis_1.Text = "Fraction" Then
             sum = 0
             ' The sum must be complete before any value is divided, so this pass has to finish
-            ' before the normalizing pass starts.
+            ' before the normalizing pass starts. Values are read and stored as fractions, whatever
+            ' unit the grid shows (e.g. %).
             For Each comp In Utils.compset
                 acompobj = GetIniVar(CStr(comp))
-                value = acompobj.value
+                value = acompobj.value("frac")
                 sum = sum + value
             Next
             ''''Check the sum of all the component's fraction and
@@ -155,8 +156,8 @@ ErrHandler:
             If sum > 1.0001 Or sum < 0.9999 Then
                 For Each comp In Utils.compset
                     acompobj = GetIniVar(CStr(comp))
-                    value = acompobj.value
-                    acompobj.value = value / sum
+                    value = acompobj.value("frac")
+                    acompobj.value("frac") = value / sum
                 Next
                 ' The table is rebuilt only when values were actually rescaled.
                 BuildTable()
@@ -240,7 +241,7 @@ ErrHandler:
         UpdateRxnCfg()
     End Sub
 
-    Private Sub FrmMain_DblClick()
+    Private Sub FrmMain_DblClick() Handles FrmMain.DoubleClick
         init_form()
     End Sub
 
@@ -338,6 +339,7 @@ ErrHandler:
             ControlContext.VsType.value = "Horizontal" 'Spherical is treated the same as Horizontal vessel
             ' A spherical vessel has its length forced to 0 and locked, because it is stored as
             ' Horizontal.
+            ControlContext.l.value = 0
             txtlength.Text = Str(0)
             txtlength.Enabled = False
             cbolenguom.Enabled = False
@@ -495,10 +497,18 @@ ErrHandler:
         Utils.GrayOut(cboMassMedUOM, opt <> "Dynamic")
         ' Duty and UA share one place on the frame, as do the latent heat and the inlet
         ' temperature: the option shows the one it uses.
-        lblQr.Visible = (opt = "Specified Duty") : txtQr.Visible = (opt = "Specified Duty") : cboQruom.Visible = (opt = "Specified Duty")
-        UaLabel.Visible = (opt <> "Specified Duty") : txtUA.Visible = (opt <> "Specified Duty") : cboUAuom.Visible = (opt <> "Specified Duty")
-        lbllamda.Visible = (opt = "Condensing") : txtlamda.Visible = (opt = "Condensing") : cbolamdauom.Visible = (opt = "Condensing")
-        lblTmedin.Visible = (opt <> "Condensing") : txtTmedin.Visible = (opt <> "Condensing") : cboTmedinuom.Visible = (opt <> "Condensing")
+        lblQr.Visible = (opt = "Specified Duty")
+        txtQr.Visible = (opt = "Specified Duty")
+        cboQruom.Visible = (opt = "Specified Duty")
+        UaLabel.Visible = (opt <> "Specified Duty")
+        txtUA.Visible = (opt <> "Specified Duty")
+        cboUAuom.Visible = (opt <> "Specified Duty")
+        lbllamda.Visible = (opt = "Condensing")
+        txtlamda.Visible = (opt = "Condensing")
+        cbolamdauom.Visible = (opt = "Condensing")
+        lblTmedin.Visible = (opt <> "Condensing")
+        txtTmedin.Visible = (opt <> "Condensing")
+        cboTmedinuom.Visible = (opt <> "Condensing")
         cboTmeduom_Click()
     End Sub
 
@@ -527,10 +537,18 @@ ErrHandler:
         Utils.GrayOut(txttcool_in, opt <> "LMTD")
         Utils.GrayOut(cbotcool_inuom, opt <> "LMTD")
         ' Duty and UA share one place, as do the medium temperature and the medium flow.
-        QCoolrLabel.Visible = (opt = "Specified Duty") : QCoolrTextBox.Visible = (opt = "Specified Duty") : QCoolrUomComboBox.Visible = (opt = "Specified Duty")
-        lbluacool.Visible = (opt <> "Specified Duty") : txtuacool.Visible = (opt <> "Specified Duty") : cbouacooluom.Visible = (opt <> "Specified Duty")
-        lblfmcool.Visible = (opt = "LMTD") : FmCoolTextBox.Visible = (opt = "LMTD") : FmCoolUomComboBox.Visible = (opt = "LMTD")
-        lbltcool.Visible = (opt <> "LMTD") : txtTcool.Visible = (opt <> "LMTD") : cbotcooluom.Visible = (opt <> "LMTD")
+        QCoolrLabel.Visible = (opt = "Specified Duty")
+        QCoolrTextBox.Visible = (opt = "Specified Duty")
+        QCoolrUomComboBox.Visible = (opt = "Specified Duty")
+        lbluacool.Visible = (opt <> "Specified Duty")
+        txtuacool.Visible = (opt <> "Specified Duty")
+        cbouacooluom.Visible = (opt <> "Specified Duty")
+        lblfmcool.Visible = (opt = "LMTD")
+        FmCoolTextBox.Visible = (opt = "LMTD")
+        FmCoolUomComboBox.Visible = (opt = "LMTD")
+        lbltcool.Visible = (opt <> "LMTD")
+        txtTcool.Visible = (opt <> "LMTD")
+        cbotcooluom.Visible = (opt <> "LMTD")
     End Sub
 
     ''' <summary>

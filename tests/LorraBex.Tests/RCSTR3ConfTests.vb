@@ -62,6 +62,7 @@ Public Class RCSTR3ConfTests
         Pick("cboComponent", "Light")
         Assert.AreEqual("Light", blk.componentlist.value)
         Assert.AreEqual(2, F("UltraGrid1").Rows.Count)
+        Assert.AreEqual({"None", "WATER", "METHANOL"}, Items("cboInert"))
         Pick("cboStream", "Drain")
         Assert.IsTrue(F("txtFTbeta").Enabled)
         Pick("cboValidPhase", "Liquid-Only")
@@ -184,6 +185,8 @@ Public Class RCSTR3ConfTests
         Assert.IsFalse(Shown("tabHeating", "_tabHeating_TabPage3"))
         F("chkenvht").Checked = True
         Assert.AreEqual({"Yes", "True"}, {blk.EnvHtTrans.value, F("txtuamb").Enabled.ToString})
+        ' The vessel area row has its own place, off the ambient U row.
+        Assert.IsFalse(F("txtawall").Bounds.IntersectsWith(F("txtuamb").Bounds) Or F("lblawall").Bounds.IntersectsWith(F("lbluamb").Bounds))
         Pick("cboEqpOpt", "HeatTransferVarTemp")
         Pick("QCalComboBox", "Internals & Wall")
         Assert.IsTrue(Shown("tabHeating", "_tabHeating_TabPage3"))
@@ -219,6 +222,10 @@ Public Class RCSTR3ConfTests
         ' Unchecking the total puts back the model's default specs: every mole holdup, inert too.
         F("Chktmass").Checked = False
         Assert.AreEqual({"Free", "Initial", "Overspecified"}, {blk.Mm.spec, blk.mc("TOLUENE").spec, F("lblDOF").Text})
+        ' Setting the pad to None keeps pressure the one initial spec in place of energy.
+        F("Chktspec").Checked = False
+        Pick("cboInert", "None")
+        Assert.AreEqual({"Initial", "Free"}, {blk.p.spec, blk.E.spec})
     End Sub
 
     ' 10
@@ -240,6 +247,13 @@ Public Class RCSTR3ConfTests
         F("cmdNormalize").PerformClick()
         Assert.AreEqual(0.9 / 1.4, blk.z("WATER").value, 0.000001)
         Assert.AreEqual("0.64286", Cell("UltraGrid1", 0, 1))
+        ' With % shown: 100 % stays, another sum is rescaled to fractions summing to 1.
+        Pick("cbocompuom", "%")
+        F("cmdNormalize").PerformClick()
+        Assert.AreEqual(0.9 / 1.4, blk.z("WATER").Value("frac"), 0.000001)
+        EditCell("UltraGrid1", 0, 1, "90", Keys.Enter)
+        F("cmdNormalize").PerformClick()
+        Assert.AreEqual(1.0, blk.z("WATER").Value("frac") + blk.z("METHANOL").Value("frac") + blk.z("TOLUENE").Value("frac"), 0.000001)
     End Sub
 
     ' 11
@@ -279,6 +293,10 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual({"R3", "0.8"}, {Cell("UltraGrid_Reaction", 0, 1), Cell("UltraGrid_Reaction", 1, 1)})
         EditCell("UltraGrid_Reaction", 1, 1, "0.25", Keys.Enter)
         Assert.AreEqual(0.25, blk.IRxnCfgModel(2).RxnAct("R3").value)
+        ' A typed text that names no set: the edit goes to set 1.
+        F("CboRxn").Text = "Dealkx"
+        EditCell("UltraGrid_Reaction", 1, 1, "0.4", Keys.Enter)
+        Assert.AreEqual(0.4, blk.IRxnCfgModel(1).RxnAct("R1").value)
     End Sub
 
     ' 13
@@ -301,6 +319,10 @@ Public Class RCSTR3ConfTests
         blk.p.Value("bar") = 3
         Click(F("lblrunstat"))
         Assert.AreEqual("3.0", F("txtpress").Text)
+        ' So does a double click on the form, which loads it again.
+        blk.p.Value("bar") = 4
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(F("FrmMain"), {EventArgs.Empty})
+        Assert.AreEqual("4.0", F("txtpress").Text)
         ' Initialize fixes the holdup of every component but the inert (the block's basis is holdup)
         ' and counts the specs again: energy, freed here behind the form's back, is missing.
         blk.mc("WATER").spec = "Free"
@@ -362,6 +384,6 @@ Public Class RCSTR3ConfTests
         EditCell("UltraGrid_Reaction", 1, 1, "9", Keys.Escape)
         Assert.AreEqual({1.0, "1"}, {blk.IRxnCfgModel(1).RxnAct("R1").value, Cell("UltraGrid_Reaction", 1, 1)})
         Pick("cboVesTyp", "Spherical")
-        Assert.AreEqual({"Horizontal", "0", "False", "Height:"}, {blk.VsType.value, F("txtlength").Text.Trim, F("txtlength").Enabled.ToString, F("lbllength").Text})
+        Assert.AreEqual({"Horizontal", 0.0, "0", "False", "Height:"}, {blk.VsType.value, blk.l.Value("m"), F("txtlength").Text.Trim, F("txtlength").Enabled.ToString, F("lbllength").Text})
     End Sub
 End Class
