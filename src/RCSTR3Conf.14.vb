@@ -13,7 +13,7 @@ Partial Public Class RCSTR3Conf
 
         ' Grid rows are numbered from zero, while compset is read here at Row + 1.
         IniVar = GetIniVar(Utils.compset(Row + 1))
-        Utils.GridEdit_CheckandSet(gridEdit, IniVar, IniVar.Units, ininumform, saveChanges)
+        Utils.GridEdit_CheckandSet(gridEdit, IniVar, cbocompuom.Text, ininumform, saveChanges)
 
     End Sub
 

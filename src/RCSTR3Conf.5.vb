@@ -377,14 +377,10 @@ Partial Public Class RCSTR3Conf
     End Sub
 
     ''' <summary>
-    ''' Every component's variable of the chosen basis takes the unit, so grid edits are read in
-    ''' it; the grid is then built again in that unit.
+    ''' The grid is built again in the unit chosen; edits are stored in it (Table1_ValidateEdit).
     ''' </summary>
     Private Sub cbocompuom_Click() Handles cbocompuom.SelectedIndexChanged
 
-        For Each comp In Utils.compset
-            GetIniVar(CStr(comp)).Units = cbocompuom.Text
-        Next
         BuildTable()
 
     End Sub

@@ -143,11 +143,10 @@ ErrHandler:
         If _cboinitbasis_1.Text = "Fraction" Then
             sum = 0
             ' The sum must be complete before any value is divided, so this pass has to finish
-            ' before the normalizing pass starts. Values are read and stored as fractions, whatever
-            ' unit the grid shows (e.g. %).
+            ' before the normalizing pass starts.
             For Each comp In Utils.compset
                 acompobj = GetIniVar(CStr(comp))
-                value = acompobj.value("frac")
+                value = acompobj.value
                 sum = sum + value
             Next
             ''''Check the sum of all the component's fraction and
@@ -156,8 +155,8 @@ ErrHandler:
             If sum > 1.0001 Or sum < 0.9999 Then
                 For Each comp In Utils.compset
                     acompobj = GetIniVar(CStr(comp))
-                    value = acompobj.value("frac")
-                    acompobj.value("frac") = value / sum
+                    value = acompobj.value
+                    acompobj.value = value / sum
                 Next
                 ' The table is rebuilt only when values were actually rescaled.
                 BuildTable()
