@@ -123,13 +123,7 @@ Partial Public Class RCSTR3Conf
         ControlContext.componentlist.value = cboComponent.Text
         ' Read back after the assignment, so compset holds the components of the list just chosen.
         compset = ControlContext.componentlist.components
-        ' The inert (pad) list offers "None" and the new components.
-        cboInert.Items.Clear()
-        cboInert.Items.Add("None")
-        For Each comp In compset
-            cboInert.Items.Add(CStr(comp))
-        Next
-        Utils.SetCboText(cboInert, ControlContext.inert.value)
+        InitInertList()
 
 
         ' The composition basis is refreshed only after compset is updated, so it works on the new

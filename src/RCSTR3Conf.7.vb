@@ -30,6 +30,18 @@ Partial Public Class RCSTR3Conf
     ''' that change specs or rebuild the composition skip their work. Unit combos are filled
     ''' before the options whose handlers show values in them.
     ''' </summary>
+    ''' <summary>
+    ''' The inert (pad) component is "None" or one of the components.
+    ''' </summary>
+    Private Sub InitInertList()
+        cboInert.Items.Clear()
+        cboInert.Items.Add("None")
+        For Each comp In Utils.compset
+            cboInert.Items.Add(CStr(comp))
+        Next
+        Utils.SetCboText(cboInert, ControlContext.inert.value)
+    End Sub
+
     Private Sub init_form()
         If ControlContext Is Nothing Then Exit Sub
         boolInitForm = True
@@ -90,13 +102,7 @@ Partial Public Class RCSTR3Conf
         Utils.InitCbo(cboEqpOpt, ControlContext.EqHeatOpt)
         Utils.InitCbo(QCalComboBox, ControlContext.IntHtOpt)
 
-        ' The inert (pad) component is "None" or one of the components.
-        cboInert.Items.Clear()
-        cboInert.Items.Add("None")
-        For Each comp In Utils.compset
-            cboInert.Items.Add(CStr(comp))
-        Next
-        Utils.SetCboText(cboInert, ControlContext.inert.value)
+        InitInertList()
         Utils.InitCboUOM(cbopressuom, ControlContext.p)
         Utils.InitCboUOM(cbotempuom, ControlContext.T)
         Utils.InitCboUOM(cbotmassuom, ControlContext.Mm)
