@@ -225,6 +225,10 @@ Public Class Flash2ConfTests
         Assert.IsFalse(F("Chktmass").Enabled)
         Check("Chkpspec", True)
         Assert.AreEqual({"Initial", "Free"}, {blk.p.spec, blk.E.spec})
+        ' Choosing the pad again runs the temperature box's handler: energy stays free.
+        Pick("cboInert", "Nitrogen")
+        Pick("cboInert", "None")
+        Assert.AreEqual({"Initial", "Free"}, {blk.p.spec, blk.E.spec})
         Assert.AreEqual({True, True, True}, {F("txtpress").Enabled, F("Chktmass").Enabled, F("chktmoles").Enabled})
         TestHost.Type(F("txtpress"), "3")
         Assert.AreEqual(3, blk.p.Value("bar"), 0.000001)
