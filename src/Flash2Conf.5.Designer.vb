@@ -626,7 +626,7 @@ Partial Class Flash2Conf
 		Me.cboawalluom.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.cboawalluom.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.cboawalluom.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.cboawalluom.Location = New System.Drawing.Point(337, 74)
+		Me.cboawalluom.Location = New System.Drawing.Point(337, 97)
 		Me.cboawalluom.Name = "cboawalluom"
 		Me.cboawalluom.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.cboawalluom.Size = New System.Drawing.Size(88, 21)
@@ -636,7 +636,7 @@ Partial Class Flash2Conf
 		Me.txtawall.Cursor = System.Windows.Forms.Cursors.IBeam
 		Me.txtawall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.txtawall.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.txtawall.Location = New System.Drawing.Point(245, 74)
+		Me.txtawall.Location = New System.Drawing.Point(245, 97)
 		Me.txtawall.MaxLength = 0
 		Me.txtawall.Name = "txtawall"
 		Me.txtawall.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -676,7 +676,7 @@ Partial Class Flash2Conf
 		Me.lblawall.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lblawall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.lblawall.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.lblawall.Location = New System.Drawing.Point(12, 79)
+		Me.lblawall.Location = New System.Drawing.Point(12, 101)
 		Me.lblawall.Name = "lblawall"
 		Me.lblawall.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.lblawall.Size = New System.Drawing.Size(185, 17)

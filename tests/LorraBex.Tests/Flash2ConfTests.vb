@@ -207,6 +207,8 @@ Public Class Flash2ConfTests
         Check("chkenvht", False)
         Assert.AreEqual("No", blk.EnvHtTrans.value)
         Assert.AreEqual({False, True}, {F("txtuamb").Enabled, F("txtawall").Enabled})
+        ' The area row has its own place, not the ambient U row's.
+        Assert.AreEqual({False, False}, {F("txtawall").Bounds.IntersectsWith(F("txtuamb").Bounds), F("lblawall").Bounds.IntersectsWith(F("lbluamb").Bounds)})
 
         Click(F("WetPointCheckBox"))
         Assert.AreEqual("Yes", blk.WallWetHtc.value)
