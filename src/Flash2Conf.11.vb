@@ -81,6 +81,14 @@ Partial Public Class Flash2Conf
         Utils.Numbox_CheckandSet(txttemp, ControlContext.Resolve("T"), cbotempuom.Text)
     End Sub
 
+    Private Sub txtProcessTemp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtProcessTemp.KeyPress
+        Utils.Numbox_key(txtProcessTemp, ControlContext.Resolve("T"), e, cboProcessTempuom.Text)
+    End Sub
+
+    Private Sub txtProcessTemp_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtProcessTemp.LostFocus
+        Utils.Numbox_CheckandSet(txtProcessTemp, ControlContext.Resolve("T"), cboProcessTempuom.Text)
+    End Sub
+
     Private Sub txtTvent_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTvent.KeyPress
         Utils.Numbox_key(txtTvent, ControlContext.Resolve("tvent"), e, cboTventuom.Text)
 

@@ -164,6 +164,11 @@ Public Class Flash2ConfTests
         Assert.AreEqual({True, False, False}, {F("txtQr").Visible, F("txtUA").Visible, F("txtTmed").Enabled})
         TestHost.Type(F("txtQr"), "75")
         Assert.AreEqual(75000, blk.qr.Value("W"), 0.000001)
+        ' The process temperature box stores T in its own unit; letters are refused.
+        Pick("cbohtopt", "Specified Temperature")
+        Pick("cboProcessTempuom", "K")
+        TestHost.Type(F("txtProcessTemp"), "37x0")
+        Assert.AreEqual({True, 370.0}, {F("txtProcessTemp").Visible, blk.T.Value("K")})
 
         ' LMTD shows the medium outlet temperature in the medium temperature box.
         Pick("cbohtopt", "LMTD")
