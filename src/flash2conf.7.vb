@@ -320,6 +320,7 @@ RxnError:
             ' A spherical vessel is stored as Horizontal, and its length is forced to 0 and
             ' locked.
             ControlContext.Orientation.value = "Horizontal"
+            ControlContext.L_Tank.value = 0
             txtlength.Text = Str(0)
             txtlength.Enabled = False
             cbolenguom.Enabled = False

@@ -78,7 +78,7 @@ Public Class Flash2ConfTests
         Assert.AreEqual("Horizontal", blk.Orientation.value)
         Assert.AreEqual("Length:", F("lbllength").Text)
         Pick("cboVesTyp", "Spherical")
-        Assert.AreEqual("Horizontal", blk.Orientation.value)
+        Assert.AreEqual({"Horizontal", 0.0}, {blk.Orientation.value, blk.L_Tank.value})
         Assert.IsFalse(F("txtlength").Enabled)
         Pick("cboVesTyp", "Vertical")
         Assert.AreEqual("Height:", F("lbllength").Text)
