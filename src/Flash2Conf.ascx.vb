@@ -62,10 +62,6 @@ Partial Public Class Flash2Conf
         cboinitbasis_Click(1)
     End Sub
     Private Sub cbocompuom_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbocompuom.SelectedIndexChanged
-        ' The basis variables take the unit shown, so an edited cell is stored in it.
-        For Each comp In Utils.compset
-            GetIniVar(CStr(comp)).Units = cbocompuom.Text
-        Next
         BuildTable()
     End Sub
 
@@ -121,9 +117,10 @@ Partial Public Class Flash2Conf
     End Sub
 
     Public Sub Table1_ValidateEdit(ByRef gridEdit As Infragistics.Win.UltraWinGrid.UltraGridCell, ByVal Row As Integer, ByVal saveChanges As Boolean) 'TFS20635 added saveChanges
-        ' Grid rows start at 0 while compset is read from 1, so row 0 uses compset(1).
+        ' Grid rows start at 0 while compset is read from 1, so row 0 uses compset(1). The cell is
+        ' stored in the unit the grid shows; the variable keeps its own, in which Normalise sums.
         IniVar = GetIniVar(Utils.compset(Row + 1))
-        Utils.GridEdit_CheckandSet(gridEdit, IniVar, IniVar.Units, ininumform, saveChanges) 'TFS20635 added saveChanges
+        Utils.GridEdit_CheckandSet(gridEdit, IniVar, cbocompuom.Text, ininumform, saveChanges) 'TFS20635 added saveChanges
     End Sub
 
 

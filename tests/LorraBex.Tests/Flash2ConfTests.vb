@@ -304,6 +304,14 @@ Public Class Flash2ConfTests
         CType(F("cmdNormalize"), Button).PerformClick()
         Assert.AreEqual({1 / 1.5, 0.3 / 1.5, 0.2 / 1.5}, {blk.z("Water").value, blk.z("Ethanol").value, blk.z("Nitrogen").value})
         Assert.AreEqual("0.66667", Cell("UltraGrid1", 0, 1))
+
+        ' With % shown, an edited cell is stored in % and Normalise rescales the fractions.
+        Reopen(Function(t) t.Replace("z(Water) = 0.5", "z(Water) = 0.5 frac"))
+        ShowTab("SSTabrcstrconfig", "Holdups")
+        Pick("cbocompuom", "%")
+        EditCell("UltraGrid1", 0, 1, "100", Keys.Enter)
+        CType(F("cmdNormalize"), Button).PerformClick()
+        Assert.AreEqual({1 / 1.5, "66.66667"}, {blk.z("Water").Value("frac"), Cell("UltraGrid1", 0, 1)})
     End Sub
 
     <Test>
