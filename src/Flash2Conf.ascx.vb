@@ -25,6 +25,8 @@ Partial Public Class Flash2Conf
                 Dim Arr As New Collection
                 If ControlContext.NRxnCfg.value > 0 Then
                     Reaction = CboRxn.FindStringExact(CboRxn.Text) + 1
+                    ' A typed text that names no set edits set 1.
+                    If Reaction = 0 Then Reaction = 1
                     GetRxnActName(Reaction, Arr)
                 End If
 

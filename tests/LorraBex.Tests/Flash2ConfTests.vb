@@ -364,6 +364,10 @@ Public Class Flash2ConfTests
         Assert.AreEqual("0.8", Cell("UltraGrid_Reaction", 1, 1))
         EditCell("UltraGrid_Reaction", 1, 1, "0.6", Keys.Enter)
         Assert.AreEqual(0.6, blk.IRxnCfgModel(2).RxnAct("R1").value)
+        ' A typed text that names no set edits set 1.
+        F("CboRxn").Text = "Dealkx"
+        EditCell("UltraGrid_Reaction", 1, 1, "0.4", Keys.Enter)
+        Assert.AreEqual(0.4, blk.IRxnCfgModel(1).RxnAct("R1").value)
     End Sub
 
     <Test>
