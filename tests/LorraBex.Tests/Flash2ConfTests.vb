@@ -57,6 +57,7 @@ Public Class Flash2ConfTests
         Assert.AreEqual("Comps2", blk.componentlist.value)
         Assert.AreEqual(4, F("UltraGrid1").Rows.Count)
         Assert.AreEqual("Acetone", Cell("UltraGrid1", 3, 0))
+        Assert.AreEqual({"None", "Water", "Ethanol", "Methanol", "Acetone"}, Items("cboInert"))
 
         Pick("cboValidPhase", "Liquid-Only")
         Assert.AreEqual("Liquid-Only", blk.ValidPhases.value)
