@@ -287,6 +287,20 @@ Partial Class Flash2Conf
         If _cboinitbasis_0.Text = "" Then Utils.SetCboText(_cboinitbasis_0, "Mole")
         If _cboinitbasis_1.Text = "" Then Utils.SetCboText(_cboinitbasis_1, "Fraction")
         If _cboinitbasis_2.Text = "" Then Utils.SetCboText(_cboinitbasis_2, "Total")
+        ' The spec and basis handlers skipped: the value boxes and lists are left as they leave them.
+        lblpress.Text = If(ControlContext.p.spec = "Fixed", "Fixed value:", "Initial value:")
+        txtpress.Enabled = Chkpspec.Checked
+        lblpress.Enabled = Chkpspec.Checked
+        cbopressuom.Enabled = Chkpspec.Checked
+        txttemp.Enabled = Chktspec.Checked
+        lbltemp.Enabled = Chktspec.Checked
+        cbotempuom.Enabled = Chktspec.Checked
+        If _cboinitbasis_2.Text <> "Total" Then _cboinitbasis_1.Items.Remove("Holdup")
+        If _cboinitbasis_1.Text = "Holdup" Then
+            _cboinitbasis_2.Items.Clear()
+            _cboinitbasis_2.Items.Add("Total")
+            Utils.SetCboText(_cboinitbasis_2, "Total")
+        End If
         Check_DOF()
         boolInitForm = False
     End Sub

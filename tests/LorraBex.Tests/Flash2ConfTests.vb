@@ -39,6 +39,7 @@ Public Class Flash2ConfTests
                          F("txttemp").Text, F("cbotempuom").Text, F("txtulwall").Text, F("txtusrids").Text})
         Assert.AreEqual({True, False, True, True, False}, {F("chkLiqHead").Checked, F("ChkDisengSwt").Checked, F("ChkFireCalcs").Checked,
                                                         F("chkenvht").Checked, F("Chkpspec").Checked})
+        Assert.AreEqual({False, False}, {F("txtpress").Enabled, F("txttemp").Enabled})
         Assert.AreEqual("Vessel,Catalyst,Heat Transfer,Holdups,Reactions,Fire", Tabs("SSTabrcstrconfig"))
         Assert.AreEqual({"Cracking"}, Items("List1"))
         Assert.AreEqual({"Esterification", "Hydration"}, Items("List2"))
@@ -49,6 +50,15 @@ Public Class Flash2ConfTests
         Assert.AreEqual({"Mole", "Fraction", "Total"}, {F("_cboinitbasis_0").Text, F("_cboinitbasis_1").Text, F("_cboinitbasis_2").Text})
         Assert.AreEqual({"Water", "0.50000", "Nitrogen", "0.20000"}, {Cell("UltraGrid1", 0, 0), Cell("UltraGrid1", 0, 1), Cell("UltraGrid1", 2, 0), Cell("UltraGrid1", 2, 1)})
         Assert.AreEqual({"OK", 0}, {F("lblDOF").Text, blk.Application.Simulation.degrees})
+
+        ' Loaded on a vapor fraction basis without totals, the first list offers fractions only.
+        Check("chktmoles", False)
+        Pick("_cboinitbasis_2", "Vapor")
+        Reload()
+        Assert.AreEqual({"Fraction"}, Items("_cboinitbasis_1"))
+        ' A Fixed pressure opens shown as such.
+        Reopen(Function(t) t.Replace("p = 2 bar spec=Free", "p = 2 bar spec=Fixed"))
+        Assert.AreEqual({"Fixed value:", True}, {F("lblpress").Text, F("txtpress").Enabled})
     End Sub
 
     <Test>
@@ -273,8 +283,6 @@ Public Class Flash2ConfTests
         ShowTab("SSTabrcstrconfig", "Holdups")
         Check("chktmoles", False)
         Reload()
-        Pick("_cboinitbasis_1", "Fraction")
-        Pick("_cboinitbasis_1", "Holdup")
         Assert.AreEqual({"Total"}, Items("_cboinitbasis_2"))
         Assert.AreEqual({"10.000", "kmol"}, {Cell("UltraGrid1", 0, 1), F("cbocompuom").Text})
         Assert.IsFalse(F("cmdNormalize").Enabled)
