@@ -453,14 +453,18 @@ RxnError:
 
     Private Sub cboStream_Click() Handles cboStream.SelectedIndexChanged
         ' The flow-type fields belong to the outlet stream chosen here; "None" as its location
-        ' means the block has no such outlet.
+        ' means the block has no such outlet. Only those fields are refreshed, as RCSTRConf does.
         ControlContext.OutStream.value = cboStream.Text
         outphase = ControlContext.FlowLoc(cboStream.Text).value
         outphasevar = ControlContext.FlowType(cboStream.Text)
         outphasevf = ControlContext.FlowVF(cboStream.Text)
         outphasebeta = ControlContext.FlowBeta(cboStream.Text)
         If boolInitForm Then Exit Sub
-        Update_values()
+        txtFlowLoc.Text = outphase
+        Utils.InitCbo(cboFlowType, outphasevar)
+        txtFTvf.Text = outphasevf.value
+        txtFTbeta.Text = outphasebeta.value
+        cboFlowType_Click()
     End Sub
 
     Private Sub cboinert_Click() Handles cboInert.SelectedIndexChanged

@@ -447,11 +447,11 @@ Public Class Flash2ConfTests
     End Sub
 
     <Test>
-    Public Sub OutletWithoutPortDisablesTheFlowFrame()
+    Public Sub OutletWithoutPortLeavesTheStreamChoice()
         blk.FlowLoc("Liquid").value = "None"
         Pick("cboStream", "Liquid")
-        Assert.IsFalse(F("FrmPortFlow").Enabled)
+        Assert.AreEqual({True, "None"}, {F("cboStream").Enabled, F("txtFlowLoc").Text})
         Pick("cboStream", "Vapor")
-        Assert.IsTrue(F("FrmPortFlow").Enabled)
+        Assert.AreEqual("Top", F("txtFlowLoc").Text)
     End Sub
 End Class
