@@ -408,21 +408,49 @@ RxnError:
         ua = opt = "Constant Temperature" Or opt = "LMTD" Or opt = "Dynamic" Or opt = "Condensing"
         medium = opt = "LMTD" Or opt = "Dynamic"
         flowing = medium Or opt = "Condensing"
-        duty = opt = "Specified Duty" : settemp = opt = "Specified Temperature" : condensing = opt = "Condensing"
-        lblQr.Visible = duty : txtQr.Visible = duty : cboQruom.Visible = duty
-        lblProcessTemp.Visible = settemp : txtProcessTemp.Visible = settemp : cboProcessTempuom.Visible = settemp
-        lblUA.Visible = Not (duty Or settemp) : txtUA.Visible = Not (duty Or settemp) : cboUAuom.Visible = Not (duty Or settemp)
-        lblUA.Enabled = ua : txtUA.Enabled = ua : cboUAuom.Enabled = ua
-        lblL_UA_Top.Enabled = ua And cboValidPhase.Text <> "Vapor-Only" : txtL_UA_Top.Enabled = lblL_UA_Top.Enabled : cboL_UA_Topuom.Enabled = lblL_UA_Top.Enabled
-        lblL_UA_Bot.Enabled = lblL_UA_Top.Enabled : txtL_UA_Bot.Enabled = lblL_UA_Top.Enabled : cboL_UA_Botuom.Enabled = lblL_UA_Top.Enabled
-        lblTmed.Enabled = ua : txtTmed.Enabled = ua : cboTmeduom.Enabled = ua
-        lblflm.Enabled = flowing : txtflm.Enabled = flowing : cboflmuom.Enabled = flowing
+        duty = opt = "Specified Duty"
+        settemp = opt = "Specified Temperature"
+        condensing = opt = "Condensing"
+        lblQr.Visible = duty
+        txtQr.Visible = duty
+        cboQruom.Visible = duty
+        lblProcessTemp.Visible = settemp
+        txtProcessTemp.Visible = settemp
+        cboProcessTempuom.Visible = settemp
+        lblUA.Visible = Not (duty Or settemp)
+        txtUA.Visible = Not (duty Or settemp)
+        cboUAuom.Visible = Not (duty Or settemp)
+        lblUA.Enabled = ua
+        txtUA.Enabled = ua
+        cboUAuom.Enabled = ua
+        lblL_UA_Top.Enabled = ua And cboValidPhase.Text <> "Vapor-Only"
+        txtL_UA_Top.Enabled = lblL_UA_Top.Enabled
+        cboL_UA_Topuom.Enabled = lblL_UA_Top.Enabled
+        lblL_UA_Bot.Enabled = lblL_UA_Top.Enabled
+        txtL_UA_Bot.Enabled = lblL_UA_Top.Enabled
+        cboL_UA_Botuom.Enabled = lblL_UA_Top.Enabled
+        lblTmed.Enabled = ua
+        txtTmed.Enabled = ua
+        cboTmeduom.Enabled = ua
+        lblflm.Enabled = flowing
+        txtflm.Enabled = flowing
+        cboflmuom.Enabled = flowing
         ' A condensing medium takes a latent heat in place of an inlet temperature.
-        lbllamda.Visible = condensing : txtlamda.Visible = condensing : cbolamdauom.Visible = condensing
-        lblTmedin.Visible = Not condensing : txtTmedin.Visible = Not condensing : cboTmedinuom.Visible = Not condensing
-        lblTmedin.Enabled = medium : txtTmedin.Enabled = medium : cboTmedinuom.Enabled = medium
-        lblheatcp.Enabled = medium : txtheatcp.Enabled = medium : cboheatcpuom.Enabled = medium
-        lblMassMed.Enabled = (opt = "Dynamic") : txtMassMed.Enabled = lblMassMed.Enabled : cboMassMedUOM.Enabled = lblMassMed.Enabled
+        lbllamda.Visible = condensing
+        txtlamda.Visible = condensing
+        cbolamdauom.Visible = condensing
+        lblTmedin.Visible = Not condensing
+        txtTmedin.Visible = Not condensing
+        cboTmedinuom.Visible = Not condensing
+        lblTmedin.Enabled = medium
+        txtTmedin.Enabled = medium
+        cboTmedinuom.Enabled = medium
+        lblheatcp.Enabled = medium
+        txtheatcp.Enabled = medium
+        cboheatcpuom.Enabled = medium
+        lblMassMed.Enabled = (opt = "Dynamic")
+        txtMassMed.Enabled = lblMassMed.Enabled
+        cboMassMedUOM.Enabled = lblMassMed.Enabled
         ' The medium temperature box changes variable with the option.
         If medium Then
             Utils.InitCboUOM(cboTmeduom, ControlContext.T_med_out)
@@ -439,16 +467,36 @@ RxnError:
         Dim lmtd As Boolean = opt = "LMTD"
         ControlContext.coolopt.value = opt
         ' Duty and UA share one place, as do the medium temperature and the medium flow.
-        QcoolRoomLabel.Visible = duty : QcoolRoomTextBox.Visible = duty : QcoolRoomUnitCombo.Visible = duty
-        lbluacool.Visible = Not duty : txtuacool.Visible = Not duty : cbouacooluom.Visible = Not duty
-        lbluacool.Enabled = ua : txtuacool.Enabled = ua : cbouacooluom.Enabled = ua
-        lblL_UACool_Top.Enabled = ua And cboValidPhase.Text <> "Vapor-Only" : txtL_UACool_Top.Enabled = lblL_UACool_Top.Enabled : cboL_UACool_Topuom.Enabled = lblL_UACool_Top.Enabled
-        lblL_UACool_Bot.Enabled = lblL_UACool_Top.Enabled : txtL_UACool_Bot.Enabled = lblL_UACool_Top.Enabled : cboL_UACool_Botuom.Enabled = lblL_UACool_Top.Enabled
-        lblfmcool.Visible = lmtd : FmcoolTextBox.Visible = lmtd : FmcoolUnitCombo.Visible = lmtd
-        lbltcool.Visible = Not lmtd : txtTcool.Visible = Not lmtd : cbotcooluom.Visible = Not lmtd
-        lbltcool.Enabled = (opt = "Constant Temperature") : txtTcool.Enabled = lbltcool.Enabled : cbotcooluom.Enabled = lbltcool.Enabled
-        CpcoolLabel.Enabled = (opt = "LMTD") : CpcoolTextBox.Enabled = CpcoolLabel.Enabled : CpcoolUnitCombo.Enabled = CpcoolLabel.Enabled
-        lbltcool_in.Enabled = (opt = "LMTD") : txttcool_in.Enabled = lbltcool_in.Enabled : cbotcool_inuom.Enabled = lbltcool_in.Enabled
+        QcoolRoomLabel.Visible = duty
+        QcoolRoomTextBox.Visible = duty
+        QcoolRoomUnitCombo.Visible = duty
+        lbluacool.Visible = Not duty
+        txtuacool.Visible = Not duty
+        cbouacooluom.Visible = Not duty
+        lbluacool.Enabled = ua
+        txtuacool.Enabled = ua
+        cbouacooluom.Enabled = ua
+        lblL_UACool_Top.Enabled = ua And cboValidPhase.Text <> "Vapor-Only"
+        txtL_UACool_Top.Enabled = lblL_UACool_Top.Enabled
+        cboL_UACool_Topuom.Enabled = lblL_UACool_Top.Enabled
+        lblL_UACool_Bot.Enabled = lblL_UACool_Top.Enabled
+        txtL_UACool_Bot.Enabled = lblL_UACool_Top.Enabled
+        cboL_UACool_Botuom.Enabled = lblL_UACool_Top.Enabled
+        lblfmcool.Visible = lmtd
+        FmcoolTextBox.Visible = lmtd
+        FmcoolUnitCombo.Visible = lmtd
+        lbltcool.Visible = Not lmtd
+        txtTcool.Visible = Not lmtd
+        cbotcooluom.Visible = Not lmtd
+        lbltcool.Enabled = (opt = "Constant Temperature")
+        txtTcool.Enabled = lbltcool.Enabled
+        cbotcooluom.Enabled = lbltcool.Enabled
+        CpcoolLabel.Enabled = (opt = "LMTD")
+        CpcoolTextBox.Enabled = CpcoolLabel.Enabled
+        CpcoolUnitCombo.Enabled = CpcoolLabel.Enabled
+        lbltcool_in.Enabled = (opt = "LMTD")
+        txttcool_in.Enabled = lbltcool_in.Enabled
+        cbotcool_inuom.Enabled = lbltcool_in.Enabled
     End Sub
 
     Private Sub cboStream_Click() Handles cboStream.SelectedIndexChanged
