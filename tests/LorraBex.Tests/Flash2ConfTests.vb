@@ -39,6 +39,7 @@ Public Class Flash2ConfTests
                          F("txttemp").Text, F("cbotempuom").Text, F("txtulwall").Text, F("txtusrids").Text})
         Assert.AreEqual({True, False, True, True, False}, {F("chkLiqHead").Checked, F("ChkDisengSwt").Checked, F("ChkFireCalcs").Checked,
                                                         F("chkenvht").Checked, F("Chkpspec").Checked})
+        Assert.AreEqual({False, False}, {F("txtpress").Enabled, F("txttemp").Enabled})
         Assert.AreEqual("Vessel,Catalyst,Heat Transfer,Holdups,Reactions,Fire", Tabs("SSTabrcstrconfig"))
         Assert.AreEqual({"Cracking"}, Items("List1"))
         Assert.AreEqual({"Esterification", "Hydration"}, Items("List2"))
@@ -49,6 +50,15 @@ Public Class Flash2ConfTests
         Assert.AreEqual({"Mole", "Fraction", "Total"}, {F("_cboinitbasis_0").Text, F("_cboinitbasis_1").Text, F("_cboinitbasis_2").Text})
         Assert.AreEqual({"Water", "0.50000", "Nitrogen", "0.20000"}, {Cell("UltraGrid1", 0, 0), Cell("UltraGrid1", 0, 1), Cell("UltraGrid1", 2, 0), Cell("UltraGrid1", 2, 1)})
         Assert.AreEqual({"OK", 0}, {F("lblDOF").Text, blk.Application.Simulation.degrees})
+
+        ' Loaded on a vapor fraction basis without totals, the first list offers fractions only.
+        Check("chktmoles", False)
+        Pick("_cboinitbasis_2", "Vapor")
+        Reload()
+        Assert.AreEqual({"Fraction"}, Items("_cboinitbasis_1"))
+        ' A Fixed pressure opens shown as such.
+        Reopen(Function(t) t.Replace("p = 2 bar spec=Free", "p = 2 bar spec=Fixed"))
+        Assert.AreEqual({"Fixed value:", True}, {F("lblpress").Text, F("txtpress").Enabled})
     End Sub
 
     <Test>
@@ -57,6 +67,7 @@ Public Class Flash2ConfTests
         Assert.AreEqual("Comps2", blk.componentlist.value)
         Assert.AreEqual(4, F("UltraGrid1").Rows.Count)
         Assert.AreEqual("Acetone", Cell("UltraGrid1", 3, 0))
+        Assert.AreEqual({"None", "Water", "Ethanol", "Methanol", "Acetone"}, Items("cboInert"))
 
         Pick("cboValidPhase", "Liquid-Only")
         Assert.AreEqual("Liquid-Only", blk.ValidPhases.value)
@@ -78,7 +89,7 @@ Public Class Flash2ConfTests
         Assert.AreEqual("Horizontal", blk.Orientation.value)
         Assert.AreEqual("Length:", F("lbllength").Text)
         Pick("cboVesTyp", "Spherical")
-        Assert.AreEqual("Horizontal", blk.Orientation.value)
+        Assert.AreEqual({"Horizontal", 0.0}, {blk.Orientation.value, blk.L_Tank.value})
         Assert.IsFalse(F("txtlength").Enabled)
         Pick("cboVesTyp", "Vertical")
         Assert.AreEqual("Height:", F("lbllength").Text)
@@ -164,6 +175,11 @@ Public Class Flash2ConfTests
         Assert.AreEqual({True, False, False}, {F("txtQr").Visible, F("txtUA").Visible, F("txtTmed").Enabled})
         TestHost.Type(F("txtQr"), "75")
         Assert.AreEqual(75000, blk.qr.Value("W"), 0.000001)
+        ' The process temperature box stores T in its own unit; letters are refused.
+        Pick("cbohtopt", "Specified Temperature")
+        Pick("cboProcessTempuom", "K")
+        TestHost.Type(F("txtProcessTemp"), "37x0")
+        Assert.AreEqual({True, 370.0}, {F("txtProcessTemp").Visible, blk.T.Value("K")})
 
         ' LMTD shows the medium outlet temperature in the medium temperature box.
         Pick("cbohtopt", "LMTD")
@@ -207,6 +223,8 @@ Public Class Flash2ConfTests
         Check("chkenvht", False)
         Assert.AreEqual("No", blk.EnvHtTrans.value)
         Assert.AreEqual({False, True}, {F("txtuamb").Enabled, F("txtawall").Enabled})
+        ' The area row has its own place, not the ambient U row's.
+        Assert.AreEqual({False, False}, {F("txtawall").Bounds.IntersectsWith(F("txtuamb").Bounds), F("lblawall").Bounds.IntersectsWith(F("lbluamb").Bounds)})
 
         Click(F("WetPointCheckBox"))
         Assert.AreEqual("Yes", blk.WallWetHtc.value)
@@ -224,6 +242,10 @@ Public Class Flash2ConfTests
         Check("chktmoles", False)
         Assert.IsFalse(F("Chktmass").Enabled)
         Check("Chkpspec", True)
+        Assert.AreEqual({"Initial", "Free"}, {blk.p.spec, blk.E.spec})
+        ' Choosing the pad again runs the temperature box's handler: energy stays free.
+        Pick("cboInert", "Nitrogen")
+        Pick("cboInert", "None")
         Assert.AreEqual({"Initial", "Free"}, {blk.p.spec, blk.E.spec})
         Assert.AreEqual({True, True, True}, {F("txtpress").Enabled, F("Chktmass").Enabled, F("chktmoles").Enabled})
         TestHost.Type(F("txtpress"), "3")
@@ -261,8 +283,6 @@ Public Class Flash2ConfTests
         ShowTab("SSTabrcstrconfig", "Holdups")
         Check("chktmoles", False)
         Reload()
-        Pick("_cboinitbasis_1", "Fraction")
-        Pick("_cboinitbasis_1", "Holdup")
         Assert.AreEqual({"Total"}, Items("_cboinitbasis_2"))
         Assert.AreEqual({"10.000", "kmol"}, {Cell("UltraGrid1", 0, 1), F("cbocompuom").Text})
         Assert.IsFalse(F("cmdNormalize").Enabled)
@@ -293,6 +313,14 @@ Public Class Flash2ConfTests
         CType(F("cmdNormalize"), Button).PerformClick()
         Assert.AreEqual({1 / 1.5, 0.3 / 1.5, 0.2 / 1.5}, {blk.z("Water").value, blk.z("Ethanol").value, blk.z("Nitrogen").value})
         Assert.AreEqual("0.66667", Cell("UltraGrid1", 0, 1))
+
+        ' With % shown, an edited cell is stored in % and Normalise rescales the fractions.
+        Reopen(Function(t) t.Replace("z(Water) = 0.5", "z(Water) = 0.5 frac"))
+        ShowTab("SSTabrcstrconfig", "Holdups")
+        Pick("cbocompuom", "%")
+        EditCell("UltraGrid1", 0, 1, "100", Keys.Enter)
+        CType(F("cmdNormalize"), Button).PerformClick()
+        Assert.AreEqual({1 / 1.5, "66.66667"}, {blk.z("Water").Value("frac"), Cell("UltraGrid1", 0, 1)})
     End Sub
 
     <Test>
@@ -345,6 +373,10 @@ Public Class Flash2ConfTests
         Assert.AreEqual("0.8", Cell("UltraGrid_Reaction", 1, 1))
         EditCell("UltraGrid_Reaction", 1, 1, "0.6", Keys.Enter)
         Assert.AreEqual(0.6, blk.IRxnCfgModel(2).RxnAct("R1").value)
+        ' A typed text that names no set edits set 1.
+        F("CboRxn").Text = "Dealkx"
+        EditCell("UltraGrid_Reaction", 1, 1, "0.4", Keys.Enter)
+        Assert.AreEqual(0.4, blk.IRxnCfgModel(1).RxnAct("R1").value)
     End Sub
 
     <Test>
@@ -415,11 +447,11 @@ Public Class Flash2ConfTests
     End Sub
 
     <Test>
-    Public Sub OutletWithoutPortDisablesTheFlowFrame()
+    Public Sub OutletWithoutPortLeavesTheStreamChoice()
         blk.FlowLoc("Liquid").value = "None"
         Pick("cboStream", "Liquid")
-        Assert.IsFalse(F("FrmPortFlow").Enabled)
+        Assert.AreEqual({True, "None"}, {F("cboStream").Enabled, F("txtFlowLoc").Text})
         Pick("cboStream", "Vapor")
-        Assert.IsTrue(F("FrmPortFlow").Enabled)
+        Assert.AreEqual("Top", F("txtFlowLoc").Text)
     End Sub
 End Class
