@@ -171,6 +171,18 @@ Partial Class Flash2Conf
     End Sub
 
     ''' <summary>
+    ''' The pad component is one of the block's components, or None.
+    ''' </summary>
+    Private Sub InitInertList()
+        cboInert.Items.Clear()
+        cboInert.Items.Add("None")
+        For Each comp In Utils.compset
+            cboInert.Items.Add(comp)
+        Next
+        Utils.SetCboText(cboInert, ControlContext.inert.value)
+    End Sub
+
+    ''' <summary>
     ''' The form's load: fills every combo from the block, loads the check boxes, shows the values,
     ''' the reaction-set lists and the activity grid, and picks the composition basis. Basis and
     ''' spec handlers do no work while boolInitForm is set.
@@ -234,13 +246,7 @@ Partial Class Flash2Conf
         Utils.InitCbo(cboswell, ControlContext.alpha_calc)
         Utils.InitCbo(QcalCombo, ControlContext.IntHtOpt)
         Utils.InitCbo(cboStream, ControlContext.OutStream)
-        ' The pad component is one of the block's components, or None.
-        cboInert.Items.Clear()
-        cboInert.Items.Add("None")
-        For Each comp In Utils.compset
-            cboInert.Items.Add(comp)
-        Next
-        Utils.SetCboText(cboInert, ControlContext.inert.value)
+        InitInertList()
 
         'check boxes
         ChkDisengSwt.Checked = (ControlContext.disengswt.value = "Yes")

@@ -121,13 +121,7 @@ Partial Public Class Flash2Conf
         ' compset must be refreshed from the new component list before the basis at index 1 is
         ' redisplayed, or that basis would show the old components.
         compset = ControlContext.componentlist.components
-        ' The pad component is one of the new components, or None.
-        cboInert.Items.Clear()
-        cboInert.Items.Add("None")
-        For Each comp In compset
-            cboInert.Items.Add(comp)
-        Next
-        Utils.SetCboText(cboInert, ControlContext.inert.value)
+        InitInertList()
         intValue = 1
         cboinitbasis_Click(intValue)
 
