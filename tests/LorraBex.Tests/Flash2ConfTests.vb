@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>Flash2Conf opened on a flash vessel block, as the host opens it: one test per job of
 ''' the form, then the rules and error paths they rest on.</summary>
@@ -12,12 +11,6 @@ Public Class Flash2ConfTests
 
     Private Sub Check(ByVal box As String, ByVal value As Boolean)
         F(box).CheckState = If(value, CheckState.Checked, CheckState.Unchecked)
-        TestHost.Pump()
-    End Sub
-
-    ''' <summary>A double click on the form's frame loads it again from the block.</summary>
-    Private Sub Reload()
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F("FrmMain"), {EventArgs.Empty})
         TestHost.Pump()
     End Sub
 

@@ -52,6 +52,12 @@ Public MustInherit Class FormTests
         TestHost.Pump()
     End Sub
 
+    ''' <summary>A double click on the form's frame loads it again from the block.</summary>
+    Protected Sub Reload()
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F("FrmMain"), {EventArgs.Empty})
+        TestHost.Pump()
+    End Sub
+
     ''' <summary>Edits a grid cell as the user does: enters edit mode, types, and ends the edit with a
     ''' key (Enter or Escape) pressed in the grid.</summary>
     Protected Sub EditCell(ByVal grid As String, ByVal row As Integer, ByVal col As Integer, ByVal text As String, ByVal key As Keys)

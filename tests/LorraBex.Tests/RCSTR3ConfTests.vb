@@ -321,7 +321,7 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual("3.0", F("txtpress").Text)
         ' So does a double click on the form, which loads it again.
         blk.p.Value("bar") = 4
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(F("FrmMain"), {EventArgs.Empty})
+        Reload()
         Assert.AreEqual("4.0", F("txtpress").Text)
         ' Initialize fixes the holdup of every component but the inert (the block's basis is holdup)
         ' and counts the specs again: energy, freed here behind the form's back, is missing.
