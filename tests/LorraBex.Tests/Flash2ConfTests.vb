@@ -1,4 +1,3 @@
-
 ''' <summary>Flash2Conf opened on a flash vessel block, as the host opens it: one test per job of
 ''' the form, then the rules and error paths they rest on.</summary>
 <TestFixture>
