@@ -25,12 +25,6 @@ Partial Public Class RCSTR3Conf
     End Sub
 
     ''' <summary>
-    ''' The form's load: fills every combo and box from the block, then the values, the
-    ''' composition and the reaction sets. boolInitForm stays True meanwhile, so the handlers
-    ''' that change specs or rebuild the composition skip their work. Unit combos are filled
-    ''' before the options whose handlers show values in them.
-    ''' </summary>
-    ''' <summary>
     ''' The inert (pad) component is "None" or one of the components.
     ''' </summary>
     Private Sub InitInertList()
@@ -42,6 +36,12 @@ Partial Public Class RCSTR3Conf
         Utils.SetCboText(cboInert, ControlContext.inert.value)
     End Sub
 
+    ''' <summary>
+    ''' The form's load: fills every combo and box from the block, then the values, the
+    ''' composition and the reaction sets. boolInitForm stays True meanwhile, so the handlers
+    ''' that change specs or rebuild the composition skip their work. Unit combos are filled
+    ''' before the options whose handlers show values in them.
+    ''' </summary>
     Private Sub init_form()
         If ControlContext Is Nothing Then Exit Sub
         boolInitForm = True
