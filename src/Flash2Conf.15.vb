@@ -71,12 +71,7 @@ Partial Class Flash2Conf
         'outlet2 var
         If outphase.Equals("None") = False Then
             FrmPortFlow.Enabled = True
-            txtFlowLoc.Text = outphase
-            Utils.InitCbo(cboFlowType, outphasevar)
-            txtFTvf.Text = outphasevf.value
-            txtFTbeta.Text = outphasebeta.value
-            ' Runs after the flow-type combo is filled, so it acts on the selection just made.
-            cboFlowType_Click()
+            ShowOutletFlow()
         Else
             ' With no outlet phase the frame is only disabled. Its fields keep whatever they held
             ' before.
@@ -168,6 +163,18 @@ Partial Class Flash2Conf
             chkadspec.Checked = False
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The flow fields of the outlet stream chosen (outphase and its variables).
+    ''' </summary>
+    Private Sub ShowOutletFlow()
+        txtFlowLoc.Text = outphase
+        Utils.InitCbo(cboFlowType, outphasevar)
+        txtFTvf.Text = outphasevf.value
+        txtFTbeta.Text = outphasebeta.value
+        ' Runs after the flow-type combo is filled, so it acts on the selection just made.
+        cboFlowType_Click()
     End Sub
 
     ''' <summary>

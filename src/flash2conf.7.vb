@@ -508,11 +508,7 @@ RxnError:
         outphasevf = ControlContext.FlowVF(cboStream.Text)
         outphasebeta = ControlContext.FlowBeta(cboStream.Text)
         If boolInitForm Then Exit Sub
-        txtFlowLoc.Text = outphase
-        Utils.InitCbo(cboFlowType, outphasevar)
-        txtFTvf.Text = outphasevf.value
-        txtFTbeta.Text = outphasebeta.value
-        cboFlowType_Click()
+        ShowOutletFlow()
     End Sub
 
     Private Sub cboinert_Click() Handles cboInert.SelectedIndexChanged
