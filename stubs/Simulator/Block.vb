@@ -226,6 +226,9 @@ Public Class Block
                 Return v
             End If
         End If
+        ' A reaction set that the flowsheet holds and the file gives no activities for has none.
+        Dim rxnSet As Match = Regex.Match(k, "^([^.]+\.[^.]+)\.RxnAct$", RegexOptions.IgnoreCase)
+        If rxnSet.Success AndAlso Parent.resolve(rxnSet.Groups(1).Value) IsNot Nothing Then Return New Node(Me, k & ".")
         Throw New MissingMemberException("Block " & name & " has no variable " & path)
     End Function
 

@@ -69,10 +69,10 @@ Public Class Flowsheet
         Return found
     End Function
 
-    ''' <summary>The structure at "Container.Name".</summary>
+    ''' <summary>The structure at "Container.Name"; Nothing where there is none.</summary>
     Public Function resolve(ByVal path As String) As FlowsheetStructure
         Dim parts As String() = path.Split("."c)
-        Return Container(parts(0)).structures.Find(Function(s) String.Equals(s.name, parts(1), StringComparison.OrdinalIgnoreCase))
+        Return Container(parts(0))?.structures.Find(Function(s) String.Equals(s.name, parts(1), StringComparison.OrdinalIgnoreCase))
     End Function
 
     ''' <summary>A container by its name, as in Flowsheet.Reactions.</summary>

@@ -350,6 +350,14 @@ Public Class Flash2ConfTests
         Assert.AreEqual("Reactions.Oxidation2.Configure", blk.Application.activedocument.LastFormView)
         Assert.Contains("Oxidation2", Items("List1"))
         Assert.AreEqual("ARTRxnCfg", blk.Parent.resolve("Reactions.Oxidation2").TypeName)
+        ' The new set has no activities yet: selected and chosen, its activity row is empty.
+        F("List1").SelectedIndex = F("List1").FindStringExact("Oxidation2")
+        CType(F("cmdSel"), Button).PerformClick()
+        F("CboRxn").SelectedIndex = F("CboRxn").FindStringExact("Oxidation2")
+        Assert.AreEqual({"Reactions.Oxidation2", Nothing}, {blk.iRxnCfg(3).value, Cell("UltraGrid_Reaction", 1, 1)})
+        F("List2").SelectedIndex = 2
+        CType(F("cmdUnsel"), Button).PerformClick()
+        Assert.AreEqual(2, blk.NRxnCfg.value)
     End Sub
 
     <Test>

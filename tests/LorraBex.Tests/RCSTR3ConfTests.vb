@@ -279,6 +279,14 @@ Public Class RCSTR3ConfTests
         Assert.AreEqual("Reactions.Rx9.Configure", blk.Application.activedocument.LastFormView)
         F("cmdEditRxn").PerformClick()
         Assert.AreEqual("Reactions.Rx2.Configure", blk.Application.activedocument.LastFormView)
+        ' The new set has no activities yet: selected and chosen, its activity row is empty.
+        F("List1").SelectedIndex = F("List1").FindStringExact("Rx9")
+        F("cmdSel").PerformClick()
+        Pick("CboRxn", "Rx9")
+        Assert.AreEqual({"Reactions.Rx9", Nothing}, {blk.iRxnCfg(2).value, Cell("UltraGrid_Reaction", 1, 1)})
+        F("List2").SelectedIndex = 1
+        F("cmdUnsel").PerformClick()
+        Assert.AreEqual(1, CInt(blk.NRxnCfg.value))
     End Sub
 
     ' 12
