@@ -65,7 +65,7 @@ Partial Public Class RCSTR3Conf
                 n = n + 1
             Next
 
-            .ActiveCell = .Rows(0).Cells(1)
+            If .Rows.Count <> 0 Then .ActiveCell = .Rows(0).Cells(1)
         End With
         ResizeGrid(UltraGrid1)
     End Sub

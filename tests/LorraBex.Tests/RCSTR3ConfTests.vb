@@ -73,6 +73,11 @@ Public Class RCSTR3ConfTests
         Assert.IsFalse(F("txtTvent").Enabled)
         Assert.IsFalse(F("txtL_UA_Top").Enabled)
         Assert.IsFalse(F("cboL_UACool_Botuom").Enabled)
+
+        ' A list that holds no components yet shows an empty grid.
+        Reopen(Function(t) t.Replace("@complist Light WATER METHANOL", "@complist Light"))
+        Pick("cboComponent", "Light")
+        Assert.AreEqual(0, F("UltraGrid1").Rows.Count)
     End Sub
 
     ' 3
