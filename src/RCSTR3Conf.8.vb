@@ -28,7 +28,7 @@ Partial Public Class RCSTR3Conf
 			compvalue = acompobj.value
 			' Keeps the non-inert component with the largest value. Strict > means a tie keeps the
 			' first one found, e.g. 0.4, 0.4, 0.2 picks the first 0.4.
-			If compvalue > MaxAbs And comp <> cboInert.Text Then
+			If (compvalue > MaxAbs Or maxcomp Is Nothing) And comp <> cboInert.Text Then
 				Dcompobj = acompobj
 				MaxAbs = compvalue
 				maxcomp = comp

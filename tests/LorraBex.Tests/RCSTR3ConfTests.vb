@@ -259,6 +259,15 @@ Public Class RCSTR3ConfTests
         EditCell("UltraGrid1", 0, 1, "90", Keys.Enter)
         F("cmdNormalize").PerformClick()
         Assert.AreEqual(1.0, blk.z("WATER").Value("frac") + blk.z("METHANOL").Value("frac") + blk.z("TOLUENE").Value("frac"), 0.000001)
+
+        ' A case with no composition yet: the first component is freed, and Normalise leaves the
+        ' zeros.
+        Reopen(Function(t) Text.RegularExpressions.Regex.Replace(t, "(?m)^z\((\w+)\) = [\d.]+", "z($1) = 0"))
+        Tab(4)
+        Pick("_cboinitbasis_1", "Fraction")
+        Assert.AreEqual({"Free", "Initial"}, {blk.z("WATER").spec, blk.z("METHANOL").spec})
+        F("cmdNormalize").PerformClick()
+        Assert.AreEqual({0.0, 0.0}, {blk.z("WATER").value, blk.z("METHANOL").value})
     End Sub
 
     ' 11
