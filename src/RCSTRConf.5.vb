@@ -36,7 +36,7 @@ Partial Public Class RCSTRConf
             ' This keeps the non-inert component with the largest value. The comparison is strict,
             ' so on a tie the first one wins. For values 0.2, 0.5 and 0.3, the second component is
             ' chosen.
-            If (cval > i And comp <> cboInert.Text) Then
+            If ((cval > i Or Bcomp Is Nothing) And comp <> cboInert.Text) Then
                 Dcompobj = acompobj
                 i = cval
                 Bcomp = comp
