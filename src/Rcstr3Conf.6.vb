@@ -152,7 +152,7 @@ ErrHandler:
             ''''Check the sum of all the component's fraction and
             ''''if it is more than 1.0001 or less than 0.9999 then
             ''''normalize the fractions
-            If sum > 1.0001 Or sum < 0.9999 Then
+            If sum <> 0 AndAlso (sum > 1.0001 Or sum < 0.9999) Then
                 For Each comp In Utils.compset
                     acompobj = GetIniVar(CStr(comp))
                     value = acompobj.value
