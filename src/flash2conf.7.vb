@@ -131,7 +131,7 @@ RxnError:
 
             ' Values are rescaled only when the sum is outside 0.9999 to 1.0001. For example, 0.2
             ' and 0.3 sum to 0.5 and become 0.4 and 0.6.
-            If sum > 1.0001 Or sum < 0.9999 Then    'bad initialization, then modify it
+            If (sum > 1.0001 Or sum < 0.9999) And sum <> 0 Then    'bad initialization, then modify it
                 For Each comp In Utils.compset
                     acompobj = GetIniVar(comp)
                     oldvalue = acompobj.value
@@ -253,7 +253,7 @@ RxnError:
     ''' </summary>
     Private Sub cboValidPhase_Click() Handles cboValidPhase.SelectedIndexChanged
         ControlContext.ValidPhases.value = cboValidPhase.Text
-        If cboValidPhase.Text.ToString.Length >= 13 Then
+        If cboValidPhase.Text.ToString.Length >= 14 Then
             cboValidPhase.Tag = LCase(cboValidPhase.Text.ToString.Substring(0, 1)) _
                                                 & LCase(cboValidPhase.Text.ToString.Substring(13, 1)) _
                                                 & LCase(cboValidPhase.Text.ToString.Substring(cboValidPhase.Text.ToString.Length - 1, 1))
