@@ -35,9 +35,9 @@ Partial Public Class Flash2Conf
             End If
 
             compValue = acompobj.value
-            ' i starts at 0 and the test is strict, so only positive values qualify. On a tie, the
-            ' first component in compset order stays the reference.
-            If (compValue > i And comp <> cboInert.Text) Then
+            ' The first non-inert component is the reference until a larger value follows. The test
+            ' is strict, so on a tie the first component in compset order stays the reference.
+            If ((compValue > i Or name Is Nothing) And comp <> cboInert.Text) Then
                 Dcompobj = acompobj
                 i = compValue
                 name = comp

@@ -313,6 +313,16 @@ Public Class Flash2ConfTests
         EditCell("UltraGrid1", 0, 1, "100", Keys.Enter)
         CType(F("cmdNormalize"), Button).PerformClick()
         Assert.AreEqual({1 / 1.5, "66.66667"}, {blk.z("Water").Value("frac"), Cell("UltraGrid1", 0, 1)})
+
+        ' A case with no composition yet: a total takes the first component's place, and
+        ' Normalise leaves the zeros.
+        Reopen(Function(t) Text.RegularExpressions.Regex.Replace(t, "(?m)^z\((\w+)\) = [\d.]+", "z($1) = 0"))
+        ShowTab("SSTabrcstrconfig", "Holdups")
+        Check("chktmoles", False)
+        Check("chktmoles", True)
+        Assert.AreEqual({"Initial", "Free", "Initial"}, {blk.m.spec, blk.z("Water").spec, blk.z("Ethanol").spec})
+        CType(F("cmdNormalize"), Button).PerformClick()
+        Assert.AreEqual({0.0, 0.0, 0.0}, {blk.z("Water").value, blk.z("Ethanol").value, blk.z("Nitrogen").value})
     End Sub
 
     <Test>
