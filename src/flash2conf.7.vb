@@ -253,10 +253,10 @@ RxnError:
     ''' </summary>
     Private Sub cboValidPhase_Click() Handles cboValidPhase.SelectedIndexChanged
         ControlContext.ValidPhases.value = cboValidPhase.Text
-        If cboValidPhase.Text.ToString.Length >= 14 Then
-            cboValidPhase.Tag = LCase(cboValidPhase.Text.ToString.Substring(0, 1)) _
-                                                & LCase(cboValidPhase.Text.ToString.Substring(13, 1)) _
-                                                & LCase(cboValidPhase.Text.ToString.Substring(cboValidPhase.Text.ToString.Length - 1, 1))
+        If cboValidPhase.Text.Length >= 14 Then
+            cboValidPhase.Tag = LCase(cboValidPhase.Text.Substring(0, 1)) _
+                                                & LCase(cboValidPhase.Text.Substring(13, 1)) _
+                                                & LCase(cboValidPhase.Text.Substring(cboValidPhase.Text.Length - 1, 1))
         Else
             cboValidPhase.Tag = ""
         End If
