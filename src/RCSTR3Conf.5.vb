@@ -13,9 +13,9 @@ Partial Public Class RCSTR3Conf
         ' Stops the reset-and-retry loop after three passes (recCount 0, 1, 2).
         If recCount > 2 Then Exit Sub
 
-        Dim molen As String = String.Empty
-        Dim maslen As String = String.Empty
-        Dim otlen As String = String.Empty
+        Dim initDefault As String = String.Empty
+        Dim initBasis As String = String.Empty
+        Dim initPhase As String = String.Empty
         Dim phase As String = cboValidPhase.Text
 
         Dim xsc, ysc As Short
@@ -84,47 +84,47 @@ Partial Public Class RCSTR3Conf
             'Change look of spec selection
 
             If xsc > 0 Then
-                molen = "Mole" : maslen = "Holdup" : otlen = "Total"
+                initDefault = "Mole" : initBasis = "Holdup" : initPhase = "Total"
             ElseIf xsm > 0 Then
-                molen = "Mass" : maslen = "Holdup" : otlen = "Total"
+                initDefault = "Mass" : initBasis = "Holdup" : initPhase = "Total"
             ElseIf ysc > 0 Then
-                molen = "Mole" : maslen = "Fraction" : otlen = "Total"
+                initDefault = "Mole" : initBasis = "Fraction" : initPhase = "Total"
             ElseIf ysm > 0 Then
-                molen = "Mass" : maslen = "Fraction" : otlen = "Total"
+                initDefault = "Mass" : initBasis = "Fraction" : initPhase = "Total"
             ElseIf zvc > 0 Then
-                molen = "Mole" : maslen = "Fraction" : otlen = "Vapor"
+                initDefault = "Mole" : initBasis = "Fraction" : initPhase = "Vapor"
             ElseIf zvm > 0 Then
-                molen = "Mass" : maslen = "Fraction" : otlen = "Vapor"
+                initDefault = "Mass" : initBasis = "Fraction" : initPhase = "Vapor"
             ElseIf xvc > 0 Then
-                molen = "Mole" : maslen = "Fraction"
+                initDefault = "Mole" : initBasis = "Fraction"
                 If phase = "Vapor-Liquid" Then
-                    otlen = "Liquid"
+                    initPhase = "Liquid"
                 Else
-                    otlen = "Liquid (mixed)"
+                    initPhase = "Liquid (mixed)"
                 End If
             ElseIf xvm > 0 Then
-                molen = "Mass" : maslen = "Fraction"
+                initDefault = "Mass" : initBasis = "Fraction"
                 If phase = "Vapor-Liquid" Then
-                    otlen = "Liquid"
+                    initPhase = "Liquid"
                 Else
-                    otlen = "Liquid (mixed)"
+                    initPhase = "Liquid (mixed)"
                 End If
             ElseIf xl1c > 0 Then
-                molen = "Mole" : maslen = "Fraction" : otlen = "Liquid1"
+                initDefault = "Mole" : initBasis = "Fraction" : initPhase = "Liquid1"
             ElseIf xl1m > 0 Then
-                molen = "Mass" : maslen = "Fraction" : otlen = "Liquid1"
+                initDefault = "Mass" : initBasis = "Fraction" : initPhase = "Liquid1"
             ElseIf xl2c > 0 Then
-                molen = "Mole" : maslen = "Fraction" : otlen = "Liquid2"
+                initDefault = "Mole" : initBasis = "Fraction" : initPhase = "Liquid2"
             ElseIf xl2m > 0 Then
-                molen = "Mass" : maslen = "Fraction" : otlen = "Liquid2"
+                initDefault = "Mass" : initBasis = "Fraction" : initPhase = "Liquid2"
             End If
 
-            Utils.SetCboText(_cboinitbasis_0, molen)
-            Utils.SetCboText(_cboinitbasis_1, maslen)
+            Utils.SetCboText(_cboinitbasis_0, initDefault)
+            Utils.SetCboText(_cboinitbasis_1, initBasis)
             ' The third box is repopulated after the first two are set, and only then given its
             ' text.
             Populatecboinitbasis2()
-            Utils.SetCboText(_cboinitbasis_2, otlen)
+            Utils.SetCboText(_cboinitbasis_2, initPhase)
 
         End If
 
