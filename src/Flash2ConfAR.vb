@@ -247,7 +247,7 @@ Partial Public Class Flash2Conf
         For Each Act In RxnAct
             var = Act.name
             i = InStrRev(var, str)
-            j = InStrRev(var, Chr(34))
+            j = InStrRev(var, ControlChars.Quote)
             ' Names look like ...RxnAct("R1"); the text between the last RxnAct(" and the last
             ' quote is kept. With A.RxnAct("R1"), i = 3 and j = 13, so Substring(10, 2) gives R1.
             ' Each name must hold both markers.
