@@ -316,7 +316,7 @@ Public Class Flash2ConfTests
 
         ' A case with no composition yet: a total takes the first component's place, and
         ' Normalise leaves the zeros.
-        Reopen(Function(t) Text.RegularExpressions.Regex.Replace(t, "(?m)^z\((\w+)\) = [\d.]+", "z($1) = 0"))
+        Reopen(AddressOf NoComposition)
         ShowTab("SSTabrcstrconfig", "Holdups")
         Check("chktmoles", False)
         Check("chktmoles", True)

@@ -29,6 +29,12 @@ Public MustInherit Class FormTests
         frm = TestHost.Ctl(win)
     End Sub
 
+    ''' <summary>A block file's text with every mole fraction z at 0: a case with no composition
+    ''' yet.</summary>
+    Protected Shared Function NoComposition(ByVal blockText As String) As String
+        Return Text.RegularExpressions.Regex.Replace(blockText, "(?m)^z\((\w+)\) = [\d.]+", "z($1) = 0")
+    End Function
+
     ''' <summary>Closes the window, unless the test closed it itself and set win to Nothing.</summary>
     <TearDown>
     Public Sub CloseForm()

@@ -262,7 +262,7 @@ Public Class RCSTR3ConfTests
 
         ' A case with no composition yet: the first component is freed, and Normalise leaves the
         ' zeros.
-        Reopen(Function(t) Text.RegularExpressions.Regex.Replace(t, "(?m)^z\((\w+)\) = [\d.]+", "z($1) = 0"))
+        Reopen(AddressOf NoComposition)
         Tab(4)
         Pick("_cboinitbasis_1", "Fraction")
         Assert.AreEqual({"Free", "Initial"}, {blk.z("WATER").spec, blk.z("METHANOL").spec})

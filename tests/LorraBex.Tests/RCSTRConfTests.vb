@@ -233,7 +233,7 @@ Public Class RCSTRConfTests
         Assert.AreEqual("Initial Initial", Specs("Vl", "z(AceticAcid)"))
 
         ' A case with no composition yet: the total takes the first component's place.
-        Reopen(Function(t) Text.RegularExpressions.Regex.Replace(t, "(?m)^z\((\w+)\) = [\d.]+", "z($1) = 0"))
+        Reopen(AddressOf NoComposition)
         F("Chktmass").Checked = True
         Assert.AreEqual("Initial Free Initial", Specs("Mm", "z(Water)", "z(Ethanol)"))
     End Sub
