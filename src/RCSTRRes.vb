@@ -251,7 +251,9 @@ Public Class Rcstrres
         Dim p, p2 As New Point
         Dim thisPen As New Pen(Color.Black, 4)
         Dim Htd As Double
+        Dim lastImage As Image = PictureBox1.Image
         PictureBox1.Image = Nothing
+        If lastImage IsNot Nothing Then lastImage.Dispose()
 
         bmp = New Bitmap(PictureBox1.Width, PictureBox1.Height)
         g = Graphics.FromImage(bmp)
@@ -298,14 +300,16 @@ Public Class Rcstrres
 
         ' The 4 px pen is centred on the border, so 2 px fall inside; the fills are inset by 2 px
         ' on each side to stay off it.
-        g.FillRectangle(New SolidBrush(Color.Blue), CSng(2), CSng(PictureBox1.Height) - shape1_height, CSng(PictureBox1.Width - 4), shape1_height)
-        g.FillRectangle(New SolidBrush(Color.Coral), CSng(2), CSng(PictureBox1.Height) - shape1_height - shape3_height, CSng(PictureBox1.Width - 4), shape3_height)
+        g.FillRectangle(Brushes.Blue, CSng(2), CSng(PictureBox1.Height) - shape1_height, CSng(PictureBox1.Width - 4), shape1_height)
+        g.FillRectangle(Brushes.Coral, CSng(2), CSng(PictureBox1.Height) - shape1_height - shape3_height, CSng(PictureBox1.Width - 4), shape3_height)
         p.X = CInt(PictureBox1.Width / 2)
         p.Y = 20
         p2.X = CInt(PictureBox1.Width / 2)
         p2.Y = 0
         ' The vertical line sits in the 20 px strip above the box.
         g.DrawLine(thisPen, p.X, p.Y, p2.X, p2.Y)
+        g.Dispose()
+        thisPen.Dispose()
         PictureBox1.Image = bmp
     End Sub
 

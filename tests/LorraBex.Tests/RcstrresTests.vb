@@ -66,8 +66,11 @@ Public Class RcstrresTests
         Dim liquid As Integer = Int(tank * 2 / 10)
         Assert.AreEqual(liquid, Band(Color.Blue))
         Assert.AreEqual(Int(tank * 5 / 10) - liquid, Band(Color.Coral))
+        Dim before As Image = F("PictureBox1").Image
         Rewrite("V_Swell", "V_Swell = 10 m3 kind=algebraic")
         WaitFor("Label8", "10.000")
+        ' Each tick's picture replaces the last one, which is released.
+        Assert.Throws(Of ArgumentException)(Function() before.Width)
         Assert.AreEqual(tank - liquid, Band(Color.Coral))
         Rewrite("V_Swell", "V_Swell = 3 m3 kind=algebraic")
         WaitFor("Label8", "3.000")
